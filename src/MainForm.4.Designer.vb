@@ -1,0 +1,63 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents ShortPassAccuracy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents Swerve As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents HeaderAccuracy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents FreeKickAccuracy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents TeamWork As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Attack As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Defence As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Jump As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BodyBalance As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Stamina As System.Windows.Forms.NumericUpDown
+    Friend WithEvents KickingPower As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TopSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Responsiveness As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ShotAccuracy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ExplosivePower As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents DribbleAccuracy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LongPassSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DribbleSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LongPassAccuracy As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ShortPassSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmd_ApplayAllAge As System.Windows.Forms.Button
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents PL_Age As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmd_ApplyAllAbility As System.Windows.Forms.Button
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lst_PlayerID As System.Windows.Forms.ListBox
+    Friend WithEvents lstPlayer_Temp As System.Windows.Forms.ListBox
+    Friend WithEvents Transfer1_Menu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AddTo2nd_Menu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Remove_PL_FromTeam1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransferTo2nd_Menu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Transfer2_Menu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents RemovePL_2_FromTeam2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AddTo1st_Menu As System.Windows.Forms.ToolStripMenuItem
+
+End Class

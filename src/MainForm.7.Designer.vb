@@ -1,0 +1,63 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents TeamLineUpPos As System.Windows.Forms.ListBox
+    Friend WithEvents TeamTreeView As System.Windows.Forms.TreeView
+    Friend WithEvents btn_RefreshTree As System.Windows.Forms.Button
+    Friend WithEvents ListView_LineUp As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btn_Lineup_Up As System.Windows.Forms.Button
+    Friend WithEvents btn_Lineup_Down As System.Windows.Forms.Button
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents lblSlot2 As System.Windows.Forms.Label
+    Friend WithEvents ListView_Team2 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ListView_Team1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Captian_Box As System.Windows.Forms.ComboBox
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents btn_LeagueStructureEdit As System.Windows.Forms.Button
+    Friend WithEvents PB As System.Windows.Forms.ProgressBar
+    Friend WithEvents lblLoadingInfo As System.Windows.Forms.Label
+    Friend WithEvents LoadWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents DataWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents tmrLoad As System.Windows.Forms.Timer
+    Friend WithEvents TeamLoad As System.ComponentModel.BackgroundWorker
+    Friend WithEvents TeamSave As System.ComponentModel.BackgroundWorker
+    Friend WithEvents MainProgress As System.Windows.Forms.Timer
+    Friend WithEvents StadiumWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents LeagueWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents League_StadiumWorker As System.ComponentModel.BackgroundWorker
+    Public WithEvents TeamIDDataList As System.Windows.Forms.ListBox
+    Public WithEvents LeagueList As System.Windows.Forms.ListBox
+    Public WithEvents StadiumLists As System.Windows.Forms.ListBox
+
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents cmdSearch As System.Windows.Forms.Button
+    Friend WithEvents btn_SortPL As System.Windows.Forms.CheckBox
+    Friend WithEvents Proccessing As System.Windows.Forms.Label
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents Team2_IDList As System.Windows.Forms.ListBox
+    Friend WithEvents Team1_IDList As System.Windows.Forms.ListBox
+    Friend WithEvents lst_Team2Number As System.Windows.Forms.ListBox
+End Class
