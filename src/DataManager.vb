@@ -132,7 +132,7 @@ Module DataManager
         ''' terminator and is kept whole. A multi-byte character cut at the 25th byte decodes as
         ''' U+FFFD.
         ''' </summary>
-        Public Shared Function PlayerName(ByVal offset As String, ByVal Name As TextBox, ByVal Write As Boolean)
+        Public Shared Function PlayerName(ByVal offset As String, ByVal Name As TextBox, Optional ByVal Write As Boolean = False)
 
             If Write = True Then
                 Dim fileBytes() As Byte = IO.File.ReadAllBytes(MainForm.Open.FileName)
@@ -168,7 +168,7 @@ Module DataManager
         ''' <summary>
         ''' Same layout as PlayerName with a 15-byte slot. The UTF-8 text must fit in 15 bytes.
         ''' </summary>
-        Public Shared Function PlayerShirtName(ByVal offset As String, ByVal Name As TextBox, ByVal Write As Boolean)
+        Public Shared Function PlayerShirtName(ByVal offset As String, ByVal Name As TextBox, Optional ByVal Write As Boolean = False)
 
             If Write = True Then
                 Dim fileBytes() As Byte = IO.File.ReadAllBytes(MainForm.Open.FileName)
@@ -200,7 +200,7 @@ Module DataManager
         ''' Reads or writes one ability value. In read mode the value is returned and no control is
         ''' touched.
         ''' </summary>
-        Public Shared Function Ability(ByVal offset As String, ByVal Xbox360 As Boolean, ByVal Write As Boolean, ByVal Data As Byte)
+        Public Shared Function Ability(ByVal offset As String, Optional ByVal Xbox360 As Boolean = False, Optional ByVal Write As Boolean = False, Optional ByVal Data As Byte = 0)
             Dim abilityValue As Byte
             ' Passing Data = 0 always turns the call into a read, whatever Write says.
             If Data = 0 Then : Write = False : End If
@@ -248,7 +248,7 @@ Module DataManager
         ''' (index 0 to 13). Drop kick times 4 fills bits 2 and 3, and dribbling fills bits 0 and 1.
         ''' Box 3, drop kick 2 and dribbling 1 give 48 + 8 + 1 = 57.
         ''' </summary>
-        Public Shared Function RegisterPosition_Driblling_DropKick(ByVal offset As String, ByVal Box As ComboBox, ByVal BoxDrible As ComboBox, ByVal BoxDrop As ComboBox, ByVal Write As Boolean)
+        Public Shared Function RegisterPosition_Driblling_DropKick(ByVal offset As String, ByVal Box As ComboBox, ByVal BoxDrible As ComboBox, ByVal BoxDrop As ComboBox, Optional ByVal Write As Boolean = False)
             Dim DR_Register_Drible_DropKick As Byte
             Dim BoolTest As Boolean
             If Write = True Then
@@ -459,7 +459,7 @@ Module DataManager
         ''' Height is stored as height minus 148 in one byte, so 180 is stored as 32 and the range
         ''' is 148 to 403.
         ''' </summary>
-        Public Shared Function PlayerHeight(ByVal Offset As String, ByVal Control As NumericUpDown, ByVal Write As Boolean)
+        Public Shared Function PlayerHeight(ByVal Offset As String, ByVal Control As NumericUpDown, Optional ByVal Write As Boolean = False)
             Dim Height As Byte
             On Error Resume Next
             If Write = True Then
@@ -478,7 +478,7 @@ Module DataManager
         ''' example: 43029 reads as (43029 - 32661) \ 128 - 1 = 80, and writing 80 back gives 81 *
         ''' 128 + 32661 = 43029.
         ''' </summary>
-        Public Shared Function PlayerWeigth(ByVal offset As String, ByVal Control As NumericUpDown, ByVal Write As Boolean)
+        Public Shared Function PlayerWeigth(ByVal offset As String, ByVal Control As NumericUpDown, Optional ByVal Write As Boolean = False)
             Dim Xbox_weigth As String
             Dim CF_weigth As String
             Dim Format As String
@@ -534,7 +534,7 @@ Module DataManager
         ''' <summary>
         ''' The injury code is the top two bits of the byte (byte \ 64).
         ''' </summary>
-        Public Shared Function PlayerInjury(ByVal offset As String, ByVal Box As ComboBox, ByVal Write As Boolean)
+        Public Shared Function PlayerInjury(ByVal offset As String, ByVal Box As ComboBox, Optional ByVal Write As Boolean = False)
             Dim InjuryValue As Byte = ReadDataByte(MainForm.Open.FileName, offset) \ 64
             If Write = True Then
                 Dim Value As String = 0
@@ -584,7 +584,7 @@ Module DataManager
         ''' 105: penalty is 3, the remainder 9 gives free kick 4, and the leftover 1 gives foot
         ''' index 1.
         ''' </summary>
-        Public Shared Function Foot_FreeKick_PenaltyKick(ByVal offset As String, ByVal FootBox As ComboBox, ByVal FreekickBox As ComboBox, ByVal Penalty As ComboBox, ByVal Write As Boolean)
+        Public Shared Function Foot_FreeKick_PenaltyKick(ByVal offset As String, ByVal FootBox As ComboBox, ByVal FreekickBox As ComboBox, ByVal Penalty As ComboBox, Optional ByVal Write As Boolean = False)
             Dim BoolTest As Boolean
             Dim PenalityValue As Byte
             Dim FreeKickValue As Byte
@@ -735,7 +735,7 @@ Module DataManager
         ''' Age is stored as age minus 15. A byte above 30 also carries the 32 flag that Face_ID
         ''' sets for a custom face. Stored 10 shows 25. Stored 57 shows 57 + 15 - 32 = 40.
         ''' </summary>
-        Public Shared Function Age(ByVal offset As String, ByVal Control As NumericUpDown, ByVal Write As Boolean)
+        Public Shared Function Age(ByVal offset As String, ByVal Control As NumericUpDown, Optional ByVal Write As Boolean = False)
             Dim PlayerAge As Byte = ReadDataByte(MainForm.Open.FileName, offset)
             If Write = True Then
                 Dim AgeValue As Byte
@@ -768,7 +768,7 @@ Module DataManager
         ''' is set. Index 0 removes the flag and leaves the stored face ID alone. Any other index
         ''' sets the flag if needed and stores the index as the 16-bit face ID.
         ''' </summary>
-        Public Shared Function Face_ID(ByVal offset As String, ByVal AgeOffset As String, ByVal Box As ComboBox, ByVal Write As Boolean)
+        Public Shared Function Face_ID(ByVal offset As String, ByVal AgeOffset As String, ByVal Box As ComboBox, Optional ByVal Write As Boolean = False)
             Dim Face As Int16 = ReadDataInt16(MainForm.Open.FileName, offset)
             If Write = True Then
                 Dim FaceValue As Integer = Box.SelectedIndex
@@ -812,7 +812,7 @@ Module DataManager
         ''' writes ID 0, but only when the flag was set. Any other index sets the flag if needed and
         ''' writes the index as the 16-bit hair ID.
         ''' </summary>
-        Public Shared Function Hair_ID(ByVal offset As String, ByVal Box As ComboBox, ByVal Write As Boolean)
+        Public Shared Function Hair_ID(ByVal offset As String, ByVal Box As ComboBox, Optional ByVal Write As Boolean = False)
             Dim Hair As Int16 = ReadDataInt16(MainForm.Open.FileName, offset)
 
             If Write = True Then
@@ -857,7 +857,7 @@ Module DataManager
         ''' Only the top bit (128) is this position's flag. The byte is written only when the box
         ''' and the bit differ, and the lower seven bits are always kept.
         ''' </summary>
-        Public Shared Function FavoritePostions(ByVal offset As String, ByVal Box As CheckBox, ByVal Write As Boolean)
+        Public Shared Function FavoritePostions(ByVal offset As String, ByVal Box As CheckBox, Optional ByVal Write As Boolean = False)
             Dim PostionValue As Byte
             Dim BoolTest As Boolean
             If Write = True Then
@@ -890,7 +890,7 @@ Module DataManager
         ''' with them cleared: 14 reads as 3 and saves as 12. box2 is set to the same index and
         ''' needs at least as many items.
         ''' </summary>
-        Public Shared Function Boot(ByVal offset As String, ByVal box As ComboBox, ByVal box2 As ListBox, ByVal Write As Boolean)
+        Public Shared Function Boot(ByVal offset As String, ByVal box As ComboBox, ByVal box2 As ListBox, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 Dim BootValue As Byte
                 BootValue = CByte(box.SelectedIndex * 4)
@@ -902,7 +902,7 @@ Module DataManager
                 box2.SelectedIndex = Code \ 4
             End If
         End Function
-        Public Shared Function Growth(ByVal offset As String, ByVal box As ComboBox, ByVal Write As Boolean)
+        Public Shared Function Growth(ByVal offset As String, ByVal box As ComboBox, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 Dim GrowthValue As Byte
                 GrowthValue = CByte(box.SelectedIndex)
@@ -916,7 +916,7 @@ Module DataManager
         ''' <summary>
         ''' Stored one below the shown value: 0 shows 1, and 255 shows 256.
         ''' </summary>
-        Public Shared Function Spacing(ByVal offset As String, ByVal control As NumericUpDown, ByVal Write As Boolean)
+        Public Shared Function Spacing(ByVal offset As String, ByVal control As NumericUpDown, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 Dim Code As Byte
                 Code = CByte(control.Value - 1)
@@ -940,7 +940,7 @@ Module DataManager
                                              ByVal S05 As CheckBox, ByVal S06 As CheckBox, ByVal S07 As CheckBox, ByVal S08 As CheckBox, ByVal S09 As CheckBox, _
                                              ByVal S10 As CheckBox, ByVal S11 As CheckBox, ByVal S12 As CheckBox, ByVal S13 As CheckBox, ByVal S14 As CheckBox, _
                                              ByVal S15 As CheckBox, ByVal S16 As CheckBox, ByVal S17 As CheckBox, ByVal S18 As CheckBox, _
-                                             ByVal S19 As CheckBox, ByVal S20 As CheckBox, ByVal S21 As CheckBox, ByVal S22 As CheckBox, ByVal S23 As CheckBox, ByVal Write As Boolean)
+                                             ByVal S19 As CheckBox, ByVal S20 As CheckBox, ByVal S21 As CheckBox, ByVal S22 As CheckBox, ByVal S23 As CheckBox, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 Dim SkillsValue As Byte
                 Dim Skills As Byte
@@ -1193,7 +1193,7 @@ Module DataManager
         Public Shared Function PlayingStyles(ByVal offset As String, ByVal P02 As CheckBox, ByVal P03 As CheckBox, ByVal P04 As CheckBox, ByVal P05 As CheckBox, _
                                              ByVal P06 As CheckBox, ByVal P07 As CheckBox, ByVal P08 As CheckBox, ByVal P09 As CheckBox, ByVal P10 As CheckBox, _
                                              ByVal P11 As CheckBox, ByVal P12 As CheckBox, ByVal P13 As CheckBox, ByVal P14 As CheckBox, ByVal P15 As CheckBox, _
-                                             ByVal P16 As CheckBox, ByVal P17 As CheckBox, ByVal P18 As CheckBox, ByVal P19 As CheckBox, ByVal Write As Boolean)
+                                             ByVal P16 As CheckBox, ByVal P17 As CheckBox, ByVal P18 As CheckBox, ByVal P19 As CheckBox, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 Dim PlayingStyle As Byte
                 '''''''''''''''''  1  '''''''''''''''
@@ -1350,7 +1350,7 @@ Module DataManager
         ''' selection, so that selection must already match the name box. Picking the last entry
         ''' writes nothing.
         ''' </summary>
-        Public Shared Function Nationality(ByVal Offset As String, ByVal NationId As ListBox, ByVal NationNameBox As ComboBox, ByVal Write As Boolean)
+        Public Shared Function Nationality(ByVal Offset As String, ByVal NationId As ListBox, ByVal NationNameBox As ComboBox, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 If NationNameBox.SelectedIndex <> NationNameBox.Items.Count - 1 Then
                     Dim NID As String = NationId.SelectedItem.ToString
@@ -1383,7 +1383,7 @@ Module DataManager
         ''' CommentryId.SelectedItem is converted straight to a UInt16, so its items must be numeric
         ''' text.
         ''' </summary>
-        Public Shared Function Commentry(ByVal Offset As String, ByVal CommentryId As ListBox, ByVal CommentryNameBox As ComboBox, ByVal Write As Boolean)
+        Public Shared Function Commentry(ByVal Offset As String, ByVal CommentryId As ListBox, ByVal CommentryNameBox As ComboBox, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 If CommentryNameBox.SelectedIndex <> CommentryNameBox.Items.Count - 1 Then
                     Dim NID As String = CommentryId.SelectedItem
@@ -1416,7 +1416,7 @@ Module DataManager
         ''' foot 4 and form 6 give 3 * 8 + 5 = 29. That reads back as 29 \ 8 + 1 = 4 and 29 Mod 8 +
         ''' 1 = 6. Form is therefore limited to 1 to 8.
         ''' </summary>
-        Public Shared Function WeakFootAcc_Form(ByVal offset As String, ByVal WeakFootAccControl As NumericUpDown, ByVal FormControl As NumericUpDown, ByVal Write As Boolean)
+        Public Shared Function WeakFootAcc_Form(ByVal offset As String, ByVal WeakFootAccControl As NumericUpDown, ByVal FormControl As NumericUpDown, Optional ByVal Write As Boolean = False)
             If Write = True Then
                 Dim Value As Byte = 0
                 Value += (WeakFootAccControl.Value - 1) * 8

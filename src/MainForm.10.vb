@@ -17,13 +17,13 @@ Partial Public Class MainForm
         PB.Value += 2
         ' Twenty names of 72 bytes fill 20 * 72 = 1440 bytes, so the short name starts at +1440,
         ' inside the 1460-byte record.
-        Me.DataManager.TeamInfo.ShortName(TeamOffsetZ + 1440, txtShortName, True)
+        DataManager.TeamInfo.ShortName(TeamOffsetZ + 1440, txtShortName, True)
         PB.Value += 2
         ' TeamOffsetZ is reassigned here, so the second short-name write and the first write in
         ' each pass of the name loop go to the record found by SearchManager for txtTeamIndex, not
         ' to the TeamList record used above.
         TeamOffsetZ = SearchManager.TeamOffset(txtTeamIndex.Text)
-        Me.DataManager.TeamInfo.ShortName(TeamOffsetZ + 1440, txtShortName, True)
+        DataManager.TeamInfo.ShortName(TeamOffsetZ + 1440, txtShortName, True)
         PB.Value += 2
         ' The order here sets which 72-byte slot each language gets. Inserting or reordering a box
         ' moves every later name to a different slot. The array must hold exactly 20 entries,
@@ -45,8 +45,8 @@ Partial Public Class MainForm
             ' Each pass writes the same name to two records: the SearchManager offset and the
             ' offset worked out from txtTeamIndex. Slot counter sits at +counter * 72, so counter
             ' 19 lands at +1368.
-            Me.DataManager.TeamInfo.Name(TeamOffsetZ + counter * 72, Names(counter), True)
-            Me.DataManager.TeamInfo.Name(Index + counter * 72, Names(counter), True)
+            DataManager.TeamInfo.Name(TeamOffsetZ + counter * 72, Names(counter), True)
+            DataManager.TeamInfo.Name(Index + counter * 72, Names(counter), True)
             counter += 1
         Loop
 
@@ -54,40 +54,40 @@ Partial Public Class MainForm
         ' The kit offset comes from TeamListSorted, while the names above come from TeamList and
         ' txtTeamIndex. The three selections must point at the same team. Kit_ID at +2 is written
         ' once per team, not once per kit.
-        Me.DataManager.TeamInfo.Kit_ID(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 2, KitTextureID, True)
-        Me.DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 104, GK_KitStyle_cmb, True)
-        Me.DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 102, GK_KitModel_Numer, True)
+        DataManager.TeamInfo.Kit_ID(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 2, KitTextureID, True)
+        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 104, GK_KitStyle_cmb, True)
+        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 102, GK_KitModel_Numer, True)
 
         ' The offsets are relative to the kit offset. The goalkeeper block starts at +73: Name
         ' uses +0, +21, +22 and +2 of it, NumberBack uses +13 and +14, NumberFront uses +4, +16,
         ' +15 and +17, ShortNum uses +5, +19, +18 and +20, Model uses +29 and KitStyle uses +31.
-        Me.DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 73, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 94, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 95, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 75, GK_Name_OnOff, GK_NameY, GK_NameS, GK_NameC, True)
-        Me.DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 86, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 87, GK_BackNumberY, GK_BackNumberS, True)
-        Me.DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 77, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 89, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 88, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 90, GK_FrontNumber_OnOff, GK_FrontNumberX, GK_FrontNumberY, GK_FrontNumberS, True)
-        Me.DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 78, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 92, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 91, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 93, GK_ShorNum_Side, GK_ShorNumX, GK_ShorNumY, GK_ShorNumS, True)
+        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 73, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 94, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 95, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 75, GK_Name_OnOff, GK_NameY, GK_NameS, GK_NameC, True)
+        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 86, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 87, GK_BackNumberY, GK_BackNumberS, True)
+        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 77, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 89, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 88, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 90, GK_FrontNumber_OnOff, GK_FrontNumberX, GK_FrontNumberY, GK_FrontNumberS, True)
+        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 78, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 92, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 91, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 93, GK_ShorNum_Side, GK_ShorNumX, GK_ShorNumY, GK_ShorNumS, True)
 
         PB.Value += 12
         ' This block repeats the goalkeeper layout 102 bytes later (+175 = 73 + 102). The second
         ' player block below adds another 102 (+277). An offset changed in one block must be
         ' changed in all three.
-        Me.DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 206, PL1_KitStyle_cmb, True)
-        Me.DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 204, PL1_KitModel_Numer, True)
-        Me.DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 175, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 196, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 197, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 177, PL1_Name_OnOff, PL1_NameY, PL1_NameS, PL1_NameC, True)
+        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 206, PL1_KitStyle_cmb, True)
+        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 204, PL1_KitModel_Numer, True)
+        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 175, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 196, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 197, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 177, PL1_Name_OnOff, PL1_NameY, PL1_NameS, PL1_NameC, True)
 
-        Me.DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 188, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 189, PL1_BackNumberY, PL1_BackNumberS, True)
-        Me.DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 179, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 191, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 190, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 192, PL1_FrontNumber_OnOff, PL1_FrontNumberX, PL1_FrontNumberY, PL1_FrontNumberS, True)
-        Me.DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 180, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 194, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 193, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 195, PL1_ShorNum_Side, PL1_ShorNumX, PL1_ShorNumY, PL1_ShorNumS, True)
+        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 188, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 189, PL1_BackNumberY, PL1_BackNumberS, True)
+        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 179, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 191, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 190, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 192, PL1_FrontNumber_OnOff, PL1_FrontNumberX, PL1_FrontNumberY, PL1_FrontNumberS, True)
+        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 180, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 194, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 193, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 195, PL1_ShorNum_Side, PL1_ShorNumX, PL1_ShorNumY, PL1_ShorNumS, True)
 
         PB.Value += 12
-        Me.DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 308, PL2_KitStyle_cmb, True)
-        Me.DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 306, PL2_KitModel_Numer, True)
-        Me.DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 277, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 298, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 299, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 279, PL2_Name_OnOff, PL2_NameY, PL2_NameS, PL2_NameC, True)
+        DataManager.TeamInfo.KitInfo.KitStyle(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 308, PL2_KitStyle_cmb, True)
+        DataManager.TeamInfo.KitInfo.Model(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 306, PL2_KitModel_Numer, True)
+        DataManager.TeamInfo.KitInfo.Name(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 277, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 298, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 299, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 279, PL2_Name_OnOff, PL2_NameY, PL2_NameS, PL2_NameC, True)
 
 
-        Me.DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 290, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 291, PL2_BackNumberY, PL2_BackNumberS, True)
-        Me.DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 281, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 293, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 292, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 294, PL2_FrontNumber_OnOff, PL2_FrontNumberX, PL2_FrontNumberY, PL2_FrontNumberS, True)
+        DataManager.TeamInfo.KitInfo.NumberBack(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 290, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 291, PL2_BackNumberY, PL2_BackNumberS, True)
+        DataManager.TeamInfo.KitInfo.NumberFront(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 281, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 293, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 292, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 294, PL2_FrontNumber_OnOff, PL2_FrontNumberX, PL2_FrontNumberY, PL2_FrontNumberS, True)
 
-        Me.DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 282, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 296, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 295, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 297, PL2_ShorNum_Side, PL2_ShorNumX, PL2_ShorNumY, PL2_ShorNumS, True)
+        DataManager.TeamInfo.KitInfo.ShortNum(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 282, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 296, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 295, DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 297, PL2_ShorNum_Side, PL2_ShorNumX, PL2_ShorNumY, PL2_ShorNumS, True)
 
         DataManager.Team.Transfer(TeamListSorted.SelectedIndex, LineUp_IdList, TeamLineUp_NumBox)
         DataManager.Team.Formation_LineUP.Strategy(TeamListSorted.SelectedIndex, Team_Y_Strategy, Team_X_Strategy, Team_B_Strategy, Team_A_Strategy, CB_Over_Strategy, True)

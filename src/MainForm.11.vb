@@ -5,8 +5,25 @@ Partial Public Class MainForm
 
     Friend WithEvents lst_Team1Number As System.Windows.Forms.ListBox
     Friend WithEvents Genral_IDList As System.Windows.Forms.ListBox
+    Friend WithEvents lst_TeamTemp As System.Windows.Forms.ListBox
 
-    Public Property SinglePlayer() As Byte()
+    ''' <summary>
+    ''' Rebuilds the transfer views: row i shows the shirt number and name of ListTeam1/2 row i.
+    ''' The last flag rebuilds both.
+    ''' </summary>
+    Public Sub UpdateTransfer_ListView(ByVal Team1 As Boolean, ByVal Team2 As Boolean, ByVal Both As Boolean)
+        If Team1 Or Both Then FillTransfer_ListView(ListView_Team1, ListTeam1, Team_NumList1)
+        If Team2 Or Both Then FillTransfer_ListView(ListView_Team2, ListTeam2, Team_NumList2)
+    End Sub
+
+    Private Sub FillTransfer_ListView(ByVal View As ListView, ByVal Names As ListBox, ByVal Numbers As ListBox)
+        View.Items.Clear()
+        For i = 0 To Names.Items.Count - 1
+            Dim Number As String = ""
+            If i < Numbers.Items.Count Then Number = Numbers.Items(i).ToString
+            View.Items.Add(Number).SubItems.Add(Names.Items(i).ToString)
+        Next
+    End Sub
 
     Private Sub TeamB_Box_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TeamB_Box.SelectedIndexChanged
         Dim index As Integer

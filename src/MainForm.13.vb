@@ -40,6 +40,14 @@ Partial Public Class MainForm
 
 #Region " Show Form "
 
+    ''' <summary>
+    ''' Ends the start-up without an update: the always-on-top splash is hidden.
+    ''' </summary>
+    Public Sub skipdata()
+        SplashScreen.TopMost = False
+        SplashScreen.Hide()
+    End Sub
+
     Private Sub tmrLoad_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrLoad.Tick
 
         Proccessing.Visible = False

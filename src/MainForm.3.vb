@@ -15,6 +15,7 @@ Partial Public Class MainForm
 
     Public WithEvents TeamList As System.Windows.Forms.ListBox
     Friend WithEvents datapackVersion As System.Windows.Forms.ComboBox
+    Friend WithEvents btn_SubmitOfVersionChange As System.Windows.Forms.Button
     Friend WithEvents lblDatapack As System.Windows.Forms.ToolStripStatusLabel
 
     Public Function LoadAll_Data()
@@ -151,6 +152,15 @@ Partial Public Class MainForm
 
         End If
     End Function
+
+    ''' <summary>
+    ''' Reports the load's progress in percent through LoadWorker1, once per percent.
+    ''' </summary>
+    Private Sub Proc_Find(ByVal I As Integer)
+        If (I + 1) * 100 \ _playersCount <> I * 100 \ _playersCount Then
+            LoadWorker1.ReportProgress((I + 1) * 100 \ _playersCount)
+        End If
+    End Sub
 
     Public Property SinglePlayer() As Byte()
         Get

@@ -48,6 +48,9 @@ Partial Class MainForm
     Friend WithEvents LeagueWorker1 As System.ComponentModel.BackgroundWorker
     Friend WithEvents League_StadiumWorker As System.ComponentModel.BackgroundWorker
     Public WithEvents TeamIDDataList As System.Windows.Forms.ListBox
+    Friend WithEvents OffsetKit As System.Windows.Forms.ListBox
+    Friend WithEvents OffsetTransfer As System.Windows.Forms.ListBox
+    Friend WithEvents OffsetStrategy As System.Windows.Forms.ListBox
     Public WithEvents LeagueList As System.Windows.Forms.ListBox
     Public WithEvents StadiumLists As System.Windows.Forms.ListBox
 

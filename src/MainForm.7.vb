@@ -91,7 +91,7 @@ Partial Public Class MainForm
         ' DoWork runs on a pool thread, so InvokeRequired is true. Invoke runs the delegate on the
         ' UI thread because the list and bar are controls.
         If InvokeRequired Then
-            Invoke(New MethodInvoker(AddressOf LeagueWorkerJob))
+            Invoke(New MethodInvoker(AddressOf LeagueName))
         Else : LeagueName()
         End If
     End Sub
@@ -111,7 +111,7 @@ Partial Public Class MainForm
     Private Sub League_StadiumWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles League_StadiumWorker.DoWork
         ' Same marshalling as the league reload, since the save touches controls.
         If InvokeRequired Then
-            Invoke(New MethodInvoker(AddressOf SaveLeague_StadiumJob))
+            Invoke(New MethodInvoker(AddressOf SaveStadium_League))
         Else : SaveStadium_League()
         End If
     End Sub

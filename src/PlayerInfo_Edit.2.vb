@@ -1,6 +1,8 @@
 Partial Public Class PlayerInfo_Edit
     Inherits System.Windows.Forms.Form
 
+    Private PLNameTemp As String
+
     Public Sub LoadPlayerData()
         ' On Error Resume Next
         Dim Offset As String = Find_PlayerOffset(MainForm.lblIndexPL.Text)

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class PlayerInfo_Edit
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -358,6 +374,11 @@ Partial Class PlayerInfo_Edit
         InitializeComponentPart3()
         InitializeComponentPart4()
         InitializeComponentPart5()
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        Me.Commentry.Items.AddRange(New Object() {"Commentary 01", "Commentary 02", "Commentary 03", "Commentary 04", "Commentary 05", "Commentary 06", "Commentary 07", "Commentary 08", "Commentary 09", "Free Commentary"})
     End Sub
 
 End Class
