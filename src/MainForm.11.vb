@@ -56,6 +56,7 @@ Partial Public Class MainForm
             ' Index 0 lists every player; this rereads the file from disk and replaces complete_OF
             ' with its contents.
             complete_OF = File.ReadAllBytes(Open.FileName)
+            PlayerList.BeginUpdate()
             For i = 0 To _playersCount - 1
 
                 ' Each row is added as its index first and then overwritten, so row i in both
@@ -81,6 +82,7 @@ Partial Public Class MainForm
                     lstPlayer_Temp.Items(i) = PlayerName1.ToString
                 End If
             Next
+            PlayerList.EndUpdate()
             ' "No" marks the full list as showing, while the team branch sets "Yes".
             Need_Find.Text = "No"
         Else

@@ -9,9 +9,9 @@ Partial Public Class MainForm
     Public Shared complete_OF As Byte()
     Private PlayerName1 As String
     Private [OF] As Byte()
-    Private Shared _playersCount As Integer
-    Public Shared _playersSIZE As Integer
-    Public Shared _playersStartOFFSET As Integer
+    Private Shared _playersCount As Integer = 8011
+    Public Shared _playersSIZE As Integer = 228
+    Public Shared _playersStartOFFSET As Integer = 1036
 
     Public WithEvents TeamList As System.Windows.Forms.ListBox
     Friend WithEvents datapackVersion As System.Windows.Forms.ComboBox
@@ -46,6 +46,9 @@ Partial Public Class MainForm
         Dim year As String() = New String(50) {}
         Me.StadiumLists.Items.Clear()
 
+        ' A shown list redraws on every Add unless its update is deferred.
+        Me.PlayerList.BeginUpdate()
+
         ' Teams and leagues share this player loop, so only min(348, _playersCount) teams and
         ' min(21, _playersCount) leagues are read.
         For I As Integer = 0 To _playersCount - 1
@@ -60,9 +63,8 @@ Partial Public Class MainForm
             Me.PlayerName1 = System.Text.Encoding.UTF8.GetString(Me.SinglePlayer, 50, 46).Split(New Char() {ControlChars.NullChar})(0)
             If Me.PlayerName1 = "" Then
 
-                ' Unnamed players go only to PlayerList, so lstPlayer_Temp indices stop matching
-                ' player indices after the first one.
                 Me.PlayerList.Items.Add("<unnamed_ " & I.ToString("0000") & ">")
+                lstPlayer_Temp.Items.Add(I)
 
             Else
                 Me.PlayerList.Items.Add(Me.PlayerName1.ToString)
@@ -119,6 +121,7 @@ Partial Public Class MainForm
             End If
 
         Next
+        Me.PlayerList.EndUpdate()
 
         Dim binary_reader_game_version As New BinaryReader(File.Open(Me.Open.FileName, FileMode.Open))
         binary_reader_game_version.BaseStream.Seek(788, SeekOrigin.Begin)
@@ -184,6 +187,7 @@ Partial Public Class MainForm
 
         complete_OF = File.ReadAllBytes(Me.Open.FileName)
 
+        Me.PlayerList.BeginUpdate()
         For I As Integer = 0 To _playersCount - 1
 
             Me.PlayerList.Items.Add(I)
@@ -211,6 +215,7 @@ Partial Public Class MainForm
             binary_reader_Player_ID.Close()
 
         Next
+        Me.PlayerList.EndUpdate()
 
     End Function
 

@@ -208,9 +208,11 @@ Partial Public Class MainForm
             PlayerList.Items.Clear()
             Dim k1 As Integer = 0
             Dim k2 As Integer = lstPlayer_Temp.Items.Count - 1
+            PlayerList.BeginUpdate()
             For i1 = k1 To k2
                 PlayerList.Items.Add(lstPlayer_Temp.Items.Item(i1).ToString)
             Next
+            PlayerList.EndUpdate()
         End If
     End Sub
     ''' <summary>

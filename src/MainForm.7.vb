@@ -294,6 +294,101 @@ Partial Public Class MainForm
         Return Nothing
     End Function
 
+#Region "Open Option File"
+
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        If Open.ShowDialog() = DialogResult.OK AndAlso Open.FileName <> "" Then
+            OpenOptionFile(Open.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Decrypts the option file into the working copy Edit.bin, which every reader and writer uses
+    ''' through Open.FileName, and loads it. Save writes back to the path kept in OfFileAdrs.
+    ''' </summary>
+    Public Sub OpenOptionFile(ByVal Path As String)
+        OfFileAdrs = Path
+        Dim Data() As Byte = File.ReadAllBytes(Path)
+        Program._decrypt(Data, Data.Length)
+        Directory.CreateDirectory(Application.StartupPath & "\docs\omTemp")
+        File.WriteAllBytes(Application.StartupPath & "\docs\omTemp\Edit.bin", Data)
+        Open.FileName = Application.StartupPath & "\docs\omTemp\Edit.bin"
+        ReloadToolStripMenuItem_Click(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub ReloadToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReloadToolStripMenuItem.Click
+        TabControl1.Enabled = False
+        Proccessing.Visible = True
+        LoadWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub LoadWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles LoadWorker1.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf LoadAll_Data))
+        Else
+            LoadAll_Data()
+        End If
+    End Sub
+
+    Private Sub LoadWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles LoadWorker1.ProgressChanged
+        PB.Value = e.ProgressPercentage \ 2
+        Proccessing.Text = "Proccessing ... " & e.ProgressPercentage & " %"
+    End Sub
+
+    Private Sub LoadWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles LoadWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            Proccessing.Visible = False
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical, "OF Manager 12")
+            Exit Sub
+        End If
+        NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
+        NotifyIcon1.BalloonTipTitle = "OF Manager 12"
+        NotifyIcon1.BalloonTipText = "Successful Data Load From : " & OfFileAdrs
+        NotifyIcon1.ShowBalloonTip(5000)
+    End Sub
+
+    ''' <summary>
+    ''' The Turbo process: rebuilds the base face, hair and kit texture lists, then tags their items
+    ''' with the names of the players and teams that use them.
+    ''' </summary>
+    Private Sub DataWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles DataWorker1.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New MethodInvoker(AddressOf Turbo_Data))
+        Else
+            Turbo_Data()
+        End If
+    End Sub
+
+    Private Sub Turbo_Data()
+        Loader1.Show()
+        FaceID_Temp_Manager.Items.Clear()
+        HairID_Temp_Manager.Items.Clear()
+        KitTextureID.Items.Clear()
+        FaceID_Temp_Manager.Items.Add("No")
+        HairID_Temp_Manager.Items.Add("No")
+        KitTextureID.Items.Add("No")
+        For x = 131 To 1830
+            FaceID_Temp_Manager.Items.Add(x)
+        Next
+        For y = 3906 To 5605
+            HairID_Temp_Manager.Items.Add(y)
+        Next
+        For i = 5758 To 6268 Step 2
+            KitTextureID.Items.Add(i & " - " & i + 1 & " - Dt0c.img")
+        Next
+        For i = 2117 To 2373 Step 2
+            KitTextureID.Items.Add(i & " - " & i + 1 & " - Dt0f.img")
+        Next
+        Face_Hair_Kit_ExportID()
+    End Sub
+
+    Private Sub DataWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles DataWorker1.RunWorkerCompleted
+        PB.Value = 0
+        tmrLoad.Enabled = True
+    End Sub
+
+#End Region
+
     Function Singnature()
         ' Overwrites fixed offsets of the unencrypted temp copy in place. FileMode.Open requires
         ' Edit.bin to exist already. BinaryWriter writes little-endian, so the eight-byte values
@@ -362,8 +457,7 @@ Partial Public Class MainForm
         Dim Temp() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath & "\docs\omTemp\Edit.bin")
         ' No return value is used. What gets written is Temp as it stands after this call.
         Program._encrypt(Temp, Temp.Length)
-        Save.ShowDialog()
-        If Save.FileName <> "" = True Then
+        If Save.ShowDialog() = DialogResult.OK AndAlso Save.FileName <> "" Then
             System.IO.File.WriteAllBytes(Save.FileName, Temp)
             NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
             NotifyIcon1.BalloonTipTitle = "OF Manager 12"

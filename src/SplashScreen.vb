@@ -32,8 +32,26 @@ Public Class SplashScreen
     Private Function LoadA()
         MainForm.Show()
 
+        ' The first paint starts Timer1, which ends the start-up once the main window is up.
+        If Not b Then
+            b = True
+            Timer1.Start()
+        End If
         Exit Function
 
     End Function
+
+    ''' <summary>
+    ''' info.txt stands for the update server's answer: when it is there, UpdateForm shows its notes
+    ''' (and hides the splash); otherwise the start-up ends without an update.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
+        If System.IO.File.Exists(Application.StartupPath & "\docs\omTemp\info.txt") Then
+            UpdateForm.Show()
+        Else
+            MainForm.skipdata()
+        End If
+    End Sub
 
 End Class

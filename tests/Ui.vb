@@ -45,3 +45,46 @@ Friend Module Ui
         End While
     End Sub
 End Module
+
+''' <summary>
+''' Answers the next modal box the program shows, from a timer: a message box with Result, a file
+''' dialog with FileName (OK) or Cancel. Mono's file dialogs are answered through their own controls.
+''' </summary>
+Friend Class Answer
+    Private WithEvents Clock As New System.Windows.Forms.Timer With {.Interval = 50}
+    Private ReadOnly Result As DialogResult
+    Private ReadOnly FileName As String
+    Public Text As String
+
+    Sub New(ByVal Result As DialogResult, Optional ByVal FileName As String = Nothing)
+        Me.Result = Result
+        Me.FileName = FileName
+        Clock.Start()
+    End Sub
+
+    Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
+        For Each Box As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            If Not Box.Modal Then Continue For
+            Clock.Stop()
+            Dim All As New List(Of Control)
+            Dim Walk As Action(Of Control) = Sub(c)
+                                                 For Each k As Control In c.Controls
+                                                     All.Add(k)
+                                                     Walk(k)
+                                                 Next
+                                             End Sub
+            Walk(Box)
+            Text = String.Join(" ", All.Select(Function(c) c.Text))
+            If Box.GetType().FullName.Contains("CommonDialog") Then
+                If Result = DialogResult.OK Then
+                    All.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = FileName
+                    All.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                Else
+                    All.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
+                End If
+            Else
+                Box.DialogResult = Result
+            End If
+        Next
+    End Sub
+End Class

@@ -1,0 +1,93 @@
+Imports System.IO
+Imports System.Text
+Imports OF_Manager_12.My.MyProject
+
+''' <summary>
+''' Builds a synthetic option file (zeros with the fields filled in, see ../shared/NOTES.md) and
+''' opens it in the program as the Open menu does.
+''' </summary>
+Friend Module OptionFile
+    Public Const Length As Integer = &H75EE1C
+
+    Function Player(ByVal i As Integer) As Integer
+        Return 1036 + 228 * i
+    End Function
+
+    ''' <summary>A player field, relative to the name (SearchManager.Find_PlayerOffset).</summary>
+    Function PlayerField(ByVal i As Integer, ByVal Relative As Integer) As Integer
+        Return Player(i) + 50 + Relative
+    End Function
+
+    Function Team(ByVal t As Integer) As Integer
+        Return 4388288 + 1460 * t
+    End Function
+
+    Sub PutText(ByVal Data() As Byte, ByVal Offset As Integer, ByVal Text As String)
+        Dim Bytes = Encoding.UTF8.GetBytes(Text)
+        Array.Copy(Bytes, 0, Data, Offset, Bytes.Length)
+    End Sub
+
+    Sub PutUInt16(ByVal Data() As Byte, ByVal Offset As Integer, ByVal Value As Integer)
+        Data(Offset) = CByte(Value And 255) : Data(Offset + 1) = CByte(Value >> 8)
+    End Sub
+
+    ''' <summary>Players 0..39 are named, every player has ID i + 1, player 3 has face 10 and player 4
+    ''' hair 20; teams t have ID 100 + t, Premier League slots hold teams 300..319; every team has no
+    ''' kit texture (-1) but the first of the tree (5); byte 788 is datapack 200.</summary>
+    Function Sample() As Byte()
+        Dim Data(Length - 1) As Byte
+        For i = 0 To 8010
+            PutUInt16(Data, Player(i), i + 1)
+        Next
+        For i = 0 To 39
+            PutText(Data, Player(i) + 50, "Player " & i.ToString("00"))
+        Next
+        For t = 0 To 347
+            For L = 0 To 19
+                PutText(Data, Team(t) + 72 * L, "Team " & t.ToString("000") & If(L = 0, "", " L" & L))
+            Next
+            PutText(Data, Team(t) + 1440, "T" & (t Mod 100).ToString("00"))
+            PutUInt16(Data, Team(t) + 1444, 100 + t)
+        Next
+        For i = 0 To 20
+            PutText(Data, &H4E6C30 + 196 * i, "League " & i)
+        Next
+        For i = 0 To 14
+            PutText(Data, 5118482 + 194 * i, "Stadium " & i)
+        Next
+        For k = 0 To 19
+            PutUInt16(Data, &H75ED00 + 2 * k, 400 + k)
+        Next
+        PutUInt16(Data, PlayerField(3, 120), 10)
+        Data(PlayerField(3, 168)) = 48
+        PutUInt16(Data, PlayerField(4, 118), 20)
+        Data(PlayerField(4, 117)) = 64
+        For p = 0 To 347
+            PutUInt16(Data, 5373952 + 320 * p + 2, If(p = 0, 5, &HFFFF))
+        Next
+        Data(788) = 200
+        Return Data
+    End Function
+
+    ''' <summary>Writes Data encrypted with the cipher stand-in to a new temporary file.</summary>
+    Function Save(ByVal Data() As Byte) As String
+        Dim Copy = CType(Data.Clone(), Byte())
+        OF_Manager_12.MainForm.Program._encrypt(Copy, Copy.Length)
+        Dim Path = IO.Path.GetTempFileName()
+        File.WriteAllBytes(Path, Copy)
+        Return Path
+    End Function
+
+    ''' <summary>Opens the file in the main window and waits for the load to finish (the Turbo
+    ''' question answered as given).</summary>
+    Sub Load(ByVal Path As String, Optional ByVal Turbo As DialogResult = DialogResult.No)
+        Forms.MainForm.Show()
+        Dim Reply As New Answer(Turbo)
+        Forms.MainForm.OpenOptionFile(Path)
+        Ui.WaitFor(Function() Forms.MainForm.TabControl1.Enabled, 120)
+    End Sub
+
+    Function WorkingCopy() As Byte()
+        Return File.ReadAllBytes(Forms.MainForm.Open.FileName)
+    End Function
+End Module
