@@ -538,7 +538,9 @@ Module DataManager
             Dim InjuryValue As Byte = ReadDataByte(MainForm.Open.FileName, offset) \ 64
             If Write = True Then
                 Dim Value As String = 0
-                Dim R As Byte = CByte(InjuryValue \ 64)
+                Dim R As Byte = InjuryValue
+                ' The change below is applied to the stored byte, so only the injury bits move.
+                InjuryValue = ReadDataByte(MainForm.Open.FileName, offset)
                 If R = 0 Then
                     Value = "2"
 
@@ -579,7 +581,7 @@ Module DataManager
             End If
         End Function
         ''' <summary>
-        ''' Decodes one byte into three boxes. Penalty is byte \ 32, up to 5. Free kick is the
+        ''' One byte holds three boxes, written as penalty * 32 + free kick * 2 + foot. Penalty is byte \ 32, up to 5. Free kick is the
         ''' remainder below 32 halved, up to 10. The foot comes from what is left after that. For
         ''' 105: penalty is 3, the remainder 9 gives free kick 4, and the leftover 1 gives foot
         ''' index 1.
@@ -590,6 +592,10 @@ Module DataManager
             Dim FreeKickValue As Byte
             Dim FootValue As Byte
             If Write = True Then
+                FootValue = Penalty.SelectedIndex * 32
+                FootValue += FreekickBox.SelectedIndex * 2
+                FootValue += FootBox.SelectedIndex * 1
+                WriteData(MainForm.Open.FileName, offset, FootValue)
             Else
 
                 BoolTest = False
@@ -624,15 +630,15 @@ Module DataManager
 
                 BoolTest = False
                 FreeKickValue = CByte(ReadDataByte(MainForm.Open.FileName, offset))
-                If FreeKickValue > 160 Then
+                If FreeKickValue >= 160 Then
                     FreeKickValue -= 160
-                ElseIf FreeKickValue > 128 Then
+                ElseIf FreeKickValue >= 128 Then
                     FreeKickValue -= 128
-                ElseIf FreeKickValue > 96 Then
+                ElseIf FreeKickValue >= 96 Then
                     FreeKickValue -= 96
-                ElseIf FreeKickValue > 64 Then
+                ElseIf FreeKickValue >= 64 Then
                     FreeKickValue -= 64
-                ElseIf FreeKickValue > 32 Then
+                ElseIf FreeKickValue >= 32 Then
                     FreeKickValue -= 32
                 End If
                 If FreeKickValue \ 20 = 1 Then
@@ -723,7 +729,7 @@ Module DataManager
                 ElseIf FootValue > 2 Then
                     FootValue -= 2
                 End If
-                If FootValue \ 2 = 1 Then
+                If FootValue Mod 2 = 0 Then
                     FootBox.SelectedIndex = 0
                 Else : FootBox.SelectedIndex = 1
                 End If
@@ -777,7 +783,7 @@ Module DataManager
                 If FaceValue = 0 Then
                     If AgeValue > 31 Then
                         AgeValue -= 32
-                        WriteData16(MainForm.Open.FileName, AgeOffset, AgeValue)
+                        WriteData(MainForm.Open.FileName, AgeOffset, AgeValue)
                     End If
                 Else
                     AgeValue = ReadDataByte(MainForm.Open.FileName, AgeOffset)
@@ -786,7 +792,7 @@ Module DataManager
                         WriteData16(MainForm.Open.FileName, offset, FAce4)
                     Else
                         AgeValue += 32
-                        WriteData16(MainForm.Open.FileName, AgeOffset, AgeValue)
+                        WriteData(MainForm.Open.FileName, AgeOffset, AgeValue)
                         Dim FAce4 As Int16 = FaceValue
                         WriteData16(MainForm.Open.FileName, offset, FAce4)
                     End If
@@ -1425,13 +1431,7 @@ Module DataManager
             Else
                 Dim Value As Byte
                 Value = CByte(ReadDataByte(MainForm.Open.FileName, offset))
-                ' A zero byte shows 0 in both controls rather than 1 and 1, so both controls must
-                ' allow 0.
-                If Value = 0 Then
-                    WeakFootAccControl.Value = 0
-                    FormControl.Value = 0
-                    Exit Function
-                End If
+                ' A zero byte shows 1 and 1.
                 WeakFootAccControl.Value = Value \ 8 + 1
                 FormControl.Value = Value Mod 8 + 1
             End If

@@ -254,7 +254,8 @@ Partial Public Class MainForm
             Dim k2 As Integer = lstPlayer_Temp.Items.Count - 1
 
             For i = k1 To k2
-                If UCase(PlayerList.SelectedItem.ToString) = UCase(lstPlayer_Temp.Items.Item(i).ToString) Then
+                ' Text is "" while the selection is cleared (as when the editor renames the entry).
+                If UCase(PlayerList.Text) = UCase(lstPlayer_Temp.Items.Item(i).ToString) Then
                     PlayerData(i)
                 End If
             Next
@@ -264,7 +265,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub PlayerList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlayerList.DoubleClick
         If Need_Find.Text = "Yes" Then
-            If (lstPlayer_Temp.SelectedIndex < 0) Or (lstPlayer_Temp.SelectedIndex > lstPlayer_Temp.Items.Count) Then Exit Sub
+            If (PlayerList.SelectedIndex < 0) Or (PlayerList.SelectedIndex > PlayerList.Items.Count) Then Exit Sub
             Dim k1 As Integer = 0
             Dim k2 As Integer = lstPlayer_Temp.Items.Count - 1
             For i = k1 To k2

@@ -15,7 +15,7 @@ Partial Public Class MainForm
             ' The loop does not stop at a match, so with duplicate names the last matching row in
             ' lstPlayer_Temp wins. With no match, the previous selection is used.
             For i = 0 To PlayerCount - 1
-                If ListTeam2.SelectedItems.ToString = lstPlayer_Temp.Items(i).ToString Then lstPlayer_Temp.SelectedIndex = i
+                If ListTeam2.SelectedItem.ToString = lstPlayer_Temp.Items(i).ToString Then lstPlayer_Temp.SelectedIndex = i
             Next i
             lblItem.Text = lstPlayer_Temp.Items(lstPlayer_Temp.SelectedIndex)
             lblIndexPL.Text = lstPlayer_Temp.SelectedIndex

@@ -16,7 +16,7 @@ Partial Public Class PlayerInfo_Edit
 			' Declared As String, so each &= below builds a new string rather than appending in
 			' place.
 			Dim StringBuilder As String
-			StringBuilder = "### Data From Of Manager 2012 By LanreLin ###"
+			StringBuilder = "### Data From Of Manager 2012 By JaneSample ###"
 			' Values follow the closing bracket directly. A reader has to strip the exact label
 			' text to get the value, and a value containing a line break would spill onto the next
 			' line.
@@ -166,7 +166,7 @@ Partial Public Class PlayerInfo_Edit
 			StringBuilder &= vbNewLine & "[MOTION : Dropkick]" & PlayerInfo_Edit.Dropkick.SelectedIndex
 			StringBuilder &= vbNewLine & "[MOTION : Celebrate1]" & PlayerInfo_Edit.Celeb1.SelectedIndex
 			StringBuilder &= vbNewLine & "[MOTION : Celebrate2]" & PlayerInfo_Edit.Celeb2.SelectedIndex
-			StringBuilder &= vbNewLine & "### Data From Of Manager 2012 By LanreLin ###"
+			StringBuilder &= vbNewLine & "### Data From Of Manager 2012 By JaneSample ###"
 			' The string ends with the closing banner and no trailing line break.
 			Return StringBuilder
 		End Function

@@ -32,31 +32,31 @@ Partial Public Class PlayerInfo_Edit
                     ' firstIndex points at the first character of the value, just past the closing
                     ' bracket of the tag.
                     firstIndex = InStr(ReadData, "[NAME]") + Len("[NAME]")
-                    ' LastIndex defaults to 1. If no "[" turns up inside the window, only the
+                    ' LastIndex defaults to 1. If no line end turns up inside the window, only the
                     ' first character of the value is copied.
                     LastIndex = 1
-                    ' The scan starts one character past the value start. A "[" directly after the
-                    ' tag is never seen, so a value needs at least one character. The window of 25
-                    ' allows a name of up to 25 characters.
+                    ' The scan starts one character past the value start. A line end directly after
+                    ' the tag is never seen, so a value needs at least one character. The window of
+                    ' 25 allows a name of up to 25 characters.
                     For i = 1 To 25
-                        ' For "[NAME]Messi[", firstIndex points at "M" and "[" is found at i = 5.
+                        ' For "[NAME]Messi" CR LF, firstIndex points at "M" and CR is found at i = 5.
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
                     Next
-                    ' Copying LastIndex characters from the value start stops just before the next
-                    ' "[". In the example above this gives "Messi", 5 characters.
+                    ' Copying LastIndex characters from the value start stops just before the line
+                    ' end. In the example above this gives "Messi", 5 characters.
                     PlayerInfo_Edit.txtMainPLName.Text = Mid(ReadData, InStr(ReadData, "[NAME]") + Len("[NAME]"), LastIndex)
                 End If
                 If InStr(ReadData, "[SHIRT NAME]") Then
                     firstIndex = InStr(ReadData, "[SHIRT NAME]") + Len("[SHIRT NAME]")
                     LastIndex = 1
-                    ' A shirt name may be up to 15 characters before the next tag must begin.
+                    ' A shirt name may be up to 15 characters before its line ends.
                     For i = 1 To 15
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -68,14 +68,14 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 15
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
                     Next
                     ' The text is converted implicitly to an Integer index. Text that is not
                     ' numeric throws InvalidCastException. An index outside the list throws
-                    ' ArgumentOutOfRangeException. "[NATIONALITY]12[" selects index 12.
+                    ' ArgumentOutOfRangeException. "[NATIONALITY]12" CR LF selects index 12.
                     PlayerInfo_Edit.Nationality.SelectedIndex = Mid(ReadData, InStr(ReadData, "[NATIONALITY]") + Len("[NATIONALITY]"), LastIndex)
                 End If
                 If InStr(ReadData, "[COMMENTRY]") Then
@@ -83,7 +83,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 15
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -97,17 +97,17 @@ Partial Public Class PlayerInfo_Edit
                     PlayerInfo_Edit.Spacing.Text = Mid(ReadData, InStr(ReadData, "[SPACING]") + Len("[SPACING]"), 1)
                 End If
                 If InStr(ReadData, "[AGE]") Then
-                    ' Exactly two characters are taken with no delimiter scan. If a one-digit age
-                    ' is followed by a tag, the "[" is copied too, so "7[" instead of "7".
+                    ' Exactly two characters are taken with no delimiter scan. A one-digit value
+                    ' brings its CR along, which the number ignores as white space.
                     PlayerInfo_Edit.PL_Age.Text = Mid(ReadData, InStr(ReadData, "[AGE]") + Len("[AGE]"), 2)
                 End If
                 If InStr(ReadData, "[HEIGHT]") Then
                     firstIndex = InStr(ReadData, "[HEIGHT]") + Len("[HEIGHT]")
                     LastIndex = 1
-                    ' Height may be up to 10 characters before the next "[".
+                    ' Height may be up to 10 characters before its line ends.
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -115,8 +115,9 @@ Partial Public Class PlayerInfo_Edit
                     PlayerInfo_Edit.HeightI.Text = Mid(ReadData, InStr(ReadData, "[HEIGHT]") + Len("[HEIGHT]"), LastIndex)
                 End If
                 If InStr(ReadData, "[WEIGHT]") Then
-                    ' Weight, like age, is a fixed two-character read.
-                    PlayerInfo_Edit.WeightI.Text = Mid(ReadData, InStr(ReadData, "[WEIGHT]") + Len("[WEIGHT]"), 2)
+                    ' Weight is a fixed three-character read (1 to 129); the CR after a shorter value
+                    ' is white space to the number.
+                    PlayerInfo_Edit.WeightI.Text = Mid(ReadData, InStr(ReadData, "[WEIGHT]") + Len("[WEIGHT]"), 3)
                 End If
                 If InStr(ReadData, "[STRONGER FOOT]") Then
                     firstIndex = InStr(ReadData, "[STRONGER FOOT]") + Len("[STRONGER FOOT]")
@@ -125,7 +126,7 @@ Partial Public Class PlayerInfo_Edit
                     ' not as an index.
                     For i = 1 To 5
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -141,7 +142,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -156,7 +157,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -168,7 +169,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -180,7 +181,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -242,9 +243,8 @@ Partial Public Class PlayerInfo_Edit
                 '                                                  ' POSITIONS '
                 '                                                  ' ABILITIES '
                 PlayerInfo_Edit.Attack.Text = Mid(ReadData, InStr(ReadData, "[ABILITIES : ATTACK]") + Len("[ABILITIES : ATTACK]"), 2)
-                ' Abilities are fixed two-character reads, so values run from 00 to 99. A
-                ' one-digit value must be written with two characters, or the following "["
-                ' becomes part of the text.
+                ' Abilities are fixed two-character reads, so values run from 0 to 99. A one-digit
+                ' value brings its CR along, which the number ignores as white space.
                 If InStr(ReadData, "[ABILITIES : DEFENCE]") Then
                     PlayerInfo_Edit.Defence.Text = Mid(ReadData, InStr(ReadData, "[ABILITIES : DEFENCE]") + Len("[ABILITIES : DEFENCE]"), 2)
                 End If
@@ -376,12 +376,12 @@ Partial Public Class PlayerInfo_Edit
                 '                                             ' Boot / Motion . . 
                 If InStr(ReadData, "[PLAYER BOOT]") Then
                     ' The boot id is found the same way as the other list indexes. It may be up to
-                    ' 10 characters before the next "[".
+                    ' 10 characters before its line ends.
                     firstIndex = InStr(ReadData, "[PLAYER BOOT]") + Len("[PLAYER BOOT]")
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -395,7 +395,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -407,7 +407,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -420,7 +420,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -432,7 +432,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -444,7 +444,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If
@@ -456,7 +456,7 @@ Partial Public Class PlayerInfo_Edit
                     LastIndex = 1
                     For i = 1 To 10
                         Findingtext = Mid(ReadData, firstIndex + i, 1)
-                        If Findingtext = "[" Then
+                        If Findingtext = vbCr Then
                             LastIndex = i
                             Exit For
                         End If

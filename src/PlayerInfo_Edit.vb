@@ -60,7 +60,7 @@ Partial Public Class PlayerInfo_Edit
     ''' Closes the helper windows before clearing the running flag, so the main form reads "No" only
     ''' once they are shut.
     ''' </summary>
-    Private Sub PlayerInfo_Edit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub PlayerInfo_Edit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Browser.Close()
         LoadPSD.Close()
         PreloaderPlayer_LoadItem.Close()
@@ -72,7 +72,7 @@ Partial Public Class PlayerInfo_Edit
     ''' <summary>
     ''' Marks the editor as running, fills the face, hair and growth lists, then loads the player.
     ''' </summary>
-    Private Sub PlayerInfo_Edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PlayerInfo_Edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set first, so the flag reads "Yes" for all of the loading below.
         MainForm.Player_Edit_Run.Text = "Yes"
         Dim index As Integer

@@ -58,6 +58,26 @@ Friend Module OptionFile
         For k = 0 To 19
             PutUInt16(Data, &H75ED00 + 2 * k, 400 + k)
         Next
+        For i = 0 To 39
+            PutUInt16(Data, PlayerField(i, 114), 76 * 128)
+        Next
+        ' Player 7 has a value in every field the Players tab and the editor show.
+        PutText(Data, PlayerField(7, 46), "SEVEN")
+        PutUInt16(Data, PlayerField(7, 62), 3)
+        Data(PlayerField(7, 66)) = 4
+        Data(PlayerField(7, 70)) = 105
+        Data(PlayerField(7, 71)) = 57
+        For k = 72 To 97
+            Data(PlayerField(7, k)) = 60
+        Next
+        Data(PlayerField(7, 72)) = 208
+        Data(PlayerField(7, 93)) = 77
+        Data(PlayerField(7, 98)) = 69
+        Data(PlayerField(7, 155)) = 14
+        PutUInt16(Data, PlayerField(7, 166), 1165)
+        Data(PlayerField(7, 168)) = 10
+        Data(PlayerField(7, 169)) = &H5A
+        Data(PlayerField(7, 174)) = 32
         PutUInt16(Data, PlayerField(3, 120), 10)
         Data(PlayerField(3, 168)) = 48
         PutUInt16(Data, PlayerField(4, 118), 20)
@@ -65,17 +85,28 @@ Friend Module OptionFile
         For p = 0 To 347
             PutUInt16(Data, 5373952 + 320 * p + 2, If(p = 0, 5, &HFFFF))
         Next
+        ' The first team of the tree has players 0, 1 and 2 with shirt numbers 10, 11 and 12.
+        For i = 0 To 2
+            PutUInt16(Data, 5242880 + 4 + 4 * i, i + 1)
+            Data(5242880 + 132 + i) = CByte(10 + i)
+        Next
         Data(788) = 200
         Return Data
     End Function
 
-    ''' <summary>Writes Data encrypted with the cipher stand-in to a new temporary file.</summary>
+    ''' <summary>A path that does not exist yet, in a new empty folder (so a file dialog's name box
+    ''' offers no other names).</summary>
+    Function NewPath(ByVal Name As String) As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName & "/" & Name
+    End Function
+
+    ''' <summary>Writes Data encrypted with the cipher stand-in to a new file.</summary>
     Function Save(ByVal Data() As Byte) As String
         Dim Copy = CType(Data.Clone(), Byte())
         OF_Manager_12.MainForm.Program._encrypt(Copy, Copy.Length)
-        Dim Path = IO.Path.GetTempFileName()
-        File.WriteAllBytes(Path, Copy)
-        Return Path
+        Dim Target = NewPath("option.bin")
+        File.WriteAllBytes(Target, Copy)
+        Return Target
     End Function
 
     ''' <summary>Opens the file in the main window and waits for the load to finish (the Turbo

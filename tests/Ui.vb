@@ -12,6 +12,8 @@ Friend Module Ui
         SyncLock Work
             If Worker Is Nothing Then
                 Worker = New Thread(Sub()
+                                        ' An exception in an event handler fails the test instead of opening a dialog.
+                                        Application.SetUnhandledExceptionMode(UnhandledExceptionMode.ThrowException)
                                         For Each Job In Work.GetConsumingEnumerable()
                                             Job()
                                         Next
@@ -33,6 +35,11 @@ Friend Module Ui
                  End Sub)
         Done.Wait()
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
+    End Sub
+
+    ''' <summary>What a double click on the control does.</summary>
+    Sub DoubleClick(ByVal Target As Control)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Pumps messages until the condition holds; fails after the timeout.</summary>
@@ -64,7 +71,7 @@ Friend Class Answer
 
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
         For Each Box As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If Not Box.Modal Then Continue For
+            If Not (Box.Modal AndAlso Box.Visible) Then Continue For
             Clock.Stop()
             Dim All As New List(Of Control)
             Dim Walk As Action(Of Control) = Sub(c)
@@ -76,12 +83,16 @@ Friend Class Answer
             Walk(Box)
             Text = String.Join(" ", All.Select(Function(c) c.Text))
             If Box.GetType().FullName.Contains("CommonDialog") Then
-                If Result = DialogResult.OK Then
-                    All.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = FileName
-                    All.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-                Else
-                    All.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick()
-                End If
+                ' The name is typed at once and the button pressed a second later: a file dialog
+                ' that is still filling its view when it closes can hang Mono.
+                If Result = DialogResult.OK Then All.OfType(Of ComboBox).First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = FileName
+                Dim Press = All.OfType(Of Button).First(Function(b) If(Result = DialogResult.OK, b.Text = "Save" OrElse b.Text = "Open", b.Text = "Cancel"))
+                Dim Later As New System.Windows.Forms.Timer With {.Interval = 1000}
+                AddHandler Later.Tick, Sub()
+                                           Later.Stop()
+                                           Press.PerformClick()
+                                       End Sub
+                Later.Start()
             Else
                 Box.DialogResult = Result
             End If
