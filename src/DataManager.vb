@@ -1583,7 +1583,7 @@ Module DataManager
         End Function
 
         ''' <summary>
-        ''' Index 0 is written as 255, and index n as n - 1. Reading takes 16 bits: -1 maps to index
+        ''' Both ways take 16 bits. Index 0 is written as &HFFFF (-1), and index n as n - 1: -1 maps to index
         ''' 0, and any other value maps to the value plus 1. Errors, including an index out of the
         ''' box's range, are ignored.
         ''' </summary>
@@ -1591,9 +1591,9 @@ Module DataManager
             On Error Resume Next
             If Write = True Then
                 If Chk.SelectedIndex = 0 Then
-                    WriteData(MainForm.Open.FileName, offset, 255)
+                    WriteDataU16(MainForm.Open.FileName, offset, &HFFFF)
                 Else
-                    WriteData(MainForm.Open.FileName, offset, Chk.SelectedIndex - 1)
+                    WriteDataU16(MainForm.Open.FileName, offset, Chk.SelectedIndex - 1)
                 End If
 
             Else

@@ -354,7 +354,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click
+    Private Sub ToolStripStatusLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripStatusLabel1.Click, MyFaceBookPageToolStripMenuItem.Click
         Shell("explorer http://www.facebook.com/pages/Editor-Fans-Page/100000000000000", AppWinStyle.MaximizedFocus)
     End Sub
 

@@ -300,4 +300,61 @@ Partial Public Class MainForm
 
     End Sub
 
+    Private Sub TransferTo1st_Menu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransferTo1st_Menu.Click
+        Dim index As Integer
+        Dim play_in_team1 As Integer = ListTeam1.Items.Count
+        Dim play_in_team2 As Integer = ListTeam2.Items.Count
+        ' The mirror of TransferTo2nd_Menu_Click: the selected team 2 player moves to team 1.
+        If play_in_team2 = 11 Then
+            MsgBox("The Team Must Have At Least 11 Player", MsgBoxStyle.Critical)
+        Else
+            If play_in_team1 = 32 Then
+                MsgBox("No More Free Slot In Team1 For Add Player", MsgBoxStyle.Critical)
+            Else
+                lst_Team1Number.Items.Add(lst_Team2Number.SelectedItem)
+
+                Team_NumList1.Items.Add(lst_Team2Number.SelectedItem)
+                lst_Team2Number.Items.RemoveAt(ListTeam2.SelectedIndex)
+                Team_NumList2.Items.RemoveAt(ListTeam2.SelectedIndex)
+
+                Team2_IDList.SelectedIndex = Me.ListTeam2.SelectedIndex
+                Team1_IDList.Items.Add(Team2_IDList.SelectedItem)
+                ListTeam1.Items.Add(ListTeam2.SelectedItem)
+
+                Team2_IDList.Items.RemoveAt(ListTeam2.SelectedIndex)
+                ListTeam2.Items.Remove(ListTeam2.SelectedItem)
+
+                ListTeam2.SelectedIndex = 0
+                lblSlot1.Text = (32 - ListTeam1.Items.Count) & " - Free Slot"
+                lblSlot2.Text = (32 - ListTeam2.Items.Count) & " - Free Slot"
+                For t = 0 To TeamListSorted.Items.Count - 1
+                    If UCase(TeamListSorted.Items(t)) = UCase(TeamA_Box.SelectedItem.ToString) Then
+                        index = t
+                    End If
+                Next
+
+                DataManager.Team.Transfer(index, Team1_IDList, lst_Team1Number)
+                For t = 0 To TeamListSorted.Items.Count - 1
+                    If UCase(TeamListSorted.Items(t)) = UCase(TeamB_Box.SelectedItem.ToString) Then
+                        index = t
+                    End If
+                Next
+                DataManager.Team.Transfer(index, Team2_IDList, lst_Team2Number)
+            End If
+            UpdateTransfer_ListView(False, False, True)
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Each Refresh reloads its team's roster from the file, as selecting the team does.
+    ''' </summary>
+    Private Sub Refresh1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Refresh1.Click
+        TeamA_Box_SelectedIndexChanged(TeamA_Box, EventArgs.Empty)
+    End Sub
+
+    Private Sub Refresh2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Refresh2.Click
+        TeamB_Box_SelectedIndexChanged(TeamB_Box, EventArgs.Empty)
+    End Sub
+
 End Class

@@ -583,6 +583,72 @@ Partial Public Class MainForm
         lbl_CData.Text = ""
     End Sub
 
+#Region "Useful Options"
+
+    Private Sub cmdApplyTeamNameFunc_Click(sender As Object, e As EventArgs) Handles cmdApplyTeamNameFunc.Click
+        UsefullOption.TeamNameOption(FuncLanguageTeam.SelectedIndex, FuncKindTeam.SelectedIndex)
+        ' The new names are shown as Apply on the Team tab shows them.
+        LoadTeamName(TeamList)
+        AddLeague_Team_Tree()
+    End Sub
+
+    Private Sub cmdApplyPlayerNameFunc_Click(sender As Object, e As EventArgs) Handles cmdApplyPlayerNameFunc.Click
+        UsefullOption.PlayerNameOption(StylePlayerNameFunc.SelectedIndex)
+        LoadPlayerName()
+    End Sub
+
+    ''' <summary>
+    ''' Writes PL_Age as every player's age, at the offset the player editor saves it.
+    ''' </summary>
+    Private Sub cmd_ApplayAllAge_Click(sender As Object, e As EventArgs) Handles cmd_ApplayAllAge.Click
+        For i = 0 To _playersCount - 1
+            DataManager.Player2012.Age(SearchManager.Find_PlayerOffset(i) + 168, PL_Age, True)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes the 23 abilities as every player's, at the offsets the player editor saves them.
+    ''' </summary>
+    Private Sub cmd_ApplyAllAbility_Click(sender As Object, e As EventArgs) Handles cmd_ApplyAllAbility.Click
+        Dim Abilities() As NumericUpDown = {Attack, Defence, BodyBalance, Stamina, TopSpeed, Responsiveness, ExplosivePower, DribbleAccuracy, DribbleSpeed, ShortPassAccuracy, ShortPassSpeed, _
+                                            LongPassAccuracy, LongPassSpeed, ShotAccuracy, KickingPower, FreeKickAccuracy, Swerve, HeaderAccuracy, Jump, BallControl, Tenacity, KepeerSkills, TeamWork}
+        Dim Offsets() As Integer = {72, 73, 74, 75, 76, 78, 79, 80, 81, 82, 83, 84, 85, 86, 87, 89, 90, 91, 92, 94, 96, 97, 93}
+        For i = 0 To _playersCount - 1
+            Dim Offset As String = SearchManager.Find_PlayerOffset(i)
+            For a = 0 To Abilities.Length - 1
+                DataManager.Player2012.Ability(Offset + Offsets(a), False, True, CByte(Abilities(a).Value))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Writes the checked special skills (S) and playing styles (P) as every player's.
+    ''' </summary>
+    Private Sub btn_ApplySP_Click(sender As Object, e As EventArgs) Handles btn_ApplySP.Click
+        For i = 0 To _playersCount - 1
+            UsefullOption.AddSP_Player(SearchManager.Find_PlayerOffset(i), Rbtn_JustS.Checked Or Rbtn_Both.Checked, Rbtn_JustP.Checked Or Rbtn_Both.Checked, _
+                                       P01, P02, P03, P04, P05, P06, P07, P08, P09, P10, P11, P12, P13, P14, P15, P16, P17, P18, P19, _
+                                       S01, S02, S03, S04, S05, S06, S07, S08, S09, S10, S11, S12, S13, S14, S15, S16, S17, S18, S19, S20, S21, S22, S23, True)
+        Next
+    End Sub
+
+#End Region
+
+    Private Sub AboutOFManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutOFManagerToolStripMenuItem.Click
+        AboutBox1.Show()
+    End Sub
+
+    Private Sub MODDINGWAYToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MODDINGWAYToolStripMenuItem.Click
+        Shell("explorer http://moddingway.example/", AppWinStyle.MaximizedFocus)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the ID of the player whose name is in TextBox1.
+    ''' </summary>
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        MsgBox(DataManager.Programical.GetPlayerId(TextBox1.Text))
+    End Sub
+
     ''' <summary>
     ''' Counts TeamList and TeamIDDataList pairs whose text is exactly equal, case-sensitive and
     ''' untrimmed. A repeated name is counted once for every match. The match count is shown first,

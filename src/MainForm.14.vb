@@ -30,25 +30,22 @@ Partial Public Class MainForm
                     ' i is the position of the first value character, just past the tag. Example:
                     ' "[English]" is 9 characters, so if found at 48 then i = 57.
                     i = InStr(str, "[English]") + Len("[English]")
-                    ' k = 1 is the fallback length. If no '[' turns up within the scan, only the
-                    ' first character of the value is taken. This also holds for a value with no
-                    ' later tag after it.
+                    ' k = 1 is the fallback length. If no line end (CR) turns up within the scan,
+                    ' only the first character of the value is taken.
                     k = 1
                     ' The scan tests positions i+1 to i+25 and never i itself, so a value is
-                    ' always at least one character. For "Arsenal[" starting at 57, the '[' sits
-                    ' at 64 = i+7, so k = 7. Names longer than 25 characters fall back to a single
-                    ' character. An empty value is not detected: the text read then starts at the
-                    ' next tag's '[' and runs up to the '[' after it.
+                    ' always at least one character. For "Arsenal" CR LF starting at 57, the CR
+                    ' sits at 64 = i+7, so k = 7. Names longer than 25 characters fall back to a
+                    ' single character. An empty value is not detected: the text read then runs to
+                    ' the end of the next line.
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
                     Next
-                    ' Mid starts at i and takes k characters, ending just before the '['.
-                    ' Everything in between becomes the name, line breaks included, and a name can
-                    ' never hold a '[' itself.
+                    ' Mid starts at i and takes k characters, ending just before the line end.
                     MainForm.txtEnglish.Text = Mid(str, InStr(str, "[English]") + Len("[English]"), k)
                 End If
 
@@ -58,7 +55,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -72,7 +69,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -86,7 +83,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -100,7 +97,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -114,7 +111,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -128,7 +125,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -142,7 +139,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -156,7 +153,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -172,7 +169,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -186,7 +183,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -200,7 +197,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -214,7 +211,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -228,7 +225,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -242,7 +239,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -256,7 +253,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -270,7 +267,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -284,7 +281,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -298,7 +295,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -312,7 +309,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 25
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -328,7 +325,7 @@ Partial Public Class MainForm
                     ' value is cut to its first character.
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -345,11 +342,11 @@ Partial Public Class MainForm
                 If InStr(str, "{GK}[MODEL]") Then
                     i = InStr(str, "{GK}[MODEL]") + Len("{GK}[MODEL]")
                     k = 1
-                    ' A model value can be up to 4 characters, for example "[MODEL]12[" gives
+                    ' A model value can be up to 4 characters, for example "[MODEL]12" CR LF gives
                     ' "12".
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -366,7 +363,7 @@ Partial Public Class MainForm
                     ' is cut to its first character before the Boolean conversion.
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -383,7 +380,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -399,7 +396,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -413,7 +410,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -429,7 +426,7 @@ Partial Public Class MainForm
                     ' be written.
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -448,7 +445,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -462,7 +459,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -478,7 +475,7 @@ Partial Public Class MainForm
                     ' Like the name switch, this flag is read with a 3-character limit.
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -492,7 +489,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -506,7 +503,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -520,12 +517,12 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
                     Next
-                    MainForm.GK_FrontNumberX.Value = Mid(str, InStr(str, "{GK}[FRONT NUMBER S]") + Len("{GK}[FRONT NUMBER S]"), k)
+                    MainForm.GK_FrontNumberS.Value = Mid(str, InStr(str, "{GK}[FRONT NUMBER S]") + Len("{GK}[FRONT NUMBER S]"), k)
                 End If
                 '==================================================================================
                 If InStr(str, "{GK}[SHORT NUMBER SIDE]") Then
@@ -535,7 +532,7 @@ Partial Public Class MainForm
                     ' "1".
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -550,7 +547,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -564,7 +561,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -578,7 +575,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -588,6 +585,30 @@ Partial Public Class MainForm
 
                 '----------------------------------------------------------------------------------
                 'PL1------------------------------------------------------------------------------
+                If InStr(str, "{PL1}[MODEL]") Then
+                    i = InStr(str, "{PL1}[MODEL]") + Len("{PL1}[MODEL]")
+                    k = 1
+                    For j = 1 To 4
+                        Dim a As String = Mid(str, i + j, 1)
+                        If a = vbCr Then
+                            k = j
+                            Exit For
+                        End If
+                    Next
+                    MainForm.PL1_KitModel_Numer.Value = Mid(str, i, k)
+                End If
+                If InStr(str, "{PL1}[NAME]") Then
+                    i = InStr(str, "{PL1}[NAME]") + Len("{PL1}[NAME]")
+                    k = 1
+                    For j = 1 To 3
+                        Dim a As String = Mid(str, i + j, 1)
+                        If a = vbCr Then
+                            k = j
+                            Exit For
+                        End If
+                    Next
+                    MainForm.PL1_Name_OnOff.Checked = Mid(str, i, k)
+                End If
                 'Name Y --------------------------------------------------------------------------
                 If InStr(str, "{PL1}[Y]") Then
                     i = InStr(str, "{PL1}[Y]") + Len("{PL1}[Y]")
@@ -595,7 +616,7 @@ Partial Public Class MainForm
                     ' The PL1 name Y, S and C values use the same 4-character scan as the GK ones.
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -609,7 +630,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -623,7 +644,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -639,7 +660,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -654,7 +675,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -668,7 +689,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -685,7 +706,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -699,7 +720,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -713,7 +734,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -727,12 +748,12 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
                     Next
-                    MainForm.PL1_FrontNumberX.Value = Mid(str, InStr(str, "{PL1}[FRONT NUMBER S]") + Len("{PL1}[FRONT NUMBER S]"), k)
+                    MainForm.PL1_FrontNumberS.Value = Mid(str, InStr(str, "{PL1}[FRONT NUMBER S]") + Len("{PL1}[FRONT NUMBER S]"), k)
                 End If
 
                 '==================================================================================
@@ -744,7 +765,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -758,7 +779,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -772,7 +793,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -786,7 +807,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -796,13 +817,37 @@ Partial Public Class MainForm
 
                 '---------------------------------------------------------------
                 'pl2 -------------------------------------------------------------------------------
+                If InStr(str, "{PL2}[MODEL]") Then
+                    i = InStr(str, "{PL2}[MODEL]") + Len("{PL2}[MODEL]")
+                    k = 1
+                    For j = 1 To 4
+                        Dim a As String = Mid(str, i + j, 1)
+                        If a = vbCr Then
+                            k = j
+                            Exit For
+                        End If
+                    Next
+                    MainForm.PL2_KitModel_Numer.Value = Mid(str, i, k)
+                End If
+                If InStr(str, "{PL2}[NAME]") Then
+                    i = InStr(str, "{PL2}[NAME]") + Len("{PL2}[NAME]")
+                    k = 1
+                    For j = 1 To 3
+                        Dim a As String = Mid(str, i + j, 1)
+                        If a = vbCr Then
+                            k = j
+                            Exit For
+                        End If
+                    Next
+                    MainForm.PL2_Name_OnOff.Checked = Mid(str, i, k)
+                End If
                 'Name Y --------------------------------------------------------------------------
                 If InStr(str, "{PL2}[Y]") Then
                     i = InStr(str, "{PL2}[Y]") + Len("{PL2}[Y]")
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -816,7 +861,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -830,7 +875,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -845,7 +890,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -860,7 +905,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -874,7 +919,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -892,7 +937,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -906,7 +951,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -920,7 +965,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -934,12 +979,12 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
                     Next
-                    MainForm.PL2_FrontNumberX.Value = Mid(str, InStr(str, "{PL2}[FRONT NUMBER S]") + Len("{PL2}[FRONT NUMBER S]"), k)
+                    MainForm.PL2_FrontNumberS.Value = Mid(str, InStr(str, "{PL2}[FRONT NUMBER S]") + Len("{PL2}[FRONT NUMBER S]"), k)
                 End If
 
                 '==================================================================================
@@ -951,7 +996,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -965,7 +1010,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -979,7 +1024,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -993,7 +1038,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 3
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1009,10 +1054,10 @@ Partial Public Class MainForm
                     k = 1
                     ' With a limit of 1, the loop can only leave k at 1, so exactly one character
                     ' is read whatever follows. Only indexes 0 to 9 can be expressed, for example
-                    ' "[STRATEGY Y]12[" reads "1".
+                    ' "[STRATEGY Y]12" reads "1".
                     For j = 1 To 1
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1028,7 +1073,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 1
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1042,7 +1087,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 1
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1056,7 +1101,7 @@ Partial Public Class MainForm
                     k = 1
                     For j = 1 To 1
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1073,7 +1118,7 @@ Partial Public Class MainForm
                     ' index can have more than one digit.
                     For j = 1 To 4
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1086,11 +1131,10 @@ Partial Public Class MainForm
                 If InStr(str, "[CAPTIAN]") Then
                     i = InStr(str, "[CAPTIAN]") + Len("[CAPTIAN]")
                     k = 1
-                    ' Only one character is read, so the captain is chosen by a single-digit
-                    ' index.
-                    For j = 1 To 1
+                    ' Up to two characters are read: the captain's index (0 to 10), or -1 for none.
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1100,13 +1144,13 @@ Partial Public Class MainForm
                 '-------------------------------------------------------------------------------------------------------------------------
                 'LONG FK TAKER
                 If InStr(str, "[LONG FK TAKER]") Then
-                    ' The set-piece takers each read one digit and use it as an index into their
-                    ' own list.
+                    ' The set-piece takers each read up to two characters and use them as an index
+                    ' into their own list.
                     i = InStr(str, "[LONG FK TAKER]") + Len("[LONG FK TAKER]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1120,9 +1164,9 @@ Partial Public Class MainForm
                 If InStr(str, "[SHORT FK TAKER]") Then
                     i = InStr(str, "[SHORT FK TAKER]") + Len("[SHORT FK TAKER]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1138,9 +1182,9 @@ Partial Public Class MainForm
                     ' since each tag is matched whole, brackets included.
                     i = InStr(str, "[FK TAKER 2]") + Len("[FK TAKER 2]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1153,9 +1197,9 @@ Partial Public Class MainForm
                     ' The corner takers read one character each, the same as the other takers.
                     i = InStr(str, "[LEFT CK]") + Len("[LEFT CK]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1167,9 +1211,9 @@ Partial Public Class MainForm
                 If InStr(str, "[RIGHT CK]") Then
                     i = InStr(str, "[RIGHT CK]") + Len("[RIGHT CK]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1178,12 +1222,12 @@ Partial Public Class MainForm
                 End If
                 '  'PK TAKER 
                 If InStr(str, "[PK TAKER]") Then
-                    ' The penalty taker follows the same one-digit rule.
+                    ' The penalty taker follows the same two-character rule.
                     i = InStr(str, "[PK TAKER]") + Len("[PK TAKER]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1197,9 +1241,9 @@ Partial Public Class MainForm
                     ' same index from being used in more than one slot.
                     i = InStr(str, "[PL JOIN ATTACK 1]") + Len("[PL JOIN ATTACK 1]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1211,9 +1255,9 @@ Partial Public Class MainForm
                 If InStr(str, "[PL JOIN ATTACK 2]") Then
                     i = InStr(str, "[PL JOIN ATTACK 2]") + Len("[PL JOIN ATTACK 2]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If
@@ -1223,13 +1267,12 @@ Partial Public Class MainForm
                 '--------------------------------------------------------------------
                 'player join3
                 If InStr(str, "[PL JOIN ATTACK 3]") Then
-                    ' This is the last tag read. Because only one character is taken, it needs no
-                    ' following '['.
+                    ' This is the last tag read; the closing banner's line follows it.
                     i = InStr(str, "[PL JOIN ATTACK 3]") + Len("[PL JOIN ATTACK 3]")
                     k = 1
-                    For j = 1 To 1
+                    For j = 1 To 2
                         Dim a As String = Mid(str, i + j, 1)
-                        If a = "[" Then
+                        If a = vbCr Then
                             k = j
                             Exit For
                         End If

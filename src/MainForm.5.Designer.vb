@@ -134,6 +134,7 @@ Partial Class MainForm
         Me.FuncLanguageTeam.Items.AddRange(New Object() {"English", "French", "German", "Italian", "Spanish", "Japanese", "Korean", "Chinese", "English (USA)", "Polish", "Portoguese", "Spanish (Mex)", "Russian", "Greek", "Swedish", "Dutch", "Portuguese (Brazilian)", "Turkish", "Unnamed_1", "Unnamed_2"})
         Me.FuncLanguageTeam.Location = New System.Drawing.Point(80, 18)
         Me.FuncLanguageTeam.Name = "FuncLanguageTeam"
+        Me.FuncLanguageTeam.SelectedIndex = 0
         Me.FuncLanguageTeam.Size = New System.Drawing.Size(200, 21)
         Me.FuncLanguageTeam.TabIndex = 1
         '
@@ -152,6 +153,7 @@ Partial Class MainForm
         Me.FuncKindTeam.Items.AddRange(New Object() {"First Letters Of Two Words", "First Letter", "UPPER CASE", "lower case"})
         Me.FuncKindTeam.Location = New System.Drawing.Point(80, 45)
         Me.FuncKindTeam.Name = "FuncKindTeam"
+        Me.FuncKindTeam.SelectedIndex = 0
         Me.FuncKindTeam.Size = New System.Drawing.Size(200, 21)
         Me.FuncKindTeam.TabIndex = 3
         '
@@ -210,6 +212,7 @@ Partial Class MainForm
         Me.StylePlayerNameFunc.Items.AddRange(New Object() {"First Letters Of Two Words", "First Letter", "UPPER CASE", "lower case"})
         Me.StylePlayerNameFunc.Location = New System.Drawing.Point(50, 18)
         Me.StylePlayerNameFunc.Name = "StylePlayerNameFunc"
+        Me.StylePlayerNameFunc.SelectedIndex = 0
         Me.StylePlayerNameFunc.Size = New System.Drawing.Size(186, 21)
         Me.StylePlayerNameFunc.TabIndex = 1
         '

@@ -138,7 +138,6 @@ Partial Public Class MainForm
         OpenTeam.ShowDialog()
         If OpenTeam.FileName <> "" Then
             Dim TeamData = File.ReadAllText(OpenTeam.FileName)
-            TeamImport_Export.Import(TeamData)
             ' A False result from Import ends the handler without any balloon.
             If TeamImport_Export.Import(TeamData) = False Then
                 Exit Sub
@@ -229,7 +228,7 @@ Partial Public Class MainForm
 
             For i1 = k1 To k2
                 If UCase(TeamList.Items.Item(i1)) = UCase(txtTeamFind.Text) Then
-                    TeamList.SelectedIndex = i1
+                    TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(TeamList.Items.Item(i1))
                 End If
             Next
         Else
@@ -238,7 +237,7 @@ Partial Public Class MainForm
 
             For i1 = k1 To k2
                 If InStr(UCase(Mid(TeamList.Items.Item(i1), 1, txtTeamFind.Text.Length)), UCase(txtTeamFind.Text)) <> 0 Then
-                    TeamList.SelectedIndex = i1
+                    TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(TeamList.Items.Item(i1))
                 End If
             Next
         End If

@@ -100,6 +100,13 @@ Partial Public Class MainForm
             End If
         Next i
     End Sub
+    ''' <summary>
+    ''' ComboBox2 lists the teams in TeamList order; the team picked there is selected for editing
+    ''' through TeamListSorted, as the tree does.
+    ''' </summary>
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
+        TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(ComboBox2.Text)
+    End Sub
     Private Sub TeamList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TeamList.SelectedIndexChanged
         'Team List!!
         On Error Resume Next
@@ -175,6 +182,7 @@ Partial Public Class MainForm
         SaveTeamData()
 
         Dim TID As Integer
+        Dim PID As Integer = TeamListSorted.SelectedIndex
 
         ' The index is captured before LoadTeamName refills TeamList and then restored by
         ' position, so this relies on the refill keeping the same team order.
@@ -182,6 +190,8 @@ Partial Public Class MainForm
         LoadTeamName(TeamList)
         TeamList.SelectedIndex = TID
         AddLeague_Team_Tree()
+        ' The rebuild clears TeamListSorted, whose index the kits, squad and tactics are saved by.
+        TeamListSorted.SelectedIndex = PID
         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
         NotifyIcon1.BalloonTipTitle = "OF Manager 12"
         ' txtEnglish holds the name just saved, because txtAllTeamName copies into it.
@@ -260,8 +270,8 @@ Partial Public Class MainForm
 
 
         ' These calls come after the boxes are refilled, so they get the reordered players.
-        DataManager.Team.Formation_LineUP.Strategy(TeamList.SelectedIndex, Team_Y_Strategy, Team_X_Strategy, Team_B_Strategy, Team_A_Strategy, CB_Over_Strategy, False)
-        DataManager.Team.Formation_LineUP.SetPeice(TeamList.SelectedIndex, LongFK, ShortFK, FK2, LeftCK, RightCK, PKTaker, Captian_Box, PL_Join1, PL_Join2, PL_Join3, False)
+        DataManager.Team.Formation_LineUP.Strategy(TeamListSorted.SelectedIndex, Team_Y_Strategy, Team_X_Strategy, Team_B_Strategy, Team_A_Strategy, CB_Over_Strategy, False)
+        DataManager.Team.Formation_LineUP.SetPeice(TeamListSorted.SelectedIndex, LongFK, ShortFK, FK2, LeftCK, RightCK, PKTaker, Captian_Box, PL_Join1, PL_Join2, PL_Join3, False)
         TeamLineUp_Listview()
 
     End Sub
@@ -323,8 +333,8 @@ Partial Public Class MainForm
             I += 1
         Loop Until I > 10
 
-        DataManager.Team.Formation_LineUP.Strategy(TeamList.SelectedIndex, Team_Y_Strategy, Team_X_Strategy, Team_B_Strategy, Team_A_Strategy, CB_Over_Strategy, False)
-        DataManager.Team.Formation_LineUP.SetPeice(TeamList.SelectedIndex, LongFK, ShortFK, FK2, LeftCK, RightCK, PKTaker, Captian_Box, PL_Join1, PL_Join2, PL_Join3, False)
+        DataManager.Team.Formation_LineUP.Strategy(TeamListSorted.SelectedIndex, Team_Y_Strategy, Team_X_Strategy, Team_B_Strategy, Team_A_Strategy, CB_Over_Strategy, False)
+        DataManager.Team.Formation_LineUP.SetPeice(TeamListSorted.SelectedIndex, LongFK, ShortFK, FK2, LeftCK, RightCK, PKTaker, Captian_Box, PL_Join1, PL_Join2, PL_Join3, False)
         TeamLineUp_Listview()
 
     End Sub
@@ -337,9 +347,8 @@ Partial Public Class MainForm
 
         Team_NumList1.SelectedIndex = lst_Team1Number.SelectedIndex
 
-        ' Row 0 and no selection (-1) leave the numbers unchanged. The table still refreshes
-        ' below.
-        If selinde > 0 Then
+        ' No selection (-1) leaves the numbers unchanged. The table still refreshes below.
+        If selinde > -1 Then
 
             Dim ob As Object
             ' lst_Team1Number and Team_NumList1 are parallel, so the new number replaces the same
@@ -366,9 +375,9 @@ Partial Public Class MainForm
         Dim selinde As Integer = lst_Team2Number.SelectedIndex
 
         Team_NumList2.SelectedIndex = lst_Team2Number.SelectedIndex
-        ' Same rule as the first team: row 0 and -1 are skipped, and both number lists are
-        ' replaced at the same row.
-        If selinde > 0 Then
+        ' Same rule as the first team: -1 is skipped, and both number lists are replaced at the
+        ' same row.
+        If selinde > -1 Then
 
             Dim ob As Object
             ob = EditData_Num2_Team2.Text

@@ -253,10 +253,9 @@ Partial Public Class MainForm
 
         DataManager.Stadium.Name(&H4E3498, StadiumLists.Items(29), True)   'Stadio Olimpico
         DataManager.Stadium.Name(&H4E34F9, StadiumLists.Items(29), True)   'Stadio Olimpico
-        ' List order must follow the offsets: item 30 is written to one offset and item 31 to
-        ' three.
+        ' Like the others, item 30 goes to two offsets 97 bytes apart, then item 31.
         DataManager.Stadium.Name(&H4E361C, StadiumLists.Items(30), True)   'Stadio San Nicola
-        DataManager.Stadium.Name(&H4E367D, StadiumLists.Items(31), True)   'Stadio Giuseppe Moccagatta
+        DataManager.Stadium.Name(&H4E367D, StadiumLists.Items(30), True)   'Stadio San Nicola
         DataManager.Stadium.Name(&H4E36DE, StadiumLists.Items(31), True)   'Stadio Giuseppe Moccagatta
         DataManager.Stadium.Name(&H4E373F, StadiumLists.Items(31), True)   'Stadio Giuseppe Moccagatta
         DataManager.Stadium.Name(&H4E3862, StadiumLists.Items(32), True)   'Gaz Stadion Strahov

@@ -63,7 +63,9 @@ Partial Public Class PlayerInfo_Edit
     Private Sub PlayerInfo_Edit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Browser.Close()
         LoadPSD.Close()
-        PreloaderPlayer_LoadItem.Close()
+        ' Disposed rather than closed: a preloader created only by this line would otherwise keep
+        ' its import timer running.
+        PreloaderPlayer_LoadItem.Dispose()
         ' The flag is plain text on the main form, and "No" is the value set here when the editor
         ' closes.
         MainForm.Player_Edit_Run.Text = "No"

@@ -4,7 +4,7 @@ Module SearchManager
     ''' Returns 1086 + 228 * Index, so Index 3 gives 1770; an Index of zero or below gives 1086.
     ''' </summary>
     Public Function Find_PlayerOffset(ByVal Index As Integer)
-        Dim DataA As String = 1086
+        Dim DataA As Integer = 1086
         For I = 1 To Index
             DataA += 228
         Next

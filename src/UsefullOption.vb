@@ -169,8 +169,8 @@ Module UsefullOption
             NewVal = 0
             If S22.Checked = True Then NewVal = NewVal + 16
             If S14.Checked = True Then NewVal = NewVal + 1
-            ' Bytes +112, +107, +105, +106, +102 and +101 are overwritten whole, so bits not set
-            ' here become 0.
+            ' Bytes +112, +107, +105 and +106 are overwritten whole, so bits not set here become
+            ' 0; +102 and +101 keep their low seven bits.
             DataManager.WriteData(MainForm.Open.FileName, offset + 112, NewVal)
 
             NewVal = 0
@@ -220,7 +220,8 @@ Module UsefullOption
                 End If
             End If
 
-            NewVal = 0
+            ' The low seven bits hold the goal celebration number and are kept.
+            NewVal = CByte(DataManager.ReadDataByte(MainForm.Open.FileName, offset + 102)) Mod 128
             If S13.Checked = True Then NewVal = NewVal + 128
             DataManager.WriteData(MainForm.Open.FileName, offset + 102, NewVal)
 
@@ -231,7 +232,7 @@ Module UsefullOption
                 End If
             End If
 
-            NewVal = 0
+            NewVal = CByte(DataManager.ReadDataByte(MainForm.Open.FileName, offset + 101)) Mod 128
             If S23.Checked = True Then NewVal = NewVal + 128
             DataManager.WriteData(MainForm.Open.FileName, offset + 101, NewVal)
 

@@ -22,6 +22,20 @@ Friend Module OptionFile
         Return 4388288 + 1460 * t
     End Function
 
+    ''' <summary>The squad, kit and tactics blocks of the team at place p of the tree (the
+    ''' program's placeholder offset tables).</summary>
+    Function Squad(ByVal p As Integer) As Integer
+        Return 5242880 + 192 * p
+    End Function
+
+    Function Kit(ByVal p As Integer) As Integer
+        Return 5373952 + 320 * p
+    End Function
+
+    Function Tactics(ByVal p As Integer) As Integer
+        Return 5505024 + 2304 * p
+    End Function
+
     Sub PutText(ByVal Data() As Byte, ByVal Offset As Integer, ByVal Text As String)
         Dim Bytes = Encoding.UTF8.GetBytes(Text)
         Array.Copy(Bytes, 0, Data, Offset, Bytes.Length)
@@ -73,6 +87,8 @@ Friend Module OptionFile
         Data(PlayerField(7, 72)) = 208
         Data(PlayerField(7, 93)) = 77
         Data(PlayerField(7, 98)) = 69
+        Data(PlayerField(7, 101)) = 5
+        Data(PlayerField(7, 102)) = 9
         Data(PlayerField(7, 155)) = 14
         PutUInt16(Data, PlayerField(7, 166), 1165)
         Data(PlayerField(7, 168)) = 10
@@ -83,13 +99,45 @@ Friend Module OptionFile
         PutUInt16(Data, PlayerField(4, 118), 20)
         Data(PlayerField(4, 117)) = 64
         For p = 0 To 347
-            PutUInt16(Data, 5373952 + 320 * p + 2, If(p = 0, 5, &HFFFF))
+            PutUInt16(Data, Kit(p) + 2, If(p = 0, 5, &HFFFF))
         Next
-        ' The first team of the tree has players 0, 1 and 2 with shirt numbers 10, 11 and 12.
-        For i = 0 To 2
-            PutUInt16(Data, 5242880 + 4 + 4 * i, i + 1)
-            Data(5242880 + 132 + i) = CByte(10 + i)
+        ' The first team of the tree (Team 020) has players 0 to 13 with shirt numbers 10 to 23, the
+        ' second (Team 008) players 20 to 31 with numbers 30 to 41, Team 021 (place 12) players 40
+        ' to 51.
+        For i = 0 To 13
+            PutUInt16(Data, Squad(0) + 4 + 4 * i, i + 1)
+            Data(Squad(0) + 132 + i) = CByte(10 + i)
         Next
+        For i = 0 To 11
+            PutUInt16(Data, Squad(1) + 4 + 4 * i, i + 21)
+            Data(Squad(1) + 132 + i) = CByte(30 + i)
+        Next
+        For i = 0 To 11
+            PutUInt16(Data, Squad(12) + 4 + 4 * i, i + 41)
+            Data(Squad(12) + 132 + i) = CByte(1 + i)
+        Next
+        For i = 14 To 31
+            Data(Squad(0) + 132 + i) = 255
+        Next
+        For i = 12 To 31
+            Data(Squad(1) + 132 + i) = 255
+            Data(Squad(12) + 132 + i) = 255
+        Next
+        ' Team 020's kits and tactics; Team 021 (place 12 in the tree) has goalkeeper kit model 9.
+        Data(Kit(0) + 104) = 3
+        Data(Kit(0) + 102) = 7
+        Data(Kit(0) + 73) = 1
+        Data(Kit(0) + 94) = 20
+        Data(Kit(0) + 206) = 4
+        Data(Kit(0) + 282) = 2
+        Data(Kit(12) + 102) = 9
+        For k = 0 To 7
+            Data(Tactics(0) + 1606 + k) = CByte(1 + k)
+        Next
+        For k = 0 To 6
+            Data(Tactics(0) + 1618 + k) = CByte(1 + k)
+        Next
+        Data(Tactics(0) + 1624) = 10
         Data(788) = 200
         Return Data
     End Function

@@ -82,7 +82,8 @@ Public Class PlayerTests
                    Assert.Equal(8011, F.PlayerList.Items.Count)
 
                    F.GeneralTeam_Box.SelectedIndex = 1
-                   Assert.Equal({"Player 00", "Player 01", "Player 02"}, F.PlayerList.Items.Cast(Of Object).Select(Function(x) x.ToString))
+                   Assert.Equal(14, F.PlayerList.Items.Count)
+                   Assert.Equal("Player 13", F.PlayerList.Items(13).ToString)
                    F.PlayerList.SelectedIndex = 2
                    Assert.Equal("3", F.PL_ID.Text)
                End Sub)

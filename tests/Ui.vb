@@ -37,6 +37,11 @@ Friend Module Ui
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 
+    ''' <summary>What a click on the control does, shown or not.</summary>
+    Sub Click(ByVal Target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>What a double click on the control does.</summary>
     Sub DoubleClick(ByVal Target As Control)
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Target, {EventArgs.Empty})
@@ -94,6 +99,9 @@ Friend Class Answer
                                        End Sub
                 Later.Start()
             Else
+                ' Mono draws a message box's text itself; it keeps it in a private field.
+                Dim Message = Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                If Message IsNot Nothing Then Text = CStr(Message.GetValue(Box))
                 Box.DialogResult = Result
             End If
         Next
