@@ -86,25 +86,25 @@ Partial Class PlayerInfo_Edit
         '
         Me.Refresh_Face_HairBox.Location = New System.Drawing.Point(578, 493)
         Me.Refresh_Face_HairBox.Name = "Refresh_Face_HairBox"
-        Me.Refresh_Face_HairBox.Size = New System.Drawing.Size(83, 23)
+        Me.Refresh_Face_HairBox.Size = New System.Drawing.Size(104, 23)
         Me.Refresh_Face_HairBox.TabIndex = 82
         Me.Refresh_Face_HairBox.Text = "Refresh Face/Hair"
         Me.Refresh_Face_HairBox.UseVisualStyleBackColor = True
         '
         'btn_SearchPSD
         '
-        Me.btn_SearchPSD.Location = New System.Drawing.Point(663, 493)
+        Me.btn_SearchPSD.Location = New System.Drawing.Point(684, 493)
         Me.btn_SearchPSD.Name = "btn_SearchPSD"
-        Me.btn_SearchPSD.Size = New System.Drawing.Size(83, 23)
+        Me.btn_SearchPSD.Size = New System.Drawing.Size(64, 23)
         Me.btn_SearchPSD.TabIndex = 83
         Me.btn_SearchPSD.Text = "Search PSD"
         Me.btn_SearchPSD.UseVisualStyleBackColor = True
         '
         'btn_LoadFromPSD
         '
-        Me.btn_LoadFromPSD.Location = New System.Drawing.Point(748, 493)
+        Me.btn_LoadFromPSD.Location = New System.Drawing.Point(750, 493)
         Me.btn_LoadFromPSD.Name = "btn_LoadFromPSD"
-        Me.btn_LoadFromPSD.Size = New System.Drawing.Size(84, 23)
+        Me.btn_LoadFromPSD.Size = New System.Drawing.Size(82, 23)
         Me.btn_LoadFromPSD.TabIndex = 84
         Me.btn_LoadFromPSD.Text = "Load From PSD"
         Me.btn_LoadFromPSD.UseVisualStyleBackColor = True
