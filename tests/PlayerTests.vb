@@ -228,8 +228,11 @@ Public Class PlayerTests
                    E.Attack.Value = 12
                    Reply = New Answer(DialogResult.OK, Target)
                    E.cmd_ImportPLSetting.PerformClick()
+                   ' Held here: once it has closed, naming the default instance would make a new
+                   ' preloader whose timer imports again.
+                   Dim Preloader = Forms.PreloaderPlayer_LoadItem
                    Reply = New Answer(DialogResult.Yes)
-                   Ui.WaitFor(Function() Reply.Text IsNot Nothing AndAlso Not Forms.PreloaderPlayer_LoadItem.Visible)
+                   Ui.WaitFor(Function() Reply.Text IsNot Nothing AndAlso Not Preloader.Visible)
                    Assert.Equal(Exported, OF_Manager_12.PlayerInfo_Edit.Import_Export.ExportItem())
                    Assert.Equal("Player 07", E.txtMainPLName.Text)
                    Assert.Equal("Left", E.StrongerFootCmb.Text)
