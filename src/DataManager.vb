@@ -342,34 +342,34 @@ Module DataManager
                 ''''''''''' DropKick '''''''
                 DropKickCapabilty = CByte(ReadDataByte(MainForm.Open.FileName, offset))
                 ' Strips the position part by subtracting the largest multiple of 16 that is
-                ' strictly below the byte, so 57 becomes 9.
-                If DropKickCapabilty > 208 Then
+                ' not above the byte, so 57 becomes 9 and 48 becomes 0.
+                If DropKickCapabilty >= 208 Then
                     DropKickCapabilty -= 208
-                ElseIf DropKickCapabilty > 192 Then
+                ElseIf DropKickCapabilty >= 192 Then
                     DropKickCapabilty -= 192
-                ElseIf DropKickCapabilty > 176 Then
+                ElseIf DropKickCapabilty >= 176 Then
                     DropKickCapabilty -= 176
-                ElseIf DropKickCapabilty > 160 Then
+                ElseIf DropKickCapabilty >= 160 Then
                     DropKickCapabilty -= 160
-                ElseIf DropKickCapabilty > 144 Then
+                ElseIf DropKickCapabilty >= 144 Then
                     DropKickCapabilty -= 144
-                ElseIf DropKickCapabilty > 128 Then
+                ElseIf DropKickCapabilty >= 128 Then
                     DropKickCapabilty -= 128
-                ElseIf DropKickCapabilty > 112 Then
+                ElseIf DropKickCapabilty >= 112 Then
                     DropKickCapabilty -= 112
-                ElseIf DropKickCapabilty > 96 Then
+                ElseIf DropKickCapabilty >= 96 Then
                     DropKickCapabilty -= 96
-                ElseIf DropKickCapabilty > 80 Then
+                ElseIf DropKickCapabilty >= 80 Then
                     DropKickCapabilty -= 80
-                ElseIf DropKickCapabilty > 64 Then
+                ElseIf DropKickCapabilty >= 64 Then
                     DropKickCapabilty -= 64
-                ElseIf DropKickCapabilty > 48 Then
+                ElseIf DropKickCapabilty >= 48 Then
                     DropKickCapabilty -= 48
-                ElseIf DropKickCapabilty > 32 Then
+                ElseIf DropKickCapabilty >= 32 Then
                     DropKickCapabilty -= 32
-                ElseIf DropKickCapabilty > 16 Then
+                ElseIf DropKickCapabilty >= 16 Then
                     DropKickCapabilty -= 16
-                ElseIf DropKickCapabilty > 0 Then
+                ElseIf DropKickCapabilty >= 0 Then
                     DropKickCapabilty -= 0
                 End If
                 ' The low nibble divided by 4 picks the drop kick index: 9 gives 2.
@@ -393,33 +393,33 @@ Module DataManager
                 BoolTest = False
                 ''''''''''''''''''''''''dribing
                 temp = CByte(ReadDataByte(MainForm.Open.FileName, offset))
-                If temp > 208 Then
+                If temp >= 208 Then
                     temp -= 208
-                ElseIf temp > 192 Then
+                ElseIf temp >= 192 Then
                     temp -= 192
-                ElseIf temp > 176 Then
+                ElseIf temp >= 176 Then
                     temp -= 176
-                ElseIf temp > 160 Then
+                ElseIf temp >= 160 Then
                     temp -= 160
-                ElseIf temp > 144 Then
+                ElseIf temp >= 144 Then
                     temp -= 144
-                ElseIf temp > 128 Then
+                ElseIf temp >= 128 Then
                     temp -= 128
-                ElseIf temp > 112 Then
+                ElseIf temp >= 112 Then
                     temp -= 112
-                ElseIf temp > 96 Then
+                ElseIf temp >= 96 Then
                     temp -= 96
-                ElseIf temp > 80 Then
+                ElseIf temp >= 80 Then
                     temp -= 80
-                ElseIf temp > 64 Then
+                ElseIf temp >= 64 Then
                     temp -= 64
-                ElseIf temp > 48 Then
+                ElseIf temp >= 48 Then
                     temp -= 48
-                ElseIf temp > 32 Then
+                ElseIf temp >= 32 Then
                     temp -= 32
-                ElseIf temp > 16 Then
+                ElseIf temp >= 16 Then
                     temp -= 16
-                ElseIf temp > 0 Then
+                ElseIf temp >= 0 Then
                     temp -= 0
                 End If
                 ' This step uses the drop kick index just set on BoxDrop, so it must stay after
@@ -2182,7 +2182,7 @@ Module DataManager
         Public Shared Function GetPlayerId(ByVal playername As String)
             Dim i3 As Integer
             For i3 = 0 To MainForm.lstPlayer_Temp.Items.Count - 1
-                If playername = MainForm.lstPlayer_Temp.Items(i3) Then
+                If playername = MainForm.lstPlayer_Temp.Items(i3).ToString Then
                     MainForm.lst_PlayerID.SelectedIndex = i3
                     Return MainForm.lst_PlayerID.SelectedItem
                 End If

@@ -74,9 +74,10 @@ Partial Public Class MainForm
                 PlayerName1 = (New System.Text.UTF8Encoding().GetString(SinglePlayer, 50, 46)).Split(Chr(0))(0)
 
                 If PlayerName1 = "" Then
-                    ' An empty name shows as a padded index, so player 7 reads "<unnamed_ 0007>";
-                    ' lstPlayer_Temp keeps the bare number.
+                    ' An empty name shows as a padded index in both lists, so player 7 reads
+                    ' "<unnamed_ 0007>".
                     PlayerList.Items(i) = "<unnamed_ " & (i.ToString("0000")) & ">"
+                    lstPlayer_Temp.Items(i) = PlayerList.Items(i)
                 Else
                     PlayerList.Items(i) = PlayerName1.ToString
                     lstPlayer_Temp.Items(i) = PlayerName1.ToString

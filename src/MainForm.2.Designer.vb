@@ -103,8 +103,6 @@ Partial Class MainForm
         Me.TabPage1.Controls.Add(Me.PL_BootLists)
         Me.TabPage1.Controls.Add(Me.NationIdList)
         Me.TabPage1.Controls.Add(Me.IndexTmp_List)
-        Me.TabPage1.Controls.Add(Me.Button3)
-        Me.TabPage1.Controls.Add(Me.TextBox1)
         Me.TabPage1.Controls.Add(Me.ListBox1)
         Me.TabPage1.Controls.Add(Me.temp_pl_team)
         Me.TabPage1.Controls.Add(Me.txtTemp)
@@ -207,6 +205,8 @@ Partial Class MainForm
         Me.Panel1.Controls.Add(Me.Label3)
         Me.Panel1.Controls.Add(Me.txtNationality)
         Me.Panel1.Controls.Add(Me.NationCode)
+        Me.Panel1.Controls.Add(Me.TextBox1)
+        Me.Panel1.Controls.Add(Me.Button3)
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Location = New System.Drawing.Point(272, 6)
         Me.Panel1.Name = "Panel1"
@@ -1421,21 +1421,19 @@ Partial Class MainForm
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(10, 10)
+        Me.Button3.Location = New System.Drawing.Point(626, 4)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(75, 23)
         Me.Button3.TabIndex = 19
         Me.Button3.Text = "Find ID"
         Me.Button3.UseVisualStyleBackColor = True
-        Me.Button3.Visible = False
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(10, 10)
+        Me.TextBox1.Location = New System.Drawing.Point(500, 6)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(120, 20)
         Me.TextBox1.TabIndex = 20
-        Me.TextBox1.Visible = False
         '
         'ListBox1
         '

@@ -64,7 +64,7 @@ Partial Public Class MainForm
             If Me.PlayerName1 = "" Then
 
                 Me.PlayerList.Items.Add("<unnamed_ " & I.ToString("0000") & ">")
-                lstPlayer_Temp.Items.Add(I)
+                lstPlayer_Temp.Items.Add("<unnamed_ " & I.ToString("0000") & ">")
 
             Else
                 Me.PlayerList.Items.Add(Me.PlayerName1.ToString)

@@ -109,10 +109,9 @@ Partial Public Class PlayerInfo_Edit
                 MainForm.PlayerList.Items.RemoveAt(i)
                 MainForm.PlayerList.Items.Insert(i, ls)
 
-                ' Uses the same index as PlayerList, so lstPlayer_Temp must hold at least as many
-                ' items in the same order. Otherwise RemoveAt throws.
-                MainForm.lstPlayer_Temp.Items.RemoveAt(i)
-                MainForm.lstPlayer_Temp.Items.Insert(i, ls)
+                ' lstPlayer_Temp is renamed at the edited player's own index.
+                MainForm.lstPlayer_Temp.Items.RemoveAt(MainForm.lblIndexPL.Text)
+                MainForm.lstPlayer_Temp.Items.Insert(MainForm.lblIndexPL.Text, ls)
             End If
         Next
 

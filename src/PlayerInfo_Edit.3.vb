@@ -331,7 +331,7 @@ Partial Public Class PlayerInfo_Edit
         Dim PL_Num As Integer = 0
 
         ' Search Players Name 
-        For i = 0 To MainForm.PlayerList.Items.Count - 1
+        For i = 0 To MainForm.lstPlayer_Temp.Items.Count - 1
             Dim ValuePlayers As String = SearchManager.Find_PlayerOffset(i)
             Dim FaceIDs As Short = DataManager.ReadDataInt16(MainForm.Open.FileName, ValuePlayers + 120)
             Dim HairIDs As Short = DataManager.ReadDataInt16(MainForm.Open.FileName, ValuePlayers + 118)
@@ -349,7 +349,7 @@ Partial Public Class PlayerInfo_Edit
                     Any_FAceHairPL = False
                 Else
                     MainForm.FaceID_Temp_Manager.SelectedIndex = FaceIDs
-                    Dim FaceID_New = MainForm.FaceID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.PlayerList.Items(i).ToString & "]"
+                    Dim FaceID_New = MainForm.FaceID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.lstPlayer_Temp.Items(i).ToString & "]"
                     ' Removing and reinserting at the same index keeps index equal to stored ID
                     ' for every later player. A second player with the same ID appends to the
                     ' already tagged text, for example "131[A][B]".
@@ -367,7 +367,7 @@ Partial Public Class PlayerInfo_Edit
                     Any_FAceHairPL = False
                 Else
                     MainForm.HairID_Temp_Manager.SelectedIndex = HairIDs
-                    Dim HairID_New = MainForm.HairID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.PlayerList.Items(i).ToString & "]"
+                    Dim HairID_New = MainForm.HairID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.lstPlayer_Temp.Items(i).ToString & "]"
                     MainForm.HairID_Temp_Manager.Items.RemoveAt(HairIDs)
                     MainForm.HairID_Temp_Manager.Items.Insert(HairIDs, HairID_New)
                 End If

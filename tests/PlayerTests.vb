@@ -3,16 +3,22 @@ Imports OF_Manager_12.My.MyProject
 
 Public Class PlayerTests
 
-    Private Shared Function Opened() As OF_Manager_12.MainForm
-        OptionFile.Load(OptionFile.Save(OptionFile.Sample()))
+    Private Shared Function Opened(Optional ByVal Data() As Byte = Nothing) As OF_Manager_12.MainForm
+        OptionFile.Load(OptionFile.Save(If(Data, OptionFile.Sample())))
         Forms.MainForm.TabControl1.SelectedTab = Forms.MainForm.TabPage1
         Return Forms.MainForm
     End Function
 
-    ''' <summary>Opens the editor on player 7 by a double click in the player list.</summary>
-    Private Shared Function Editor() As OF_Manager_12.PlayerInfo_Edit
-        Dim F = Opened()
+    ''' <summary>Opens the editor on player 7 by a double click in the player list, or on the
+    ''' first player a search finds.</summary>
+    Private Shared Function Editor(Optional ByVal Data() As Byte = Nothing, Optional ByVal Search As String = Nothing) As OF_Manager_12.PlayerInfo_Edit
+        Dim F = Opened(Data)
         F.PlayerList.SelectedIndex = 7
+        If Search IsNot Nothing Then
+            F.txtFindPlayer.Text = Search
+            F.cmdSearch.PerformClick()
+            F.PlayerList.SelectedIndex = 0
+        End If
         Ui.DoubleClick(F.PlayerList)
         Ui.WaitFor(Function() Forms.PlayerInfo_Edit.Visible)
         Return Forms.PlayerInfo_Edit
@@ -55,6 +61,43 @@ Public Class PlayerTests
                    Assert.Equal("Player 01", Forms.PlayerInfo_Edit.txtMainPLName.Text)
                    Assert.Equal("Player 01", F.txtName.Text)
                    Forms.PlayerInfo_Edit.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnnamedPlayersArePickedSortedAndUnsorted()
+        Ui.Run(Sub()
+                   Dim D = OptionFile.Sample()
+                   Array.Clear(D, OptionFile.Player(39) + 50, 46)
+                   Dim F = Opened(D)
+                   F.PlayerList.SelectedIndex = 39
+                   Assert.Equal("40", F.PL_ID.Text)
+                   Ui.DoubleClick(F.PlayerList)
+                   Ui.WaitFor(Function() Forms.PlayerInfo_Edit.Visible)
+                   Assert.Equal("39", F.lblIndexPL.Text)
+                   Forms.PlayerInfo_Edit.Close()
+                   F.btn_SortPL.Checked = True
+                   F.PlayerList.SelectedIndex = F.PlayerList.FindStringExact("<unnamed_ 0039>")
+                   Assert.Equal("40", F.PL_ID.Text)
+                   F.btn_SortPL.Checked = False
+                   Assert.Equal("<unnamed_ 0039>", F.PlayerList.Items(39).ToString)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FindIdShowsTheIdOfANameAfterUnnamedPlayers()
+        Ui.Run(Sub()
+                   Dim D = OptionFile.Sample()
+                   OptionFile.PutText(D, OptionFile.Player(100) + 50, "Late Player")
+                   Dim F = Opened(D)
+                   Assert.True(F.Button3.Visible AndAlso F.TextBox1.Visible)
+                   ' Applying a name style reloads the names; unnamed players are kept as numbers.
+                   F.StylePlayerNameFunc.SelectedIndex = 0
+                   Ui.Click(F.cmdApplyPlayerNameFunc)
+                   F.TextBox1.Text = "Late Player"
+                   Dim Reply As New Answer(DialogResult.OK)
+                   F.Button3.PerformClick()
+                   Assert.Equal("101", Reply.Text)
                End Sub)
     End Sub
 
@@ -176,6 +219,32 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
+    Public Sub RenamingAPlayerFoundBySearchKeepsRowAndPlayerTogether()
+        Ui.Run(Sub()
+                   Dim E = Editor(Search:="player 05")
+                   E.txtMainPLName.Text = "Renamed"
+                   E.cmd_SavePLChange.PerformClick()
+                   Dim F = Forms.MainForm
+                   Assert.Equal("Renamed", F.PlayerList.Items(0).ToString)
+                   Assert.Equal("Renamed", F.lstPlayer_Temp.Items(5).ToString)
+                   Assert.Equal("Player 00", F.lstPlayer_Temp.Items(0).ToString)
+                   F.PlayerList.SelectedIndex = 0
+                   Assert.Equal("6", F.PL_ID.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavingAnUnchangedPlayerKeepsHisPositionDropKickDribbleByte()
+        Ui.Run(Sub()
+                   Dim D = OptionFile.Sample()
+                   D(OptionFile.PlayerField(7, 71)) = 48
+                   Dim E = Editor(D)
+                   E.cmd_SavePLChange.PerformClick()
+                   Assert.Equal(48, OptionFile.WorkingCopy()(OptionFile.PlayerField(7, 71)))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesAbilitiesPositionsSkillsAndStylesBack()
         Ui.Run(Sub()
                    Dim E = Editor()
@@ -240,9 +309,9 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
-    Public Sub FaceHairRefreshTagsTheListsAndMoreShowsThem()
+    Public Sub FaceHairRefreshAfterASearchTagsTheListsAndMoreShowsThem()
         Ui.Run(Sub()
-                   Dim E = Editor()
+                   Dim E = Editor(Search:="player 07")
                    E.Refresh_Face_HairBox.PerformClick()
                    Assert.Equal("140[Player 03]", E.Face_ID_bx.Items(10).ToString)
                    Assert.Equal("3925[Player 04]", E.Hair_ID_bx.Items(20).ToString)

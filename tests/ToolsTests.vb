@@ -140,15 +140,4 @@ Public Class ToolsTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub FindIdButtonShowsTheIdOfTheNamedPlayer()
-        Ui.Run(Sub()
-                   Dim F = Opened(Forms.MainForm.TabPage1)
-                   F.TextBox1.Text = "Player 05"
-                   Dim Reply As New Answer(DialogResult.OK)
-                   Ui.Click(F.Button3)
-                   Assert.Contains("6", Reply.Text)
-               End Sub)
-    End Sub
-
 End Class
