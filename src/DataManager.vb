@@ -1899,6 +1899,10 @@ Module DataManager
             Dim TeamNumber As Byte
             Dim fout As System.IO.FileStream
             Dim BW As System.IO.BinaryWriter
+            ' The rows picked in the two lists are selected again at the end, since the callers
+            ' read them as the row the user picked.
+            Dim PickedId As Integer = TeamListId.SelectedIndex
+            Dim PickedNumber As Integer = TeamListNumber.SelectedIndex
             For i = 0 To m
 
                 TeamListId.SelectedIndex = i
@@ -1945,6 +1949,8 @@ Module DataManager
                     Dim Data As Byte = 255 : BW2.Write(Data) : BW2.Close() : fout2.Close()
                 Next
             End If
+            TeamListId.SelectedIndex = PickedId
+            TeamListNumber.SelectedIndex = PickedNumber
         End Function
         ''' <summary>
         ''' Writes TeamIdList's IDs as 32-bit values from the GetTransferId offset itself, in 4-byte

@@ -170,8 +170,9 @@ Public Class LeagueStructure
         ID_List.SelectedIndex = LeagueTeamsList.SelectedIndex
     End Sub
     Private Sub btn_Transfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Transfer.Click
-        ' Any error in this handler, such as no selected tree node or no selected row, is skipped
-        ' rather than raised.
+        ' With no tree node or no row selected there is nothing to move.
+        If TreeView1.SelectedNode Is Nothing Or LeagueTeamsList.SelectedIndex < 0 Then Exit Sub
+        ' Any other error in this handler is skipped rather than raised.
         On Error Resume Next
         For i As Integer = 0 To MainForm.TeamList.Items.Count - 1
             Dim iTemp As Integer

@@ -51,6 +51,8 @@ Partial Public Class MainForm
         Loop
 
         PB.Value += 12
+        ' A team outside the tree has no kit, squad or tactics block: only its record is written.
+        If TeamListSorted.SelectedIndex < 0 Then Exit Function
         ' The kit offset comes from TeamListSorted, while the names above come from TeamList and
         ' txtTeamIndex. The three selections must point at the same team. Kit_ID at +2 is written
         ' once per team, not once per kit.

@@ -119,9 +119,8 @@ Partial Public Class MainForm
     End Sub
     Private Sub cmd_ExportTeamSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ExportTeamSetting.Click
         Dim TeamData As String = TeamImport_Export.Export()
-        SaveTeam.ShowDialog()
-        ' An empty FileName is taken to mean the dialog was cancelled, and nothing is written.
-        If SaveTeam.FileName <> "" Then
+        ' Nothing is written unless the dialog returns OK.
+        If SaveTeam.ShowDialog() = DialogResult.OK Then
             File.WriteAllText(SaveTeam.FileName, TeamData)
             Me.NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
             Me.NotifyIcon1.BalloonTipTitle = "OF Manager 12"
@@ -135,8 +134,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub cmd_ImportPLSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ImportPLSetting.Click
-        OpenTeam.ShowDialog()
-        If OpenTeam.FileName <> "" Then
+        If OpenTeam.ShowDialog() = DialogResult.OK Then
             Dim TeamData = File.ReadAllText(OpenTeam.FileName)
             ' A False result from Import ends the handler without any balloon.
             If TeamImport_Export.Import(TeamData) = False Then

@@ -35,7 +35,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub TeamLineUp_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TeamLineUp.DoubleClick
         Dim PlayerCount, i As Integer
-        If TeamLineUp.SelectedIndex < 0 Or TeamLineUp.SelectedIndex > ListTeam1.Items.Count Then
+        If TeamLineUp.SelectedIndex < 0 Or TeamLineUp.SelectedIndex > TeamLineUp.Items.Count Then
         Else
             If Player_Edit_Run.Text = "Yes" Then My.Forms.PlayerInfo_Edit.Close()
             Player_Edit_Run.Text = "Yes"
@@ -55,7 +55,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub ListView_LineUp_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView_LineUp.DoubleClick
         Dim PlayerCount, i As Integer
-        If ListView_LineUp.SelectedIndices(0) < 0 Or ListView_LineUp.SelectedIndices(0) > ListTeam1.Items.Count Then
+        If ListView_LineUp.SelectedIndices(0) < 0 Or ListView_LineUp.SelectedIndices(0) > ListView_LineUp.Items.Count Then
         Else
             If Player_Edit_Run.Text = "Yes" Then My.Forms.PlayerInfo_Edit.Close()
             Player_Edit_Run.Text = "Yes"
@@ -114,6 +114,9 @@ Partial Public Class MainForm
         ' the load fills them again.
         txtAllTeamName.Text = ""
         lblLoadingInfo.Visible = True
+        ' The kits, squad and tactics are read and saved by TeamListSorted's index, as the tree,
+        ' the search and ComboBox2 set it; a team outside the tree gets -1.
+        TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(TeamList.Text)
         ' RunWorkerAsync raises an error while TeamLoad is still busy. On Error Resume Next skips
         ' it, so a selection made during a load does not start a second load.
         TeamLoad.RunWorkerAsync()

@@ -101,6 +101,15 @@ Partial Public Class MainForm
         txtTeamIndex.Text = TeamList.SelectedIndex
         PB.Value = PB.Value + 2
         br.Close()
+        ' A team outside the tree has no kit, squad or tactics block in this program: those are
+        ' hidden and only its record is loaded.
+        For Each Block As Control In {GroupBox16, KitTextureID, TabControl2, ListView_LineUp, btn_Lineup_Up, btn_Lineup_Down}
+            Block.Visible = TeamListSorted.SelectedIndex > -1
+        Next
+        If TeamListSorted.SelectedIndex < 0 Then
+            lblLoadingInfo.Visible = False
+            Exit Function
+        End If
         'Load Team Kits Data
 
         DataManager.TeamInfo.Kit_ID(DataManager.TeamInfo.GetTeamKitOffset(TeamListSorted.SelectedIndex) + 2, KitTextureID, False)

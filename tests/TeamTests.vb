@@ -90,6 +90,30 @@ Public Class TeamTests
     End Sub
 
     <Fact>
+    Public Sub TeamListPickUsesTheTeamsOwnBlocksAndATeamOutsideTheTreeOnlyItsRecord()
+        Ui.Run(Sub()
+                   Dim F = Team020()
+                   F.TeamList.SelectedIndex = 21
+                   Shows("Team 021")
+                   Assert.Equal(9, F.GK_KitModel_Numer.Value)
+                   Assert.Equal("<unnamed_ 0040>", F.ListView_LineUp.Items(0).SubItems(1).Text)
+
+                   ' Team 049 is not in the tree.
+                   F.TeamList.SelectedIndex = 49
+                   Shows("Team 049")
+                   Assert.False(F.ListView_LineUp.Visible)
+                   Dim Before = OptionFile.WorkingCopy()
+                   F.txtFrench.Text = "Dehors"
+                   F.cmdApplyTeam.PerformClick()
+                   Shows("Team 049")
+                   Dim D = OptionFile.WorkingCopy()
+                   Dim Changed = Enumerable.Range(0, D.Length).Where(Function(k) D(k) <> Before(k)).ToArray()
+                   Assert.NotEmpty(Changed)
+                   Assert.All(Changed, Sub(k) Assert.InRange(k, OptionFile.Team(49), OptionFile.Team(49) + 1459))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LineUpReorderKeepsTheTeamsTactics()
         Ui.Run(Sub()
                    Dim F = Team020()
@@ -101,6 +125,19 @@ Public Class TeamTests
                    F.btn_Lineup_Down.PerformClick()
                    Assert.Equal("Player 00", F.ListView_LineUp.Items(0).SubItems(1).Text)
                    Assert.Equal({3, 10}, {F.Team_Y_Strategy.SelectedIndex, F.Captian_Box.SelectedIndex})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOnALineUpRowPastTheTransferTeamsSizeOpensThePlayer()
+        Ui.Run(Sub()
+                   Dim F = Team020()
+                   F.TeamA_Box.SelectedIndex = 1
+                   F.ListView_LineUp.Items(13).Selected = True
+                   Ui.DoubleClick(F.ListView_LineUp)
+                   Ui.WaitFor(Function() Forms.PlayerInfo_Edit.Visible)
+                   Assert.Equal("Player 13", Forms.PlayerInfo_Edit.txtMainPLName.Text)
+                   Forms.PlayerInfo_Edit.Close()
                End Sub)
     End Sub
 
@@ -184,6 +221,30 @@ Public Class TeamTests
     End Sub
 
     <Fact>
+    Public Sub ASecondShirtNumberAndASecondTransferActOnThePickedRow()
+        Ui.Run(Sub()
+                   Dim F = Opened()
+                   F.TabControl1.SelectedTab = F.TabPage2
+                   F.TeamA_Box.SelectedIndex = 0
+                   F.TeamB_Box.SelectedIndex = 1
+                   For Each Number In {"77", "78"}
+                       F.ListView_Team1.Items(2).Selected = True
+                       F.EditData_Num1_Team1.Text = Number
+                       F.btn_SubmitNum1.PerformClick()
+                   Next
+                   Dim D = OptionFile.WorkingCopy()
+                   Assert.Equal({78, 23}, {CInt(D(OptionFile.Squad(0) + 134)), CInt(D(OptionFile.Squad(0) + 145))})
+
+                   F.ListView_Team1.Items(3).Selected = True
+                   F.TransferTo2nd_Menu.PerformClick()
+                   F.ListView_Team1.Items(0).Selected = True
+                   F.TransferTo2nd_Menu.PerformClick()
+                   Assert.Equal({4, 1}, Squad(1).Skip(12).ToArray())
+                   Assert.Equal({13, 10}, {CInt(OptionFile.WorkingCopy()(OptionFile.Squad(1) + 144)), CInt(OptionFile.WorkingCopy()(OptionFile.Squad(1) + 145))})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ExportedTeamImportsBackToTheSameValues()
         Ui.Run(Sub()
                    Dim F = Team020()
@@ -208,6 +269,15 @@ Public Class TeamTests
                    F.cmd_ImportPLSetting.PerformClick()
                    Assert.Equal(Exported, OF_Manager_12.MainForm.TeamImport_Export.Export())
                    Assert.Equal("Team 020", F.txtEnglish.Text)
+
+                   ' Cancelled, neither writes nor reads.
+                   F.GK_KitStyle_cmb.SelectedIndex = 5
+                   Reply = New Answer(DialogResult.Cancel)
+                   F.cmd_ExportTeamSetting.PerformClick()
+                   Assert.Equal(Exported, File.ReadAllText(Target))
+                   Reply = New Answer(DialogResult.Cancel)
+                   F.cmd_ImportPLSetting.PerformClick()
+                   Assert.Equal(5, F.GK_KitStyle_cmb.SelectedIndex)
                End Sub)
     End Sub
 
@@ -220,6 +290,9 @@ Public Class TeamTests
                    Assert.Equal(20, L.LeagueTeamsList.Items.Count)
                    Assert.Equal("Team 300", L.LeagueTeamsList.Items(0).ToString)
                    L.LeagueTeamsList.SelectedIndex = 0
+                   L.TreeView1.SelectedNode = Nothing
+                   L.btn_Transfer.PerformClick()
+                   Assert.Equal("Team 300", L.LeagueTeamsList.Items(0).ToString)
                    L.TreeView1.SelectedNode = L.TreeView1.Nodes(0).Nodes(0)
                    L.btn_Transfer.PerformClick()
                    Assert.Equal("Team 020", L.LeagueTeamsList.Items(0).ToString)
