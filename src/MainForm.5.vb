@@ -226,7 +226,7 @@ Partial Public Class MainForm
 
             For i1 = k1 To k2
                 If UCase(TeamList.Items.Item(i1)) = UCase(txtTeamFind.Text) Then
-                    TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(TeamList.Items.Item(i1))
+                    TeamList.SelectedIndex = i1
                 End If
             Next
         Else
@@ -235,7 +235,7 @@ Partial Public Class MainForm
 
             For i1 = k1 To k2
                 If InStr(UCase(Mid(TeamList.Items.Item(i1), 1, txtTeamFind.Text.Length)), UCase(txtTeamFind.Text)) <> 0 Then
-                    TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(TeamList.Items.Item(i1))
+                    TeamList.SelectedIndex = i1
                 End If
             Next
         End If

@@ -102,10 +102,10 @@ Partial Public Class MainForm
     End Sub
     ''' <summary>
     ''' ComboBox2 lists the teams in TeamList order; the team picked there is selected for editing
-    ''' through TeamListSorted, as the tree does.
+    ''' in TeamList, as a click in the team list does, so a team outside the tree loads too.
     ''' </summary>
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(ComboBox2.Text)
+        TeamList.SelectedIndex = ComboBox2.SelectedIndex
     End Sub
     Private Sub TeamList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TeamList.SelectedIndexChanged
         'Team List!!
@@ -114,8 +114,8 @@ Partial Public Class MainForm
         ' the load fills them again.
         txtAllTeamName.Text = ""
         lblLoadingInfo.Visible = True
-        ' The kits, squad and tactics are read and saved by TeamListSorted's index, as the tree,
-        ' the search and ComboBox2 set it; a team outside the tree gets -1.
+        ' The kits, squad and tactics are read and saved by TeamListSorted's index, which is set
+        ' here whichever way the team was chosen; a team outside the tree gets -1.
         TeamListSorted.SelectedIndex = TeamListSorted.FindStringExact(TeamList.Text)
         ' RunWorkerAsync raises an error while TeamLoad is still busy. On Error Resume Next skips
         ' it, so a selection made during a load does not start a second load.

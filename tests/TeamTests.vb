@@ -27,6 +27,17 @@ Public Class TeamTests
         Return Enumerable.Range(0, 32).Select(Function(i) BitConverter.ToInt32(D, OptionFile.Squad(p) + 4 + 4 * i)).TakeWhile(Function(x) x <> 0).ToArray()
     End Function
 
+    ''' <summary>Applies a French name to the team shown (team t) and checks that only its record changed.</summary>
+    Private Shared Sub AppliesOnlyItsRecord(ByVal F As OF_Manager_12.MainForm, ByVal t As Integer)
+        Dim Before = OptionFile.WorkingCopy()
+        F.txtFrench.Text = "Dehors"
+        F.cmdApplyTeam.PerformClick()
+        Shows("Team " & t.ToString("000"))
+        Dim D = OptionFile.WorkingCopy()
+        Assert.Equal("Dehors", Text.Encoding.UTF8.GetString(D, OptionFile.Team(t) + 72, 6))
+        Assert.All(Enumerable.Range(0, D.Length).Where(Function(k) D(k) <> Before(k)), Sub(k) Assert.InRange(k, OptionFile.Team(t), OptionFile.Team(t) + 1459))
+    End Sub
+
     <Fact>
     Public Sub SelectingATeamLoadsNamesIdKitsSquadAndTactics()
         Ui.Run(Sub()
@@ -102,14 +113,23 @@ Public Class TeamTests
                    F.TeamList.SelectedIndex = 49
                    Shows("Team 049")
                    Assert.False(F.ListView_LineUp.Visible)
-                   Dim Before = OptionFile.WorkingCopy()
-                   F.txtFrench.Text = "Dehors"
-                   F.cmdApplyTeam.PerformClick()
+                   AppliesOnlyItsRecord(F, 49)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TeamPickerAndSearchShowATeamOutsideTheTree()
+        Ui.Run(Sub()
+                   Dim F = Team020()
+                   F.ComboBox2.SelectedIndex = 49
                    Shows("Team 049")
-                   Dim D = OptionFile.WorkingCopy()
-                   Dim Changed = Enumerable.Range(0, D.Length).Where(Function(k) D(k) <> Before(k)).ToArray()
-                   Assert.NotEmpty(Changed)
-                   Assert.All(Changed, Sub(k) Assert.InRange(k, OptionFile.Team(49), OptionFile.Team(49) + 1459))
+                   Assert.Equal({"149", "-1"}, {F.txtTeamIdDecimal.Text, F.TeamListSorted.SelectedIndex.ToString})
+
+                   F.txtTeamFind.Text = "Team 056"
+                   F.Chk_DirectTeamSearch.Checked = True
+                   F.cmdSearchTeam.PerformClick()
+                   Shows("Team 056")
+                   AppliesOnlyItsRecord(F, 56)
                End Sub)
     End Sub
 
