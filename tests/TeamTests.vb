@@ -129,7 +129,11 @@ Public Class TeamTests
                    F.Chk_DirectTeamSearch.Checked = True
                    F.cmdSearchTeam.PerformClick()
                    Shows("Team 056")
-                   AppliesOnlyItsRecord(F, 56)
+                   F.txtTeamFind.Text = "team 04"
+                   F.Chk_DirectTeamSearch.Checked = False
+                   F.cmdSearchTeam.PerformClick()
+                   Shows("Team 049")
+                   AppliesOnlyItsRecord(F, 49)
                End Sub)
     End Sub
 
