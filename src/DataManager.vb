@@ -67,7 +67,7 @@ Module DataManager
         If Data < 0 Then
             Data = 0
         End If
-        Dim fout As New System.IO.FileStream(Application.StartupPath & "\docs\omTemp\Edit.bin", System.IO.FileMode.Open)
+        Dim fout As New System.IO.FileStream(ofFile, System.IO.FileMode.Open)
         Dim BW As New System.IO.BinaryWriter(fout)
         fout.Seek(Offset, IO.SeekOrigin.Begin) : BW.Write(Data)
         fout.Close() : BW.Close()
@@ -1016,32 +1016,40 @@ Module DataManager
                 End If
                 WriteData(MainForm.Open.FileName, offset + 106, Skills)
 
-                ' Bit 128 is added only when S01 is checked and the bit is clear. The other seven
-                ' bits are written back as read. An unchecked box leaves the byte unchanged. The
+                ' Bit 128 is added when S01 is checked and the bit is clear, and removed when S01 is
+                ' unchecked and the bit is set. The other seven bits are written back as read. The
                 ' same pattern applies to +91, +93, +84 and +103.
                 SkillsValue = CByte(ReadDataByte(MainForm.Open.FileName, offset + 89))
                 If S01.Checked = True Then
                     If (SkillsValue \ 128 <> 1) Then
                         WriteData(MainForm.Open.FileName, offset + 89, SkillsValue + 128)
                     End If
+                ElseIf SkillsValue \ 128 = 1 Then
+                    WriteData(MainForm.Open.FileName, offset + 89, SkillsValue - 128)
                 End If
                 SkillsValue = CByte(ReadDataByte(MainForm.Open.FileName, offset + 91))
                 If S02.Checked = True Then
                     If (SkillsValue \ 128 <> 1) Then
                         WriteData(MainForm.Open.FileName, offset + 91, SkillsValue + 128)
                     End If
+                ElseIf SkillsValue \ 128 = 1 Then
+                    WriteData(MainForm.Open.FileName, offset + 91, SkillsValue - 128)
                 End If
                 SkillsValue = CByte(ReadDataByte(MainForm.Open.FileName, offset + 93))
                 If S03.Checked = True Then
                     If (SkillsValue \ 128 <> 1) Then
                         WriteData(MainForm.Open.FileName, offset + 93, SkillsValue + 128)
                     End If
+                ElseIf SkillsValue \ 128 = 1 Then
+                    WriteData(MainForm.Open.FileName, offset + 93, SkillsValue - 128)
                 End If
                 SkillsValue = CByte(ReadDataByte(MainForm.Open.FileName, offset + 84))
                 If S04.Checked = True Then
                     If (SkillsValue \ 128 <> 1) Then
                         WriteData(MainForm.Open.FileName, offset + 84, SkillsValue + 128)
                     End If
+                ElseIf SkillsValue \ 128 = 1 Then
+                    WriteData(MainForm.Open.FileName, offset + 84, SkillsValue - 128)
                 End If
 
                 Skills = 0
@@ -1063,6 +1071,8 @@ Module DataManager
                     End If
 
 
+                ElseIf SkillsValue \ 128 = 1 Then
+                    WriteData(MainForm.Open.FileName, offset + 103, SkillsValue - 128)
                 End If
                 Skills = 0
                 If S23.Checked = True Then
@@ -1450,18 +1460,18 @@ Module DataManager
             Else
                 Dim Value As SByte = ReadDataSByte(MainForm.Open.FileName, offset)
                 If Mid(CStr(CInt(Value)), 1, 1) = "-" Then
-                    HeadWidthBox.Value = Value \ 16 - 1
-                    EyeBox.SelectedIndex = (Value \ 16 - 1) * 16 - CInt(Value)
+                    HeadWidthBox.Value = (CInt(Value) + 1) \ 16 - 1
+                    EyeBox.SelectedIndex = CInt(Value) - ((CInt(Value) + 1) \ 16 - 1) * 16
                 Else
                     HeadWidthBox.Value = Value \ 16
-                    EyeBox.SelectedIndex = CInt(Value) - (Value \ 16 * 16)
+                    EyeBox.SelectedIndex = CInt(Value) - (Value \ 16) * 16
                 End If
             End If
         End Function
         ''' <summary>
-        ''' Bit 32 of the 16-bit value picks the box index. Values below 32789 are first raised by
-        ''' 32789, which shifts their low six bits. Stored 16 becomes 32805, whose remainder by 64
-        ''' is 37 (index 0). Stored 48 gives a remainder of 5 (index 1). Values above 32789 are
+        ''' Bit 32 of the 16-bit value picks the box index. Values below 32789 are raised by 32789
+        ''' for the test only, which shifts their low six bits, and are written back without it.
+        ''' Stored 16 becomes 32805, whose remainder by 64 is 37 (index 0). Stored 48 gives a remainder of 5 (index 1). Values above 32789 are
         ''' tested as they are: remainder 24 is index 0 and remainder 56 is index 1.
         ''' </summary>
         Public Shared Function ScerlaColor(ByVal offset As String, ByVal ScerlaBox As ComboBox, ByVal Write As Boolean)
@@ -1472,10 +1482,10 @@ Module DataManager
                     Value += 32789
                     If Value Mod 64 = 37 And ScerlaBox.SelectedIndex = 1 Then
                         Value += 32
-                        WriteDataU16(MainForm.Open.FileName, offset, Value)
+                        WriteDataU16(MainForm.Open.FileName, offset, Value - 32789)
                     ElseIf Value Mod 64 = 5 And ScerlaBox.SelectedIndex = 0 Then
                         Value -= 32
-                        WriteDataU16(MainForm.Open.FileName, offset, Value)
+                        WriteDataU16(MainForm.Open.FileName, offset, Value - 32789)
                     End If
                 ElseIf Value > 32789 Then
                     If Value Mod 64 = 24 And ScerlaBox.SelectedIndex = 1 Then
@@ -1953,8 +1963,8 @@ Module DataManager
             TeamListNumber.SelectedIndex = PickedNumber
         End Function
         ''' <summary>
-        ''' Writes TeamIdList's IDs as 32-bit values from the GetTransferId offset itself, in 4-byte
-        ''' steps. Failures are ignored by On Error Resume Next.
+        ''' Writes TeamIdList's IDs as 32-bit values from +4 of the GetTransferId offset, the slots
+        ''' Load_TeamPlayers reads, in 4-byte steps. Failures are ignored by On Error Resume Next.
         ''' </summary>
         Public Shared Function Save_LineUp(ByVal Index As Integer, ByVal TeamIdList As ListBox)
             On Error Resume Next
@@ -1967,8 +1977,8 @@ Module DataManager
                 Dim fout As New System.IO.FileStream(MainForm.Open.FileName, System.IO.FileMode.Open)
                 Dim BW As New System.IO.BinaryWriter(fout)
 
-                LineUpOffset2 = GetTransferId(Index) + (4 * r)
-                BW.Seek(GetTransferId(Index) + (4 * r), IO.SeekOrigin.Begin)
+                LineUpOffset2 = GetTransferId(Index) + (4 * r) + 4
+                BW.Seek(GetTransferId(Index) + (4 * r) + 4, IO.SeekOrigin.Begin)
                 PlayerId = TeamIdList.SelectedItem : BW.Write(PlayerId)
 
                 BW.Close() : fout.Close()

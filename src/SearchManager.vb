@@ -13,8 +13,8 @@ Module SearchManager
     End Function
 
     ''' <summary>
-    ''' Scans the whole file and returns the offset where DataFind starts, or an earlier start whose
-    ''' name equals PlayerName; -1 means no match was recorded.
+    ''' Scans the whole file and returns the offset where DataFind first occurs in full, or an
+    ''' earlier start whose name equals PlayerName; -1 means neither was found.
     ''' </summary>
     Public Function Find_PlayerOffset1(ByVal OFFile As String, ByVal DataFind() As Byte, ByVal PlayerName As String)
         Dim index As Integer = -1 'result will stay -1 if no match
@@ -32,17 +32,18 @@ Module SearchManager
                     If New System.Text.UTF8Encoding().GetString(Source, index, Math.Min(70, Source.Length - index)).Split(ControlChars.NullChar)(0) = PlayerName Then
                         Exit For
                     End If
-                    OffsetOF += 1
                 End If
                 Difference += 1
                 If Difference = DtFind.Length Then
                     Exit For 'we have a full match!
                 End If
-            Else 'bytes don't match, start over
+            Else 'bytes don't match, start over from the byte after the failed start
+                OffsetOF -= Difference
                 Difference = 0
                 index = -1
             End If
         Next
+        If OffsetOF = Source.Length Then index = -1 'the file ended before a full match
 
         Return index
     End Function

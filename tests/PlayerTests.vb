@@ -27,7 +27,9 @@ Public Class PlayerTests
     <Fact>
     Public Sub SelectingAPlayerShowsHisFieldsOnThePlayersTab()
         Ui.Run(Sub()
-                   Dim F = Opened()
+                   Dim D = OptionFile.Sample()
+                   D(OptionFile.PlayerField(3, 70)) = 3 * 32
+                   Dim F = Opened(D)
                    F.PlayerList.SelectedIndex = 7
                    Assert.Equal("8", F.PL_ID.Text)
                    Assert.Equal("Player 07", F.txtName.Text)
@@ -46,6 +48,8 @@ Public Class PlayerTests
                    Assert.False(F.CF.Checked)
                    F.PlayerList.SelectedIndex = 3
                    Assert.Equal("140/No", F.lblPl_Slots.Text)
+                   ' Penalty 3 with free kick 0: the byte is an exact multiple of 32.
+                   Assert.Equal({0, 3}, {F.FreeKick.SelectedIndex, F.Penalty.SelectedIndex})
                End Sub)
     End Sub
 
@@ -247,7 +251,11 @@ Public Class PlayerTests
     <Fact>
     Public Sub SaveWritesAbilitiesPositionsSkillsAndStylesBack()
         Ui.Run(Sub()
-                   Dim E = Editor()
+                   Dim Data = OptionFile.Sample()
+                   Data(OptionFile.PlayerField(7, 89)) = 128 + 60
+                   Dim E = Editor(Data)
+                   Assert.True(E.S01.Checked)
+                   E.S01.Checked = False
                    E.GK.Checked = False
                    E.CF.Checked = True
                    E.Attack.Value = 85
@@ -266,6 +274,7 @@ Public Class PlayerTests
                    Assert.Equal(85, At(72))
                    Assert.Equal(128 + 70, At(83))
                    Assert.Equal(90, At(93))
+                   Assert.Equal(60, At(89))
                    Assert.Equal(3 * 8 + 5, At(99))
                    Assert.Equal(1, At(100))
                    Assert.Equal(128 + 9, At(102))
