@@ -47,17 +47,19 @@ Public Class LeagueStructure
                 ' text.
                 TeamId = binImport.ReadUInt16
                 For i As Integer = 0 To MainForm.TeamIDDataList.Items.Count - 1
-                    ' This compares text, so the id must match an entry's string exactly. A slot
-                    ' with no match adds no row, and every later row shifts up by one slot. An id
-                    ' listed twice adds two rows.
+                    ' This compares text, so the id must match an entry's string exactly. An id
+                    ' listed twice adds the first team's row only, and a slot with no match adds
+                    ' its id as the row (below), so row n always stands for slot n.
                     If TeamId = MainForm.TeamIDDataList.Items.Item(i).ToString Then
                         LeagueTeamsList.Items.Add(MainForm.TeamList.Items.Item(i).ToString())
                         ' ID_List sits to the right of the form's client width, so it is not
                         ' visible. Row i of ID_List always pairs with row i of LeagueTeamsList,
                         ' and SaveStructure writes ID_List back by row position.
                         ID_List.Items.Add(MainForm.TeamIDDataList.Items.Item(i).ToString())
+                        Exit For
                     End If
                 Next
+                If ID_List.Items.Count = Counter Then LeagueTeamsList.Items.Add(TeamId) : ID_List.Items.Add(TeamId)
                 binImport.Close()
             Next
         ElseIf index = 1 Then
@@ -73,8 +75,10 @@ Public Class LeagueStructure
                     If TeamId = MainForm.TeamIDDataList.Items.Item(i).ToString Then
                         LeagueTeamsList.Items.Add(MainForm.TeamList.Items.Item(i).ToString())
                         ID_List.Items.Add(MainForm.TeamIDDataList.Items.Item(i).ToString())
+                        Exit For
                     End If
                 Next
+                If ID_List.Items.Count = Counter Then LeagueTeamsList.Items.Add(TeamId) : ID_List.Items.Add(TeamId)
                 binImport.Close()
             Next
         ElseIf index = 2 Then
@@ -90,8 +94,10 @@ Public Class LeagueStructure
                     If TeamId = MainForm.TeamIDDataList.Items.Item(i).ToString Then
                         LeagueTeamsList.Items.Add(MainForm.TeamList.Items.Item(i).ToString())
                         ID_List.Items.Add(MainForm.TeamIDDataList.Items.Item(i).ToString())
+                        Exit For
                     End If
                 Next
+                If ID_List.Items.Count = Counter Then LeagueTeamsList.Items.Add(TeamId) : ID_List.Items.Add(TeamId)
                 binImport.Close()
             Next
         ElseIf index = 3 Then
@@ -107,8 +113,10 @@ Public Class LeagueStructure
                     If TeamId = MainForm.TeamIDDataList.Items.Item(i).ToString Then
                         LeagueTeamsList.Items.Add(MainForm.TeamList.Items.Item(i).ToString())
                         ID_List.Items.Add(MainForm.TeamIDDataList.Items.Item(i).ToString())
+                        Exit For
                     End If
                 Next
+                If ID_List.Items.Count = Counter Then LeagueTeamsList.Items.Add(TeamId) : ID_List.Items.Add(TeamId)
                 binImport.Close()
             Next
         ElseIf index = 4 Then
@@ -124,8 +132,10 @@ Public Class LeagueStructure
                     If TeamId = MainForm.TeamIDDataList.Items.Item(i).ToString Then
                         LeagueTeamsList.Items.Add(MainForm.TeamList.Items.Item(i).ToString())
                         ID_List.Items.Add(MainForm.TeamIDDataList.Items.Item(i).ToString())
+                        Exit For
                     End If
                 Next
+                If ID_List.Items.Count = Counter Then LeagueTeamsList.Items.Add(TeamId) : ID_List.Items.Add(TeamId)
                 binImport.Close()
             Next
         ElseIf index = 5 Then
@@ -141,8 +151,10 @@ Public Class LeagueStructure
                     If TeamId = MainForm.TeamIDDataList.Items.Item(i).ToString Then
                         LeagueTeamsList.Items.Add(MainForm.TeamList.Items.Item(i).ToString())
                         ID_List.Items.Add(MainForm.TeamIDDataList.Items.Item(i).ToString())
+                        Exit For
                     End If
                 Next
+                If ID_List.Items.Count = Counter Then LeagueTeamsList.Items.Add(TeamId) : ID_List.Items.Add(TeamId)
                 binImport.Close()
             Next
         ElseIf index = 6 Then
@@ -158,8 +170,10 @@ Public Class LeagueStructure
                     If TeamId = MainForm.TeamIDDataList.Items.Item(i).ToString Then
                         LeagueTeamsList.Items.Add(MainForm.TeamList.Items.Item(i).ToString())
                         ID_List.Items.Add(MainForm.TeamIDDataList.Items.Item(i).ToString())
+                        Exit For
                     End If
                 Next
+                If ID_List.Items.Count = Counter Then LeagueTeamsList.Items.Add(TeamId) : ID_List.Items.Add(TeamId)
                 binImport.Close()
             Next
         End If

@@ -108,7 +108,7 @@ Partial Public Class MainForm
         lst_Team1Number.Items.RemoveAt(ListTeam1.SelectedIndex)
         Team_NumList1.Items.RemoveAt(ListTeam1.SelectedIndex)
         ListTeam1.Items.Remove(ListTeam1.SelectedItem)
-        ListTeam1.SelectedIndex = 0
+        If ListTeam1.Items.Count > 0 Then ListTeam1.SelectedIndex = 0
         lblSlot1.Text = (32 - ListTeam1.Items.Count) & " - Free Slot"
         lblSlot2.Text = (32 - ListTeam2.Items.Count) & " - Free Slot"
         For t = 0 To TeamListSorted.Items.Count - 1
@@ -130,7 +130,7 @@ Partial Public Class MainForm
         lst_Team2Number.Items.RemoveAt(ListTeam2.SelectedIndex)
         Team_NumList2.Items.RemoveAt(ListTeam2.SelectedIndex)
         ListTeam2.Items.Remove(ListTeam2.SelectedItem)
-        ListTeam2.SelectedIndex = 0
+        If ListTeam2.Items.Count > 0 Then ListTeam2.SelectedIndex = 0
         lblSlot1.Text = (32 - ListTeam1.Items.Count) & " - Free Slot"
         lblSlot2.Text = (32 - ListTeam2.Items.Count) & " - Free Slot"
         For t = 0 To TeamListSorted.Items.Count - 1
@@ -146,6 +146,7 @@ Partial Public Class MainForm
         Dim index As Integer
         Team1_IDList.Items.Clear()
         lst_Team1Number.Items.Clear()
+        Team_NumList1.Items.Clear()
         ListTeam1.Items.Clear()
         lblSlot1.Text = (32 - ListTeam1.Items.Count) & " - Free Slot"
         lblSlot2.Text = (32 - ListTeam2.Items.Count) & " - Free Slot"
@@ -163,6 +164,7 @@ Partial Public Class MainForm
         Dim index As Integer
         Team2_IDList.Items.Clear()
         lst_Team2Number.Items.Clear()
+        Team_NumList2.Items.Clear()
         ListTeam2.Items.Clear()
         lblSlot1.Text = (32 - ListTeam1.Items.Count) & " - Free Slot"
         lblSlot2.Text = (32 - ListTeam2.Items.Count) & " - Free Slot"
@@ -276,8 +278,9 @@ Partial Public Class MainForm
                 Team1_IDList.Items.RemoveAt(ListTeam1.SelectedIndex)
                 ListTeam1.Items.Remove(ListTeam1.SelectedItem)
 
-                ' The selection moves back to the first row after the moved player is gone.
-                ListTeam1.SelectedIndex = 0
+                ' The selection moves back to the first row, if one is left, after the moved
+                ' player is gone.
+                If ListTeam1.Items.Count > 0 Then ListTeam1.SelectedIndex = 0
                 lblSlot1.Text = (32 - ListTeam1.Items.Count) & " - Free Slot"
                 lblSlot2.Text = (32 - ListTeam2.Items.Count) & " - Free Slot"
                 For t = 0 To TeamListSorted.Items.Count - 1
@@ -325,7 +328,7 @@ Partial Public Class MainForm
                 Team2_IDList.Items.RemoveAt(ListTeam2.SelectedIndex)
                 ListTeam2.Items.Remove(ListTeam2.SelectedItem)
 
-                ListTeam2.SelectedIndex = 0
+                If ListTeam2.Items.Count > 0 Then ListTeam2.SelectedIndex = 0
                 lblSlot1.Text = (32 - ListTeam1.Items.Count) & " - Free Slot"
                 lblSlot2.Text = (32 - ListTeam2.Items.Count) & " - Free Slot"
                 For t = 0 To TeamListSorted.Items.Count - 1

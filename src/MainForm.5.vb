@@ -298,15 +298,16 @@ Partial Public Class MainForm
         End If
     End Sub
     ''' <summary>
-    ''' An empty selection is forced to index 1, which fires this handler again.
+    ''' An empty selection is forced to the first row, when the list has one, which fires this
+    ''' handler again.
     ''' </summary>
     Private Sub ListTeam1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListTeam1.SelectedIndexChanged
         Dim k As Integer = lstPlayer_Temp.Items.Count
         Dim k1 As Integer = 0
         Dim k2 As Integer = k - 1
         For i = k1 To k2
-            If ListTeam1.SelectedItem = Nothing Then
-                ListTeam1.SelectedIndex = 1
+            If ListTeam1.SelectedItem = Nothing And ListTeam1.Items.Count > 0 Then
+                ListTeam1.SelectedIndex = 0
             End If
             If ListTeam1.SelectedItem = lstPlayer_Temp.Items.Item(i).ToString Then
                 lstPlayer_Temp.SelectedIndex = i
@@ -385,8 +386,8 @@ Partial Public Class MainForm
         Dim k1 As Integer = 0
         Dim k2 As Integer = k - 1
         For i = k1 To k2
-            If ListTeam2.SelectedItem = Nothing Then
-                ListTeam2.SelectedIndex = 1
+            If ListTeam2.SelectedItem = Nothing And ListTeam2.Items.Count > 0 Then
+                ListTeam2.SelectedIndex = 0
             End If
             If ListTeam2.SelectedItem = lstPlayer_Temp.Items.Item(i).ToString Then
                 lstPlayer_Temp.SelectedIndex = i

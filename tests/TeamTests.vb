@@ -3,8 +3,8 @@ Imports OF_Manager_12.My.MyProject
 
 Public Class TeamTests
 
-    Private Shared Function Opened() As OF_Manager_12.MainForm
-        OptionFile.Load(OptionFile.Save(OptionFile.Sample()))
+    Private Shared Function Opened(Optional ByVal Data() As Byte = Nothing) As OF_Manager_12.MainForm
+        OptionFile.Load(OptionFile.Save(If(Data, OptionFile.Sample())))
         Forms.MainForm.TabControl1.SelectedTab = Forms.MainForm.TabPage3
         Return Forms.MainForm
     End Function
@@ -231,6 +231,39 @@ Public Class TeamTests
     End Sub
 
     <Fact>
+    Public Sub TheLastPlayerOfASquadCanBeRemovedOrTransferredOut()
+        Ui.Run(Sub()
+                   Dim F = Opened()
+                   F.TabControl1.SelectedTab = F.TabPage2
+                   F.TeamA_Box.SelectedIndex = 0
+                   F.TeamB_Box.SelectedIndex = 1
+                   F.RemoveAllPlayers_FromTeam2.PerformClick()
+                   F.ListView_Team1.Items(0).Selected = True
+                   F.AddTo2nd_Menu.PerformClick()
+                   F.ListView_Team2.Items(0).Selected = True
+                   F.RemovePL_2_FromTeam2.PerformClick()
+                   Assert.Empty(Squad(1))
+
+                   F.ListView_Team1.Items(0).Selected = True
+                   F.AddTo2nd_Menu.PerformClick()
+                   F.RemoveAllPlayers_FromTeam1.PerformClick()
+                   F.ListView_Team2.Items(0).Selected = True
+                   F.TransferTo1st_Menu.PerformClick()
+                   Assert.Empty(Squad(1))
+                   F.ListView_Team1.Items(0).Selected = True
+                   F.TransferTo2nd_Menu.PerformClick()
+                   Assert.Empty(Squad(0))
+                   Assert.Equal({1}, Squad(1))
+                   F.ListView_Team2.Items(0).Selected = True
+                   F.TransferTo1st_Menu.PerformClick()
+                   F.ListView_Team1.Items(0).Selected = True
+                   F.Remove_PL_FromTeam1.PerformClick()
+                   Assert.Empty(Squad(0))
+                   Assert.Empty(F.ListView_Team1.Items)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ShirtNumberOfTheFirstRowCanBeChanged()
         Ui.Run(Sub()
                    Dim F = Opened()
@@ -308,11 +341,15 @@ Public Class TeamTests
     <Fact>
     Public Sub LeagueStructureMovesATeamIntoALeagueAndWritesTheSlots()
         Ui.Run(Sub()
-                   Dim F = Opened()
+                   ' Slot 3 holds an ID that no team has; it keeps its row and its value.
+                   Dim D = OptionFile.Sample()
+                   OptionFile.PutUInt16(D, &H75ED06, 999)
+                   Dim F = Opened(D)
                    F.btn_LeagueStructureEdit.PerformClick()
                    Dim L = Forms.LeagueStructure
                    Assert.Equal(20, L.LeagueTeamsList.Items.Count)
                    Assert.Equal("Team 300", L.LeagueTeamsList.Items(0).ToString)
+                   Assert.Equal("999", L.LeagueTeamsList.Items(3).ToString)
                    L.LeagueTeamsList.SelectedIndex = 0
                    L.TreeView1.SelectedNode = Nothing
                    L.btn_Transfer.PerformClick()
@@ -321,7 +358,9 @@ Public Class TeamTests
                    L.btn_Transfer.PerformClick()
                    Assert.Equal("Team 020", L.LeagueTeamsList.Items(0).ToString)
                    L.btn_Apply.PerformClick()
-                   Assert.Equal(120, BitConverter.ToUInt16(OptionFile.WorkingCopy(), &H75ED00))
+                   Dim Slots = OptionFile.WorkingCopy()
+                   Assert.Equal({120, 401, 402, 999, 404}, Enumerable.Range(0, 5).Select(Function(k) CInt(BitConverter.ToUInt16(Slots, &H75ED00 + 2 * k))).ToArray())
+                   Assert.Equal(419, CInt(BitConverter.ToUInt16(Slots, &H75ED26)))
                    L.btn_RefreshTree.PerformClick()
                    Assert.Equal("Team 020", F.TeamTreeView.Nodes(5).Nodes(0).Text)
                    Assert.Equal("Team 020", L.TreeView1.Nodes(5).Nodes(0).Text)
