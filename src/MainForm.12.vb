@@ -13,7 +13,7 @@ Partial Public Class MainForm
         ' code ("6", "7" or "8") there and clears it at the end, which is what blocks a second
         ' run.
         If lblProcessKIND_Data.Text <> "" Then
-            MsgBox("Proccss Can't Run Untill The Other Proccess Finished !" & 48)
+            MsgBox("Proccss Can't Run Untill The Other Proccess Finished !", 48)
         Else
             ' The group stays disabled until the report is built.
             GroupBox41.Enabled = False
@@ -23,10 +23,10 @@ Partial Public Class MainForm
             UsefullLoader.Show()
             Dim DataS As String = "## Report genrate By OF Manager 12 By LanreLin ##"
 
-            ' lst_PlayerID and PlayerList are read by the same index, so both lists must hold the
-            ' same players in the same order.
-            For i = 0 To PlayerList.Items.Count - 1
-                DataS = DataS & vbNewLine & lst_PlayerID.Items(i).ToString & "/**/" & (PlayerList.Items(i).ToString)
+            ' lst_PlayerID and lstPlayer_Temp are read by the same index; both hold every player in
+            ' file order, whatever search, team filter or sort PlayerList shows.
+            For i = 0 To lstPlayer_Temp.Items.Count - 1
+                DataS = DataS & vbNewLine & lst_PlayerID.Items(i).ToString & "/**/" & (lstPlayer_Temp.Items(i).ToString)
             Next
             GroupBox41.Enabled = True
             lbl_CData.Text = "By ╘╦" & ChrW(142) & "E Data ╦"
@@ -52,7 +52,7 @@ Partial Public Class MainForm
 
     Private Sub btn_CreateTeamList_Click(sender As Object, e As EventArgs) Handles btn_CreateTeamList.Click
         If lblProcessKIND_Data.Text <> "" Then
-            MsgBox("Proccss Can't Run Untill The Other Proccess Finished !" & 48)
+            MsgBox("Proccss Can't Run Untill The Other Proccess Finished !", 48)
         Else
             GroupBox42.Enabled = False
             lblProcessKIND_Data.Text = "7"
@@ -107,11 +107,11 @@ Partial Public Class MainForm
 
     Private Sub btn_CreateTeam_PLList_Click(sender As Object, e As EventArgs) Handles btn_CreateTeam_PLList.Click
         If lblProcessKIND_Data.Text <> "" Then
-            MsgBox("Proccss Can't Run Untill The Other Proccess Finished !" & 48)
+            MsgBox("Proccss Can't Run Untill The Other Proccess Finished !", 48)
         Else
             GroupBox43.Enabled = False
             lblProcessKIND_Data.Text = "8"
-            If RadioButton2.Checked = True Then
+            If RadioButton2.Checked = True And Team_PLUS_PL_USE.SelectedIndex > -1 Then
                 txtLogBox.Text = txtLogBox.Text & vbNewLine & "Start For Create " & Team_PLUS_PL_USE.SelectedItem.ToString & " List !"
                 txtLogBox.Text = txtLogBox.Text & vbNewLine & "-----------------------------------"
                 Dim DataS As String = "## Report genrate By OF Manager 12 By LanreLin ##"
@@ -193,8 +193,9 @@ Partial Public Class MainForm
                 txtLogBox.Text = txtLogBox.Text & vbNewLine & "-----------------------------------"
             End If
 
-            ' This runs for both options. If neither radio button is checked, nothing is exported,
-            ' but the group is still re-enabled and the flag is cleared.
+            ' This runs for both options. If neither radio button is checked, or the single-team
+            ' option has no team chosen, nothing is exported, but the group is still re-enabled and
+            ' the flag is cleared.
             GroupBox43.Enabled = True
             lblProcessKIND_Data.Text = ""
         End If

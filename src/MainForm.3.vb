@@ -237,7 +237,7 @@ Partial Public Class MainForm
             Dim teamname As String = System.Text.Encoding.UTF8.GetString(complete_OF, StartTeam + I * f1, 70).Split(New Char() {ControlChars.NullChar})(0)
             'TeamName
 
-            Me.TeamList.Items.Add(teamname)
+            TeamListView.Items.Add(teamname)
             Me.ComboBox2.Items.Add(teamname)
             Dim string_I_So_checked As String = CStr((I * 1460) + 4388288)
 

@@ -117,6 +117,14 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub League_StadiumWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles League_StadiumWorker.RunWorkerCompleted
+        ' A save that threw is reported as such; the names written before the error stay written.
+        If e.Error IsNot Nothing Then
+            NotifyIcon1.BalloonTipIcon = ToolTipIcon.Error
+            NotifyIcon1.BalloonTipTitle = "OF Manager 12"
+            NotifyIcon1.BalloonTipText = "OF Manager 12 Have UnSuccessful Team Data Save For : Stadium & Leagues Names"
+            NotifyIcon1.ShowBalloonTip(5000)
+            Exit Sub
+        End If
         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
         NotifyIcon1.BalloonTipTitle = "OF Manager 12"
         NotifyIcon1.BalloonTipText = "OF Manager 12 Have Successful Team Data Save For : Stadium & Leagues Names"

@@ -2,11 +2,12 @@ Public Class UpdateForm
 
 
     ''' <summary>
-    ''' Every close request is cancelled, so with no control box the dialog leaves the screen only
-    ''' through Hide in cmdSkip_Click.
+    ''' Every close the user asks for is cancelled, so with no control box the dialog leaves the
+    ''' screen only through Hide in cmdSkip_Click. A close for the application's exit or for
+    ''' Windows shutting down goes through.
     ''' </summary>
     Private Sub UpdateForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        e.Cancel = True
+        If e.CloseReason = CloseReason.UserClosing Then e.Cancel = True
     End Sub
     Private Sub UpdateForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

@@ -189,14 +189,16 @@ Module UsefullOption
             If S19.Checked = True Then NewVal = NewVal + 1
             DataManager.WriteData(MainForm.Open.FileName, offset + 106, NewVal)
 
-            ' Bytes +89, +91, +93, +84 and +103 only have their high bit set, and the other seven
-            ' bits are kept. A value below 128 plus 128 still fits in a byte; for example, 69
-            ' becomes 197. An unchecked box leaves the bit as it was.
+            ' Bytes +89, +91, +93, +84 and +103 only have their high bit set or cleared, and the
+            ' other seven bits are kept. A value below 128 plus 128 still fits in a byte; for
+            ' example, 69 becomes 197, and an unchecked box turns 197 back into 69.
             OldVal = CByte(DataManager.ReadDataByte(MainForm.Open.FileName, offset + 89))
             If S01.Checked = True Then
                 If Not OldVal \ 128 = 1 Then
                     DataManager.WriteData(MainForm.Open.FileName, offset + 89, OldVal + 128)
                 End If
+            ElseIf OldVal \ 128 = 1 Then
+                DataManager.WriteData(MainForm.Open.FileName, offset + 89, OldVal - 128)
             End If
 
             OldVal = CByte(DataManager.ReadDataByte(MainForm.Open.FileName, offset + 91))
@@ -204,6 +206,8 @@ Module UsefullOption
                 If Not OldVal \ 128 = 1 Then
                     DataManager.WriteData(MainForm.Open.FileName, offset + 91, OldVal + 128)
                 End If
+            ElseIf OldVal \ 128 = 1 Then
+                DataManager.WriteData(MainForm.Open.FileName, offset + 91, OldVal - 128)
             End If
 
             OldVal = CByte(DataManager.ReadDataByte(MainForm.Open.FileName, offset + 93))
@@ -211,6 +215,8 @@ Module UsefullOption
                 If Not OldVal \ 128 = 1 Then
                     DataManager.WriteData(MainForm.Open.FileName, offset + 93, OldVal + 128)
                 End If
+            ElseIf OldVal \ 128 = 1 Then
+                DataManager.WriteData(MainForm.Open.FileName, offset + 93, OldVal - 128)
             End If
 
             OldVal = CByte(DataManager.ReadDataByte(MainForm.Open.FileName, offset + 84))
@@ -218,6 +224,8 @@ Module UsefullOption
                 If Not OldVal \ 128 = 1 Then
                     DataManager.WriteData(MainForm.Open.FileName, offset + 84, OldVal + 128)
                 End If
+            ElseIf OldVal \ 128 = 1 Then
+                DataManager.WriteData(MainForm.Open.FileName, offset + 84, OldVal - 128)
             End If
 
             ' The low seven bits hold the goal celebration number and are kept.
@@ -230,6 +238,8 @@ Module UsefullOption
                 If Not OldVal \ 128 = 1 Then
                     DataManager.WriteData(MainForm.Open.FileName, offset + 103, OldVal + 128)
                 End If
+            ElseIf OldVal \ 128 = 1 Then
+                DataManager.WriteData(MainForm.Open.FileName, offset + 103, OldVal - 128)
             End If
 
             NewVal = CByte(DataManager.ReadDataByte(MainForm.Open.FileName, offset + 101)) Mod 128

@@ -3,8 +3,8 @@ Imports OF_Manager_12.My.MyProject
 
 Public Class ToolsTests
 
-    Private Shared Function Opened(ByVal Tab As TabPage) As OF_Manager_12.MainForm
-        OptionFile.Load(OptionFile.Save(OptionFile.Sample()))
+    Private Shared Function Opened(ByVal Tab As TabPage, Optional ByVal Data() As Byte = Nothing) As OF_Manager_12.MainForm
+        OptionFile.Load(OptionFile.Save(If(Data, OptionFile.Sample())))
         Forms.MainForm.TabControl1.SelectedTab = Tab
         Return Forms.MainForm
     End Function
@@ -44,9 +44,12 @@ Public Class ToolsTests
     Public Sub ReportsWriteThePlayerTheTeamAndTheTeamPlayerLists()
         Ui.Run(Sub()
                    Dim F = Opened(Forms.MainForm.TabPage6)
+                   ' The players list pairs each ID with its own player whatever order the list shows.
+                   F.btn_SortPL.Checked = True
                    Dim Players = OptionFile.NewPath("players.txt")
                    Dim Reply As New Answer(DialogResult.OK, Players)
                    F.btn_CreatePLList.PerformClick()
+                   F.btn_SortPL.Checked = False
                    Assert.Contains(vbNewLine & "8/**/Player 07" & vbNewLine, File.ReadAllText(Players))
 
                    Dim Teams = OptionFile.NewPath("teams.txt")
@@ -54,6 +57,10 @@ Public Class ToolsTests
                    F.btn_CreateTeamList.PerformClick()
                    Assert.Contains(vbNewLine & "120/**/Team 020" & vbNewLine, File.ReadAllText(Teams))
 
+                   ' One team's list with no team chosen does nothing and leaves the exports free.
+                   F.Team_PLUS_PL_USE.SelectedIndex = -1
+                   F.btn_CreateTeam_PLList.PerformClick()
+                   Assert.True(F.GroupBox43.Enabled)
                    Dim Team = OptionFile.NewPath("team.txt")
                    F.Team_PLUS_PL_USE.SelectedIndex = 0
                    Reply = New Answer(DialogResult.OK, Team)
@@ -106,7 +113,10 @@ Public Class ToolsTests
     <Fact>
     Public Sub SpecialSkillsAndStylesAreAppliedToEveryPlayerKeepingCelebrations()
         Ui.Run(Sub()
-                   Dim F = Opened(Forms.MainForm.TabPage6)
+                   ' Player 7 has S01 (bit 128 of +89), which is not ticked and so is removed.
+                   Dim Data = OptionFile.Sample()
+                   Data(OptionFile.PlayerField(7, 89)) = 128 + 60
+                   Dim F = Opened(Forms.MainForm.TabPage6, Data)
                    F.Rbtn_Both.Checked = True
                    F.S13.Checked = True
                    F.S23.Checked = True
@@ -115,6 +125,7 @@ Public Class ToolsTests
                    F.btn_ApplySP.PerformClick()
                    Dim D = OptionFile.WorkingCopy()
                    Assert.Equal({128 + 9, 128 + 5}, {D(OptionFile.PlayerField(7, 102)), D(OptionFile.PlayerField(7, 101))})
+                   Assert.Equal(60, D(OptionFile.PlayerField(7, 89)))
                    Assert.Equal({1, 1, 128}, {D(OptionFile.PlayerField(500, 100)), D(OptionFile.PlayerField(500, 108)), D(OptionFile.PlayerField(500, 102))})
                End Sub)
     End Sub
