@@ -215,9 +215,8 @@ Partial Public Class PlayerInfo_Edit
         Dim StrBuff As New StringBuilder(bytes_Input.Length * 2)
         Dim bbData As Byte
         For Each bbData In bytes_Input
-            ' Hex$ writes no leading zero, so the bytes {&H0A, &HFF} give "AFF", not "0AFF". The
-            ' result is not fixed width and can't be split back into bytes.
-            StrBuff.Append(Hex$(bbData))
+            ' Two digits per byte, leading zero kept: the bytes {&H0A, &HFF} give "0AFF".
+            StrBuff.Append(bbData.ToString("X2"))
         Next
         Return StrBuff.ToString
     End Function
@@ -234,8 +233,10 @@ Partial Public Class PlayerInfo_Edit
     Private Sub PL_Boot_bx_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PL_Boot_bx.SelectedIndexChanged
         ' Item n, counting from 0, loads "Om_Boot  (n+1).png", with two spaces before the bracket.
         ' Image.FromFile throws if the file is missing and keeps the file locked while the image
-        ' is in use.
+        ' is in use, so the picture it replaces is disposed once the new one is shown.
+        Dim OldBoot As Image = img_Boot.Image
         img_Boot.Image = Image.FromFile(App_Path() & "docs\omImageLibrary\Om_Boot  " & "(" & PL_Boot_bx.SelectedIndex + 1 & ")" & ".png")
+        If OldBoot IsNot Nothing Then OldBoot.Dispose()
 
         img_Boot.SizeMode = PictureBoxSizeMode.StretchImage
 
@@ -272,10 +273,9 @@ Partial Public Class PlayerInfo_Edit
     End Sub
 
     Private Sub cmd_ImportPLSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ImportPLSetting.Click
-        Open.ShowDialog()
-        ' Not applies to the comparison, and True And 1 is nonzero, so this only tests that a file
-        ' name is set.
-        If Not Open.FileName = "" And 1 Then
+        ' Nothing is imported unless the dialog returns OK with a file name, so a cancel does not
+        ' import the file chosen before.
+        If Open.ShowDialog() = System.Windows.Forms.DialogResult.OK And Not Open.FileName = "" Then
             PreloaderPlayer_LoadItem.Show()
         End If
 

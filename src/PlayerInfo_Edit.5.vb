@@ -242,7 +242,9 @@ Partial Public Class PlayerInfo_Edit
                 End If
                 '                                                  ' POSITIONS '
                 '                                                  ' ABILITIES '
-                PlayerInfo_Edit.Attack.Text = Mid(ReadData, InStr(ReadData, "[ABILITIES : ATTACK]") + Len("[ABILITIES : ATTACK]"), 2)
+                If InStr(ReadData, "[ABILITIES : ATTACK]") Then
+                    PlayerInfo_Edit.Attack.Text = Mid(ReadData, InStr(ReadData, "[ABILITIES : ATTACK]") + Len("[ABILITIES : ATTACK]"), 2)
+                End If
                 ' Abilities are fixed two-character reads, so values run from 0 to 99. A one-digit
                 ' value brings its CR along, which the number ignores as white space.
                 If InStr(ReadData, "[ABILITIES : DEFENCE]") Then
