@@ -1471,8 +1471,9 @@ Module DataManager
         ''' <summary>
         ''' Bit 32 of the 16-bit value picks the box index. Values below 32789 are raised by 32789
         ''' for the test only, which shifts their low six bits, and are written back without it.
-        ''' Stored 16 becomes 32805, whose remainder by 64 is 37 (index 0). Stored 48 gives a remainder of 5 (index 1). Values above 32789 are
-        ''' tested as they are: remainder 24 is index 0 and remainder 56 is index 1.
+        ''' Stored 16 becomes 32805, whose remainder by 64 is 37 (index 0). Stored 48 gives a
+        ''' remainder of 5 (index 1). Values above 32789 are tested as they are: remainder 24 is
+        ''' index 0 and remainder 56 is index 1.
         ''' </summary>
         Public Shared Function ScerlaColor(ByVal offset As String, ByVal ScerlaBox As ComboBox, ByVal Write As Boolean)
             Dim Value As UInt16 = ReadDataUInt16(MainForm.Open.FileName, offset)
