@@ -1152,12 +1152,12 @@ Partial Class MainForm
         Me.TabControl1.SelectedIndex = 0
         Me.TabControl1.Size = New System.Drawing.Size(1000, 582)
         Me.TabControl1.TabIndex = 3
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
+        InitializePlayersTab()
+        InitializeTransferAndTeamTabs()
+        InitializeKitsTab()
+        InitializeToolsTab()
+        InitializeLeaguesAndStadiumsTab()
+        InitializeFormLayout()
 
     End Sub
 

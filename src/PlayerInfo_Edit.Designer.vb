@@ -370,14 +370,14 @@ Partial Class PlayerInfo_Edit
         '
         Me.Commentry.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Commentry.FormattingEnabled = True
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeCommentaryItems()
+        InitializeGeneralAndAbilities()
+        InitializeSkillsStylesAndLooks()
+        InitializeButtonsAndForm()
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeCommentaryItems()
         Me.Commentry.Items.AddRange(New Object() {"Commentary 01", "Commentary 02", "Commentary 03", "Commentary 04", "Commentary 05", "Commentary 06", "Commentary 07", "Commentary 08", "Commentary 09", "Free Commentary"})
     End Sub
 

@@ -76,7 +76,7 @@ Partial Class MainForm
 
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeToolsTab()
         '
         'TabPage6
         '

@@ -77,7 +77,7 @@ Partial Class MainForm
     Friend WithEvents Label39 As System.Windows.Forms.Label
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeLeaguesAndStadiumsTab()
         '
         'TabPage7
         '

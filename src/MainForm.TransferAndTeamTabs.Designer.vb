@@ -82,7 +82,7 @@ Partial Class MainForm
 
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeTransferAndTeamTabs()
         '
         'TabPage2
         '

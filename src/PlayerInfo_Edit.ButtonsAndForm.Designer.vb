@@ -75,7 +75,7 @@ Partial Class PlayerInfo_Edit
     Friend WithEvents S12 As System.Windows.Forms.CheckBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeButtonsAndForm()
         Me.CommentryID.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "0"})
         Me.CommentryID.Location = New System.Drawing.Point(1166, 10)
         Me.CommentryID.Name = "CommentryID"

@@ -65,7 +65,7 @@ Partial Class MainForm
     Friend WithEvents lst_Team2Number As System.Windows.Forms.ListBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeFormLayout()
         '
         'MainForm
         '

@@ -62,7 +62,7 @@ Partial Class MainForm
 
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeKitsTab()
         '
         'TabPage5
         '

@@ -5,7 +5,7 @@ Partial Class PlayerInfo_Edit
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeSkillsStylesAndLooks()
         Me.S14.UseVisualStyleBackColor = True
         '
         'S13

@@ -80,7 +80,7 @@ Partial Class MainForm
     Friend WithEvents Label50 As System.Windows.Forms.Label
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializePlayersTab()
         '
         'TabPage1
         '
