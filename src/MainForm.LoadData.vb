@@ -7,8 +7,7 @@ Partial Public Class MainForm
 
     Protected SingleP As Byte()
     Public Shared complete_OF As Byte()
-    Private PlayerName1 As String
-    Private [OF] As Byte()
+    Private PlayerName As String
     Private Shared _playersCount As Integer = 8011
     Public Shared _playersSIZE As Integer = 228
     Public Shared _playersStartOFFSET As Integer = 1036
@@ -28,7 +27,7 @@ Partial Public Class MainForm
 
         ' Each team record is 1460 bytes from 4388288. Team 2 starts at 4388288 + 2 * 1460 =
         ' 4391208, and its ID is at +1444 = 4392652.
-        Dim f1 As Integer = 1460
+        Dim TeamRecordSize As Integer = 1460
         Dim StartTeam As Integer = 4388288
 
         Me.Team_PLUS_PL_USE.Items.Clear()
@@ -43,7 +42,6 @@ Partial Public Class MainForm
         Me.LeagueList.Items.Clear()
         'OK Read league name And put in list box
         Dim league_name_arr As String() = New String(20) {}
-        Dim year As String() = New String(50) {}
         Me.StadiumLists.Items.Clear()
 
         ' A shown list redraws on every Add unless its update is deferred.
@@ -55,21 +53,21 @@ Partial Public Class MainForm
 
             Proc_Find(I)
 
-            Me.SinglePlayer = New Byte(Me._playersSIZE - 1) {}
-            System.Buffer.BlockCopy(complete_OF, Me._playersStartOFFSET + I * Me._playersSIZE, Me.SinglePlayer, 0, Me._playersSIZE)
+            Me.SinglePlayer = New Byte(_playersSIZE - 1) {}
+            System.Buffer.BlockCopy(complete_OF, _playersStartOFFSET + I * _playersSIZE, Me.SinglePlayer, 0, _playersSIZE)
 
             ' The name is the 46 bytes at record offset 50, cut at the first NUL. An all-NUL field
             ' gives "" and the placeholder below.
-            Me.PlayerName1 = System.Text.Encoding.UTF8.GetString(Me.SinglePlayer, 50, 46).Split(New Char() {ControlChars.NullChar})(0)
-            If Me.PlayerName1 = "" Then
+            Me.PlayerName = System.Text.Encoding.UTF8.GetString(Me.SinglePlayer, 50, 46).Split(New Char() {ControlChars.NullChar})(0)
+            If Me.PlayerName = "" Then
 
                 Me.PlayerList.Items.Add("<unnamed_ " & I.ToString("0000") & ">")
                 lstPlayer_Temp.Items.Add("<unnamed_ " & I.ToString("0000") & ">")
 
             Else
-                Me.PlayerList.Items.Add(Me.PlayerName1.ToString)
+                Me.PlayerList.Items.Add(Me.PlayerName)
 
-                lstPlayer_Temp.Items.Add(Me.PlayerName1.ToString())
+                lstPlayer_Temp.Items.Add(Me.PlayerName)
 
             End If
 
@@ -77,9 +75,8 @@ Partial Public Class MainForm
             ' reader must be closed before the next File.Open on the same path or that call
             ' throws.
             Dim binary_reader_Player_ID As New BinaryReader(File.Open(Me.Open.FileName, FileMode.Open))
-            ' Player IDs use their own 228-byte stride, apart from _playersSIZE. For example,
-            ' player 3's ID is at 1036 + 3 * 228 = 1720.
-            binary_reader_Player_ID.BaseStream.Seek(1036 + (I * 228), SeekOrigin.Begin)
+            ' The ID is the record's first four bytes: player 3's is at 1036 + 3 * 228 = 1720.
+            binary_reader_Player_ID.BaseStream.Seek(_playersStartOFFSET + I * _playersSIZE, SeekOrigin.Begin)
             ' Read as signed here but unsigned in LoadPlayerName, so an ID with the top bit set
             ' shows as negative in this list.
             Dim PlayerID As String = binary_reader_Player_ID.ReadInt32
@@ -88,18 +85,15 @@ Partial Public Class MainForm
             binary_reader_Player_ID.Close()
 
             If I < 348 Then
-                Dim teamname As String = System.Text.Encoding.UTF8.GetString(complete_OF, StartTeam + I * f1, 70).Split(New Char() {ControlChars.NullChar})(0)
+                Dim teamname As String = System.Text.Encoding.UTF8.GetString(complete_OF, StartTeam + I * TeamRecordSize, 70).Split(New Char() {ControlChars.NullChar})(0)
                 'TeamName
 
                 Me.TeamList.Items.Add(teamname)
                 Me.ComboBox2.Items.Add(teamname)
                 Me.Team_PLUS_PL_USE.Items.Add(teamname)
-                ' This holds the team record's start offset as text. It is turned back into a
-                ' number for the seek below.
-                Dim string_I_So_checked As String = CStr((I * 1460) + 4388288)
 
                 Dim binary_reader_TeamID As New BinaryReader(File.Open(Me.Open.FileName, FileMode.Open))
-                binary_reader_TeamID.BaseStream.Seek((CDbl(string_I_So_checked) + 1444), SeekOrigin.Begin)
+                binary_reader_TeamID.BaseStream.Seek(StartTeam + I * TeamRecordSize + 1444, SeekOrigin.Begin)
                 Me.TeamIDDataList.Items.Add(binary_reader_TeamID.ReadUInt16)
 
                 binary_reader_TeamID.Close()
@@ -193,23 +187,23 @@ Partial Public Class MainForm
             Me.PlayerList.Items.Add(I)
             lstPlayer_Temp.Items.Add(I)
 
-            Me.SinglePlayer = New Byte(Me._playersSIZE - 1) {}
-            System.Buffer.BlockCopy(complete_OF, Me._playersStartOFFSET + I * Me._playersSIZE, Me.SinglePlayer, 0, Me._playersSIZE)
+            Me.SinglePlayer = New Byte(_playersSIZE - 1) {}
+            System.Buffer.BlockCopy(complete_OF, _playersStartOFFSET + I * _playersSIZE, Me.SinglePlayer, 0, _playersSIZE)
 
-            Me.PlayerName1 = System.Text.Encoding.UTF8.GetString(Me.SinglePlayer, 50, 46).Split(New Char() {ControlChars.NullChar})(0)
-            If Me.PlayerName1 = "" Then
+            Me.PlayerName = System.Text.Encoding.UTF8.GetString(Me.SinglePlayer, 50, 46).Split(New Char() {ControlChars.NullChar})(0)
+            If Me.PlayerName = "" Then
 
                 Me.PlayerList.Items(I) = "<unnamed_ " & I.ToString("0000") & ">"
 
             Else
-                Me.PlayerList.Items(I) = Me.PlayerName1.ToString
+                Me.PlayerList.Items(I) = Me.PlayerName
 
-                lstPlayer_Temp.Items(I) = Me.PlayerName1.ToString()
+                lstPlayer_Temp.Items(I) = Me.PlayerName
 
             End If
 
             Dim binary_reader_Player_ID As New BinaryReader(File.Open(Me.Open.FileName, FileMode.Open))
-            binary_reader_Player_ID.BaseStream.Seek(1036 + (I * 228), SeekOrigin.Begin)
+            binary_reader_Player_ID.BaseStream.Seek(_playersStartOFFSET + I * _playersSIZE, SeekOrigin.Begin)
             Me.lst_PlayerID.Items.Add(binary_reader_Player_ID.ReadUInt32)
 
             binary_reader_Player_ID.Close()
@@ -221,7 +215,7 @@ Partial Public Class MainForm
 
     Public Sub LoadTeamName(ByVal TeamListView As ListBox)
 
-        Dim f1 As Integer = 1460
+        Dim TeamRecordSize As Integer = 1460
         Dim StartTeam As Integer = 4388288
 
         Me.ComboBox2.Items.Clear()
@@ -234,15 +228,14 @@ Partial Public Class MainForm
 
         ' Always reads exactly 348 team records, whatever the player count.
         For I As Integer = 0 To 347
-            Dim teamname As String = System.Text.Encoding.UTF8.GetString(complete_OF, StartTeam + I * f1, 70).Split(New Char() {ControlChars.NullChar})(0)
+            Dim teamname As String = System.Text.Encoding.UTF8.GetString(complete_OF, StartTeam + I * TeamRecordSize, 70).Split(New Char() {ControlChars.NullChar})(0)
             'TeamName
 
             TeamListView.Items.Add(teamname)
             Me.ComboBox2.Items.Add(teamname)
-            Dim string_I_So_checked As String = CStr((I * 1460) + 4388288)
 
             Dim binary_reader_TeamID As New BinaryReader(File.Open(Me.Open.FileName, FileMode.Open))
-            binary_reader_TeamID.BaseStream.Seek((CDbl(string_I_So_checked) + 1444), SeekOrigin.Begin)
+            binary_reader_TeamID.BaseStream.Seek(StartTeam + I * TeamRecordSize + 1444, SeekOrigin.Begin)
             Me.TeamIDDataList.Items.Add(binary_reader_TeamID.ReadUInt16)
 
             binary_reader_TeamID.Close()

@@ -22,48 +22,46 @@ Partial Public Class MainForm
         PB.Value = 0
         lblLoadingInfo.Visible = True
         Dim br As BinaryReader
-        Dim Data As String
-        Dim chk_val() As Byte
+        Dim RecordOffset As String
         ' Each team record is 1460 bytes long, and the records start at byte 4388288, indexed by
-        ' TeamList's selection. For example, index 2 gives 2 * 1460 + 4388288 = 4391208. Data
-        ' holds this offset as text, and adding a number to it further down converts it back to a
-        ' number.
-        Data = Val(TeamList.SelectedIndex) * 1460 + 4388288
+        ' TeamList's selection. For example, index 2 gives 2 * 1460 + 4388288 = 4391208.
+        ' RecordOffset holds this offset as text, and adding a number to it further down converts
+        ' it back to a number.
+        RecordOffset = SearchManager.TeamOffset(TeamList.SelectedIndex)
         PB.Value = PB.Value + 2
         'load team ShortName
-        DataManager.TeamInfo.ShortName(Data + 1440, txtShortName, False)
+        DataManager.TeamInfo.ShortName(RecordOffset + 1440, txtShortName, False)
         PB.Value = PB.Value + 2
-        Dim chk_val2(19) As String
-        chk_val = File.ReadAllBytes(Open.FileName)
+        Dim TeamNames(19) As String
         PB.Value = PB.Value + 2
         'load team Name
         For A As Integer = 0 To 19
             ' The twenty names are 72-byte slots placed back to back from the start of the record.
             ' Slot 19 begins at 19 * 72 = 1368 and ends at 1440, which is where the short name
             ' read above begins.
-            chk_val2(A) = DataManager.TeamInfo.Name(Data + A * 72, chk_val2(A), False)
+            TeamNames(A) = DataManager.TeamInfo.Name(RecordOffset + A * 72, TeamNames(A), False)
         Next
         PB.Value = PB.Value + 2
-        txtEnglish.Text = chk_val2(0)
-        txtFrench.Text = chk_val2(1)
-        txtGerman.Text = chk_val2(2)
-        txtItalian.Text = chk_val2(3)
-        txtSpanish.Text = chk_val2(4)
-        txtJapanese.Text = chk_val2(5)
-        txtKorean.Text = chk_val2(6)
-        txtChinese.Text = chk_val2(7)
-        txtEnUsa.Text = chk_val2(8)
-        txtPolish.Text = chk_val2(9)
-        txtPortoguse.Text = chk_val2(10)
-        txtSpanMexico.Text = chk_val2(11)
-        txtRussian.Text = chk_val2(12)
-        txtGreek.Text = chk_val2(13)
-        txtSwedish.Text = chk_val2(14)
-        txtDutch.Text = chk_val2(15)
-        txtPortugBrazil.Text = chk_val2(16)
-        txtTurkish.Text = chk_val2(17)
-        UN_1.Text = chk_val2(18)
-        UN_2.Text = chk_val2(19)
+        txtEnglish.Text = TeamNames(0)
+        txtFrench.Text = TeamNames(1)
+        txtGerman.Text = TeamNames(2)
+        txtItalian.Text = TeamNames(3)
+        txtSpanish.Text = TeamNames(4)
+        txtJapanese.Text = TeamNames(5)
+        txtKorean.Text = TeamNames(6)
+        txtChinese.Text = TeamNames(7)
+        txtEnUsa.Text = TeamNames(8)
+        txtPolish.Text = TeamNames(9)
+        txtPortoguse.Text = TeamNames(10)
+        txtSpanMexico.Text = TeamNames(11)
+        txtRussian.Text = TeamNames(12)
+        txtGreek.Text = TeamNames(13)
+        txtSwedish.Text = TeamNames(14)
+        txtDutch.Text = TeamNames(15)
+        txtPortugBrazil.Text = TeamNames(16)
+        txtTurkish.Text = TeamNames(17)
+        UN_1.Text = TeamNames(18)
+        UN_2.Text = TeamNames(19)
         PB.Value = PB.Value + 2
 
         'load Team Data
@@ -71,7 +69,7 @@ Partial Public Class MainForm
         br = New BinaryReader(File.Open(Open.FileName, FileMode.Open))
         ' The Int16 ID sits at +1444, directly after the short name at +1440, so the short name
         ' occupies at most 4 bytes.
-        br.BaseStream.Seek(Data + 1444, SeekOrigin.Begin)
+        br.BaseStream.Seek(RecordOffset + 1444, SeekOrigin.Begin)
         txtTeamIdDecimal.Text = (br.ReadInt16)
         ' Hex is given the text of the decimal ID, which is converted back to a number first.
         txtTeamIdHexCode.Text = Hex(txtTeamIdDecimal.Text)
@@ -96,7 +94,7 @@ Partial Public Class MainForm
         End If
         PB.Value = PB.Value + 2
         'load team index
-        Data = SearchManager.TeamOffset(TeamList.SelectedIndex)
+        RecordOffset = SearchManager.TeamOffset(TeamList.SelectedIndex)
         PB.Value = PB.Value + 2
         txtTeamIndex.Text = TeamList.SelectedIndex
         PB.Value = PB.Value + 2

@@ -10,20 +10,20 @@ Partial Public Class MainForm
         ' Team records are 1460 bytes apart from a base of 4388288. For example, index 2 gives 2 *
         ' 1460 + 4388288 = 4391208. With no selection, SelectedIndex is -1, which gives 4386828.
         ' The value is kept as a String, and VB turns it back into a number when 1440 is added.
-        Dim TeamOffsetZ As String = Val(Me.TeamList.SelectedIndex) * 1460 + 4388288
+        Dim RecordOffset As String = SearchManager.TeamOffset(Me.TeamList.SelectedIndex)
         ' The steps add up to 2+2+2+2+12+12+12+6 = 50. PB.Maximum must be at least 50, or setting
         ' Value throws ArgumentOutOfRangeException.
         PB.Value = 0
         PB.Value += 2
         ' Twenty names of 72 bytes fill 20 * 72 = 1440 bytes, so the short name starts at +1440,
         ' inside the 1460-byte record.
-        DataManager.TeamInfo.ShortName(TeamOffsetZ + 1440, txtShortName, True)
+        DataManager.TeamInfo.ShortName(RecordOffset + 1440, txtShortName, True)
         PB.Value += 2
-        ' TeamOffsetZ is reassigned here, so the second short-name write and the first write in
+        ' RecordOffset is reassigned here, so the second short-name write and the first write in
         ' each pass of the name loop go to the record found by SearchManager for txtTeamIndex, not
         ' to the TeamList record used above.
-        TeamOffsetZ = SearchManager.TeamOffset(txtTeamIndex.Text)
-        DataManager.TeamInfo.ShortName(TeamOffsetZ + 1440, txtShortName, True)
+        RecordOffset = SearchManager.TeamOffset(txtTeamIndex.Text)
+        DataManager.TeamInfo.ShortName(RecordOffset + 1440, txtShortName, True)
         PB.Value += 2
         ' The order here sets which 72-byte slot each language gets. Inserting or reordering a box
         ' moves every later name to a different slot. The array must hold exactly 20 entries,
@@ -45,7 +45,7 @@ Partial Public Class MainForm
             ' Each pass writes the same name to two records: the SearchManager offset and the
             ' offset worked out from txtTeamIndex. Slot counter sits at +counter * 72, so counter
             ' 19 lands at +1368.
-            DataManager.TeamInfo.Name(TeamOffsetZ + counter * 72, Names(counter), True)
+            DataManager.TeamInfo.Name(RecordOffset + counter * 72, Names(counter), True)
             DataManager.TeamInfo.Name(Index + counter * 72, Names(counter), True)
             counter += 1
         Loop

@@ -1,4 +1,3 @@
-Imports OF_Manager_12.LoadingData
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 #Region "List Player/Team"
@@ -89,11 +88,10 @@ Partial Public Class MainForm
     Private Sub TeamListSorted_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TeamListSorted.SelectedIndexChanged
         'Short Selected Team!
         '=================================================================================
-        Dim TeamID As Integer
+        Dim TeamCount As Integer
         Dim i, length As Int32
-        ' TeamID holds the item count here, not an ID.
-        TeamID = TeamList.Items.Count
-        length = TeamID - 1
+        TeamCount = TeamList.Items.Count
+        length = TeamCount - 1
         For i = 0 To length 'Short Team Loading Data!!
             If UCase(TeamList.Items.Item(i)) = UCase(TeamListSorted.SelectedItem) Then
                 TeamList.SelectedIndex = i

@@ -72,16 +72,16 @@ Partial Public Class MainForm
                     If UCase(Trim(TeamListSorted.SelectedItem.ToString)) = UCase(Trim(TeamList.Items(y).ToString)) Then
                         ' Record address is index times 1460 plus 4388288, and the ID is read 1444
                         ' bytes further in. For example, y = 2 gives 4388288 + 2920 = 4391208, and
-                        ' the Int16 is read at 4392652. Teamx is a String, so the numeric addition
+                        ' the Int16 is read at 4392652. Team is a String, so the numeric addition
                         ' in the Seek relies on implicit conversion.
-                        Dim Teamx As String = (Val(y) * 1460) + 4388288
+                        Dim Team As String = SearchManager.TeamOffset(y)
                         ' File.Open with only a mode opens read/write with no sharing, so the data
                         ' file must not be held open anywhere else. The file is opened and closed
                         ' again for each match.
-                        Dim You As New BinaryReader(File.Open(Open.FileName, FileMode.Open))
-                        You.BaseStream.Seek(Teamx + 1444, SeekOrigin.Begin)
-                        DataS = DataS & vbNewLine & You.ReadInt16 & "/**/" & (TeamListSorted.SelectedItem.ToString)
-                        You.Close()
+                        Dim Reader As New BinaryReader(File.Open(Open.FileName, FileMode.Open))
+                        Reader.BaseStream.Seek(Team + 1444, SeekOrigin.Begin)
+                        DataS = DataS & vbNewLine & Reader.ReadInt16 & "/**/" & (TeamListSorted.SelectedItem.ToString)
+                        Reader.Close()
                     End If
                 Next
             Next
@@ -127,17 +127,17 @@ Partial Public Class MainForm
                 Next
                 Dim Team As String
                 Team = SearchManager.TeamOffset(ID)
-                Dim You As New BinaryReader(File.Open(Open.FileName, FileMode.Open))
+                Dim Reader As New BinaryReader(File.Open(Open.FileName, FileMode.Open))
                 ' The same +1444 position as the team list export is used to read the team ID from
                 ' the team record.
-                You.BaseStream.Seek(Team + 1444, SeekOrigin.Begin)
-                Dim teamwa As Short = You.ReadInt16
-                You.Close()
-                DataS = DataS & vbNewLine & "Start : [" & teamwa & "/**/" & Team_PLUS_PL_USE.SelectedItem.ToString & "]"
+                Reader.BaseStream.Seek(Team + 1444, SeekOrigin.Begin)
+                Dim TeamId As Short = Reader.ReadInt16
+                Reader.Close()
+                DataS = DataS & vbNewLine & "Start : [" & TeamId & "/**/" & Team_PLUS_PL_USE.SelectedItem.ToString & "]"
                 For i = 0 To ListTeam1.Items.Count - 1
                     DataS = DataS & vbNewLine & ListTeam1.Items(i).ToString
                 Next
-                DataS = DataS & vbNewLine & "Finish : [" & teamwa & "/**/" & Team_PLUS_PL_USE.SelectedItem.ToString & "]"
+                DataS = DataS & vbNewLine & "Finish : [" & TeamId & "/**/" & Team_PLUS_PL_USE.SelectedItem.ToString & "]"
                 SaveUseTeam_Player.FileName = ""
                 SaveUseTeam_Player.ShowDialog()
                 If SaveUseTeam_Player.FileName <> "" Then
@@ -163,16 +163,16 @@ Partial Public Class MainForm
                         If UCase(Trim(TeamA_Box.SelectedItem.ToString)) = UCase(Trim(TeamList.Items(y).ToString)) Then
                             Dim Team As String
                             Team = SearchManager.TeamOffset(y)
-                            Dim You As New BinaryReader(File.Open(Open.FileName, FileMode.Open))
-                            You.BaseStream.Seek(Team + 1444, SeekOrigin.Begin)
-                            Dim teamwa As Short = You.ReadInt16
-                            You.Close()
-                            DataS = DataS & vbNewLine & "Start : [" & teamwa & "/**/" & TeamA_Box.SelectedItem.ToString & "]"
+                            Dim Reader As New BinaryReader(File.Open(Open.FileName, FileMode.Open))
+                            Reader.BaseStream.Seek(Team + 1444, SeekOrigin.Begin)
+                            Dim TeamId As Short = Reader.ReadInt16
+                            Reader.Close()
+                            DataS = DataS & vbNewLine & "Start : [" & TeamId & "/**/" & TeamA_Box.SelectedItem.ToString & "]"
                             ' i1 is used so the outer loop's i is left untouched.
                             For i1 = 0 To ListTeam1.Items.Count - 1
                                 DataS = DataS & vbNewLine & ListTeam1.Items(i1).ToString
                             Next
-                            DataS = DataS & vbNewLine & "Finish : [" & teamwa & "/**/" & TeamA_Box.SelectedItem.ToString & "]"
+                            DataS = DataS & vbNewLine & "Finish : [" & TeamId & "/**/" & TeamA_Box.SelectedItem.ToString & "]"
                         End If
                     Next
                 Next
@@ -552,9 +552,6 @@ Partial Public Class MainForm
             KitTextureID.Items.Add(i & " - " & i + 1 & " - Dt0f.img")
         Next
         KitTextureID.Text = "No"
-        Dim TeamOFF As String = ""
-
-        TeamOFF = SearchManager.TeamOffset(TeamList.SelectedIndex)
         Dim NOU As Boolean = False
         For i = 0 To TeamA_Box.Items.Count - 1 Step 1
             Dim H As String = DataManager.ReadDataInt16(Open.FileName, DataManager.TeamInfo.GetTeamKitOffset(i) + 2)
@@ -656,15 +653,15 @@ Partial Public Class MainForm
     ''' then the size of TeamIDDataList.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim Abc As Integer = 0
+        Dim Matches As Integer = 0
         For i = 0 To TeamList.Items.Count - 1
             For ii = 0 To TeamIDDataList.Items.Count - 1
                 If (TeamList.Items(i).ToString = TeamIDDataList.Items(ii).ToString) Then
-                    Abc = Abc + 1
+                    Matches = Matches + 1
                 End If
             Next
         Next
-        MsgBox(Abc)
+        MsgBox(Matches)
         MsgBox(TeamIDDataList.Items.Count)
     End Sub
 

@@ -71,16 +71,16 @@ Partial Public Class MainForm
 
                 ' The name is the 46 bytes starting at byte 50 of the record, read as UTF-8 and
                 ' cut at the first NUL, so unused trailing bytes never show.
-                PlayerName1 = (New System.Text.UTF8Encoding().GetString(SinglePlayer, 50, 46)).Split(Chr(0))(0)
+                PlayerName = (New System.Text.UTF8Encoding().GetString(SinglePlayer, 50, 46)).Split(Chr(0))(0)
 
-                If PlayerName1 = "" Then
+                If PlayerName = "" Then
                     ' An empty name shows as a padded index in both lists, so player 7 reads
                     ' "<unnamed_ 0007>".
                     PlayerList.Items(i) = "<unnamed_ " & (i.ToString("0000")) & ">"
                     lstPlayer_Temp.Items(i) = PlayerList.Items(i)
                 Else
-                    PlayerList.Items(i) = PlayerName1.ToString
-                    lstPlayer_Temp.Items(i) = PlayerName1.ToString
+                    PlayerList.Items(i) = PlayerName
+                    lstPlayer_Temp.Items(i) = PlayerName
                 End If
             Next
             PlayerList.EndUpdate()
