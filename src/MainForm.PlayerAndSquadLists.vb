@@ -11,61 +11,52 @@ Partial Public Class MainForm
     Public Shared Function Face_Hair_Kit_ExportID()
         MainForm.PB.Value = 0
         Dim b As Boolean
-        Dim k As Integer = 0
-        Dim n As Integer = 0
-        Dim m As String
-        Dim nm As Byte
-        Dim cm As Byte
-        Dim l As Short
-        Dim r As Short
-        Dim Face As Integer
-        Dim AI As Integer = MainForm.PlayerList.Items.Count - 1
-        For Face = n To AI
-            m = SearchManager.Find_PlayerOffset(Face)
+        Dim Offset As String
+        Dim AgeByte As Byte
+        Dim HairFlag As Byte
+        Dim FaceId As Short
+        Dim HairId As Short
+        Dim Player As Integer
+        For Player = 0 To MainForm.PlayerList.Items.Count - 1
+            Offset = SearchManager.Find_PlayerOffset(Player)
             ' The progress bar value is the player index scaled down, e.g. player 3204 gives 20.
             ' The Double is rounded on assignment to the Integer property.
-            MainForm.PB.Value = Face / 160.22
-            ' m holds the offset as text. With a numeric operand, VB's + converts the string to a
-            ' number, so these reads add the field offset rather than concatenating.
-            l = DataManager.ReadDataInt16(MainForm.Open.FileName, m + &H78)
-            r = DataManager.ReadDataInt16(MainForm.Open.FileName, m + &H76)
-            nm = DataManager.ReadDataByte(MainForm.Open.FileName, m + &HA8)
-            cm = DataManager.ReadDataByte(MainForm.Open.FileName, m + &H76 - 1)
-            Dim k1 As Integer = 15
+            MainForm.PB.Value = Player / 160.22
+            ' Offset holds the offset as text. With a numeric operand, VB's + converts the string to
+            ' a number, so these reads add the field offset rather than concatenating.
+            FaceId = DataManager.ReadDataInt16(MainForm.Open.FileName, Offset + &H78)
+            HairId = DataManager.ReadDataInt16(MainForm.Open.FileName, Offset + &H76)
+            AgeByte = DataManager.ReadDataByte(MainForm.Open.FileName, Offset + &HA8)
+            HairFlag = DataManager.ReadDataByte(MainForm.Open.FileName, Offset + &H76 - 1)
             ' The face id is only used when the byte at +&HA8 is above 15 and the id lies in
             ' 1..1700. Id 0 and out-of-range ids leave the list untouched.
-            If nm <= k1 Then
+            If AgeByte <= 15 Then
                 b = False
             Else
-                Dim k2 As Integer = 1
-                Dim k3 As Integer = 1700
-                If (l < k2) Or (l > k3) Then
+                If (FaceId < 1) Or (FaceId > 1700) Then
                     b = False
                 Else
-                    ' SelectedIndex = l needs at least l + 1 items in the list. An id past the end
-                    ' throws here, and this loop has no error handler.
-                    MainForm.FaceID_Temp_Manager.SelectedIndex = l
-                    Dim Face_Text = MainForm.FaceID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.PlayerList.Items.Item(Face).ToString & "]"
-                    MainForm.FaceID_Temp_Manager.Items.RemoveAt(l)
-                    MainForm.FaceID_Temp_Manager.Items.Insert(l, Face_Text)
+                    ' SelectedIndex = FaceId needs at least FaceId + 1 items in the list. An id past
+                    ' the end throws here, and this loop has no error handler.
+                    MainForm.FaceID_Temp_Manager.SelectedIndex = FaceId
+                    Dim Face_Text = MainForm.FaceID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.PlayerList.Items.Item(Player).ToString & "]"
+                    MainForm.FaceID_Temp_Manager.Items.RemoveAt(FaceId)
+                    MainForm.FaceID_Temp_Manager.Items.Insert(FaceId, Face_Text)
                 End If
             End If
-            Dim k01 As Integer = 15
             ' The hair test mirrors the face test, but it uses the byte just before the hair id
             ' (+&H75) as its gate.
-            If cm <= k01 Then
+            If HairFlag <= 15 Then
                 b = False
             Else
-                Dim k02 As Integer = 1
-                Dim k04 As Integer = 1700
-                If (r < k02) Or (r > k04) Then
+                If (HairId < 1) Or (HairId > 1700) Then
                     b = False
 
                 Else
-                    MainForm.HairID_Temp_Manager.SelectedIndex = r
-                    Dim Hair_Text = MainForm.HairID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.PlayerList.Items.Item(Face).ToString & "]"
-                    MainForm.HairID_Temp_Manager.Items.RemoveAt(r)
-                    MainForm.HairID_Temp_Manager.Items.Insert(r, Hair_Text)
+                    MainForm.HairID_Temp_Manager.SelectedIndex = HairId
+                    Dim Hair_Text = MainForm.HairID_Temp_Manager.SelectedItem.ToString & "[" & MainForm.PlayerList.Items.Item(Player).ToString & "]"
+                    MainForm.HairID_Temp_Manager.Items.RemoveAt(HairId)
+                    MainForm.HairID_Temp_Manager.Items.Insert(HairId, Hair_Text)
                 End If
             End If
         Next
@@ -74,8 +65,7 @@ Partial Public Class MainForm
         ' From here to the end, any runtime error moves on to the next statement. This covers bar
         ' overflow, bad kit offsets and out-of-range list indices.
         On Error Resume Next
-        Dim AI2 As Integer = MainForm.TeamA_Box.Items.Count - 1
-        For Kit = 0 To AI2
+        For Kit = 0 To MainForm.TeamA_Box.Items.Count - 1
             ' The progress bar accumulates, so each team adds more than the last. Team 96 alone
             ' adds about 9.9.
             MainForm.PB.Value = MainForm.PB.Value + (Kit / 9.66)
@@ -108,10 +98,7 @@ Partial Public Class MainForm
     ''' duplicate names the last one is selected.
     ''' </summary>
     Private Sub TeamTreeView_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TeamTreeView.AfterSelect
-        Dim k As Integer = TeamListSorted.Items.Count
-        Dim k1 As Integer = 0
-        Dim k2 As Integer = k - 1
-        For i = k1 To k2
+        For i = 0 To TeamListSorted.Items.Count - 1
             If UCase(TeamListSorted.Items.Item(i)) = UCase(TeamTreeView.SelectedNode.Text) Then
                 TeamListSorted.SelectedIndex = i
             End If
@@ -164,27 +151,19 @@ Partial Public Class MainForm
     ''' was.
     ''' </summary>
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
-        Dim IGot As Boolean
-        Dim k As Integer
-        Dim k1 As Integer
-        Dim k2 As Integer
+        Dim Found As Boolean
         Dim i As Integer
         Search_temp.Items.Clear()
-        k = PlayerList.Items.Count
-        k1 = 0
-        k2 = k - 1
-        For i = k1 To k2
+        For i = 0 To PlayerList.Items.Count - 1
             If UCase(PlayerList.Items.Item(i)) = UCase(txtFindPlayer.Text) Then
                 Search_temp.Items.Add(PlayerList.Items.Item(i).ToString)
                 Need_Find.Text = "Yes"
-                IGot = True
+                Found = True
             End If
         Next
-        If IGot = True Then
+        If Found = True Then
             PlayerList.Items.Clear()
-            Dim k11 As Integer = 0
-            Dim k22 As Integer = Search_temp.Items.Count - 1
-            For i1 = k11 To k22
+            For i1 = 0 To Search_temp.Items.Count - 1
                 PlayerList.Items.Add(Search_temp.Items.Item(i1).ToString)
             Next
         End If
@@ -203,10 +182,8 @@ Partial Public Class MainForm
             Need_Find.Text = "No"
             PlayerList.Sorted = False
             PlayerList.Items.Clear()
-            Dim k1 As Integer = 0
-            Dim k2 As Integer = lstPlayer_Temp.Items.Count - 1
             PlayerList.BeginUpdate()
-            For i1 = k1 To k2
+            For i1 = 0 To lstPlayer_Temp.Items.Count - 1
                 PlayerList.Items.Add(lstPlayer_Temp.Items.Item(i1).ToString)
             Next
             PlayerList.EndUpdate()
@@ -219,21 +196,14 @@ Partial Public Class MainForm
     ''' stays selected.
     ''' </summary>
     Private Sub cmdSearchTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearchTeam.Click
-        Dim k As Integer = TeamList.Items.Count
         If Chk_DirectTeamSearch.Checked = True Then
-            Dim k1 As Integer = 0
-            Dim k2 As Integer = k - 1
-
-            For i1 = k1 To k2
+            For i1 = 0 To TeamList.Items.Count - 1
                 If UCase(TeamList.Items.Item(i1)) = UCase(txtTeamFind.Text) Then
                     TeamList.SelectedIndex = i1
                 End If
             Next
         Else
-            Dim k1 As Integer = 0
-            Dim k2 As Integer = k - 1
-
-            For i1 = k1 To k2
+            For i1 = 0 To TeamList.Items.Count - 1
                 If InStr(UCase(Mid(TeamList.Items.Item(i1), 1, txtTeamFind.Text.Length)), UCase(txtTeamFind.Text)) <> 0 Then
                     TeamList.SelectedIndex = i1
                 End If
@@ -247,10 +217,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub PlayerList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayerList.SelectedIndexChanged
         If Need_Find.Text = "Yes" Then
-            Dim k1 As Integer = 0
-            Dim k2 As Integer = lstPlayer_Temp.Items.Count - 1
-
-            For i = k1 To k2
+            For i = 0 To lstPlayer_Temp.Items.Count - 1
                 ' Text is "" while the selection is cleared (as when the editor renames the entry).
                 If UCase(PlayerList.Text) = UCase(lstPlayer_Temp.Items.Item(i).ToString) Then
                     PlayerData(i)
@@ -263,9 +230,7 @@ Partial Public Class MainForm
     Private Sub PlayerList_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PlayerList.DoubleClick
         If Need_Find.Text = "Yes" Then
             If (PlayerList.SelectedIndex < 0) Or (PlayerList.SelectedIndex > PlayerList.Items.Count) Then Exit Sub
-            Dim k1 As Integer = 0
-            Dim k2 As Integer = lstPlayer_Temp.Items.Count - 1
-            For i = k1 To k2
+            For i = 0 To lstPlayer_Temp.Items.Count - 1
                 If UCase(PlayerList.SelectedItem.ToString) = UCase(lstPlayer_Temp.Items.Item(i).ToString) Then
                     lstPlayer_Temp.SelectedIndex = i
                 End If
@@ -302,10 +267,7 @@ Partial Public Class MainForm
     ''' handler again.
     ''' </summary>
     Private Sub ListTeam1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListTeam1.SelectedIndexChanged
-        Dim k As Integer = lstPlayer_Temp.Items.Count
-        Dim k1 As Integer = 0
-        Dim k2 As Integer = k - 1
-        For i = k1 To k2
+        For i = 0 To lstPlayer_Temp.Items.Count - 1
             If ListTeam1.SelectedItem = Nothing And ListTeam1.Items.Count > 0 Then
                 ListTeam1.SelectedIndex = 0
             End If
@@ -335,10 +297,7 @@ Partial Public Class MainForm
         End If
         ' The flag is set so that the next double-click closes this editor before opening another.
         Player_Edit_Run.Text = "Yes"
-        Dim k As Integer = lstPlayer_Temp.Items.Count
-        Dim k1 As Integer = 0
-        Dim k2 As Integer = k - 1
-        For i = k1 To k2
+        For i = 0 To lstPlayer_Temp.Items.Count - 1
             If ListTeam1.SelectedItem.ToString = lstPlayer_Temp.Items.Item(i).ToString Then
                 lstPlayer_Temp.SelectedIndex = i
             End If
@@ -358,10 +317,7 @@ Partial Public Class MainForm
             PlayerInfo_Edit.Close()
         End If
         Player_Edit_Run.Text = "Yes"
-        Dim k As Integer = lstPlayer_Temp.Items.Count
-        Dim k1 As Integer = 0
-        Dim k2 As Integer = k - 1
-        For i = k1 To k2
+        For i = 0 To lstPlayer_Temp.Items.Count - 1
             ' The player comes from ListTeam1, which the ListView selection handler keeps in step
             ' with ListView_Team1.
             If ListTeam1.SelectedItem.ToString = lstPlayer_Temp.Items.Item(i).ToString Then
@@ -382,10 +338,7 @@ Partial Public Class MainForm
     ''' rules.
     ''' </summary>
     Private Sub ListTeam2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListTeam2.SelectedIndexChanged
-        Dim k As Integer = lstPlayer_Temp.Items.Count
-        Dim k1 As Integer = 0
-        Dim k2 As Integer = k - 1
-        For i = k1 To k2
+        For i = 0 To lstPlayer_Temp.Items.Count - 1
             If ListTeam2.SelectedItem = Nothing And ListTeam2.Items.Count > 0 Then
                 ListTeam2.SelectedIndex = 0
             End If
@@ -410,10 +363,7 @@ Partial Public Class MainForm
             PlayerInfo_Edit.Close()
         End If
         Player_Edit_Run.Text = "Yes"
-        Dim k As Integer = lstPlayer_Temp.Items.Count
-        Dim k1 As Integer = 0
-        Dim k2 As Integer = k - 1
-        For i = k1 To k2
+        For i = 0 To lstPlayer_Temp.Items.Count - 1
             If ListTeam2.SelectedItem.ToString = lstPlayer_Temp.Items.Item(i).ToString Then
                 lstPlayer_Temp.SelectedIndex = i
             End If
