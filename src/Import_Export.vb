@@ -48,9 +48,8 @@ Partial Public Class MainForm
       ' {PL1} or {PL2} prefix differs, so a key added to one block belongs in all three.
       Team_Out += vbCrLf & "/**/GoalKeepers/**/"
       Team_Out += vbCrLf & "{GK}[MODEL]" & MainForm.GK_KitModel_Numer.Value
-      ' Turns the check state into a number: checked gives "True", then True, then 1; unchecked
-      ' gives 0.
-      Team_Out += vbCrLf & "{GK}[NAME]" & Convert.ToDecimal(Convert.ToBoolean(MainForm.GK_Name_OnOff.Checked.ToString))
+      ' Convert.ToDecimal turns the check state into 1 or 0 (CDec would give -1 for True).
+      Team_Out += vbCrLf & "{GK}[NAME]" & Convert.ToDecimal(MainForm.GK_Name_OnOff.Checked)
       Team_Out += vbCrLf & "{GK}[Y]" & MainForm.GK_NameY.Value
       Team_Out += vbCrLf & "{GK}[S]" & MainForm.GK_NameS.Value
       Team_Out += vbCrLf & "{GK}[C]" & MainForm.GK_NameC.Value
@@ -58,7 +57,7 @@ Partial Public Class MainForm
       Team_Out += vbCrLf & "{GK}[KIT STYLE PARAM]" & MainForm.GK_KitStyle_cmb.SelectedItem.ToString
       Team_Out += vbCrLf & "{GK}[BACK NUMBER Y]" & MainForm.GK_BackNumberY.Value
       Team_Out += vbCrLf & "{GK}[BACK NUMBER S]" & MainForm.GK_BackNumberS.Value
-      Team_Out += vbCrLf & "{GK}[FRONT NUMBER ON]" & Convert.ToDecimal(Convert.ToBoolean(MainForm.GK_FrontNumber_OnOff.Checked.ToString()))
+      Team_Out += vbCrLf & "{GK}[FRONT NUMBER ON]" & Convert.ToDecimal(MainForm.GK_FrontNumber_OnOff.Checked)
       Team_Out += vbCrLf & "{GK}[FRONT NUMBER X]" & MainForm.GK_FrontNumberX.Value
       Team_Out += vbCrLf & "{GK}[FRONT NUMBER Y]" & MainForm.GK_FrontNumberY.Value
       Team_Out += vbCrLf & "{GK}[FRONT NUMBER S]" & MainForm.GK_FrontNumberS.Value
@@ -69,7 +68,7 @@ Partial Public Class MainForm
       Team_Out += vbCrLf & "{GK}[SHORT NUMBER S]" & MainForm.GK_ShorNumS.Value
       Team_Out += vbCrLf & "/**/Home/**/"
       Team_Out += vbCrLf & "{PL1}[MODEL]" & MainForm.PL1_KitModel_Numer.Value
-      Team_Out += vbCrLf & "{PL1}[NAME]" & Convert.ToDecimal(Convert.ToBoolean(MainForm.PL1_Name_OnOff.Checked.ToString))
+      Team_Out += vbCrLf & "{PL1}[NAME]" & Convert.ToDecimal(MainForm.PL1_Name_OnOff.Checked)
       Team_Out += vbCrLf & "{PL1}[Y]" & MainForm.PL1_NameY.Value
       Team_Out += vbCrLf & "{PL1}[S]" & MainForm.PL1_NameS.Value
       Team_Out += vbCrLf & "{PL1}[C]" & MainForm.PL1_NameC.Value
@@ -77,9 +76,7 @@ Partial Public Class MainForm
       Team_Out += vbCrLf & "{PL1}[KIT STYLE PARAM]" & MainForm.PL1_KitStyle_cmb.SelectedItem.ToString
       Team_Out += vbCrLf & "{PL1}[BACK NUMBER Y]" & MainForm.PL1_BackNumberY.Value
       Team_Out += vbCrLf & "{PL1}[BACK NUMBER S]" & MainForm.PL1_BackNumberS.Value
-      ' Passes the Boolean directly instead of going through its text. The result is the same 1 or
-      ' 0 as the other on/off lines.
-      Team_Out += vbCrLf & "{PL1}[FRONT NUMBER ON]" & Convert.ToDecimal(Convert.ToBoolean(MainForm.PL1_FrontNumber_OnOff.Checked))
+      Team_Out += vbCrLf & "{PL1}[FRONT NUMBER ON]" & Convert.ToDecimal(MainForm.PL1_FrontNumber_OnOff.Checked)
       Team_Out += vbCrLf & "{PL1}[FRONT NUMBER X]" & MainForm.PL1_FrontNumberX.Value
       Team_Out += vbCrLf & "{PL1}[FRONT NUMBER Y]" & MainForm.PL1_FrontNumberY.Value
       Team_Out += vbCrLf & "{PL1}[FRONT NUMBER S]" & MainForm.PL1_FrontNumberS.Value
@@ -90,7 +87,7 @@ Partial Public Class MainForm
       Team_Out += vbCrLf & "{PL1}[SHORT NUMBER S]" & MainForm.PL1_ShorNumS.Value
       Team_Out += vbCrLf & "/**/Away/**/"
       Team_Out += vbCrLf & "{PL2}[MODEL]" & MainForm.PL2_KitModel_Numer.Value
-      Team_Out += vbCrLf & "{PL2}[NAME]" & Convert.ToDecimal(Convert.ToBoolean(MainForm.PL2_Name_OnOff.Checked.ToString))
+      Team_Out += vbCrLf & "{PL2}[NAME]" & Convert.ToDecimal(MainForm.PL2_Name_OnOff.Checked)
       Team_Out += vbCrLf & "{PL2}[Y]" & MainForm.PL2_NameY.Value
       Team_Out += vbCrLf & "{PL2}[S]" & MainForm.PL2_NameS.Value
       Team_Out += vbCrLf & "{PL2}[C]" & MainForm.PL2_NameC.Value
@@ -98,7 +95,7 @@ Partial Public Class MainForm
       Team_Out += vbCrLf & "{PL2}[KIT STYLE PARAM]" & MainForm.PL2_KitStyle_cmb.SelectedItem.ToString
       Team_Out += vbCrLf & "{PL2}[BACK NUMBER Y]" & MainForm.PL2_BackNumberY.Value
       Team_Out += vbCrLf & "{PL2}[BACK NUMBER S]" & MainForm.PL2_BackNumberS.Value
-      Team_Out += vbCrLf & "{PL2}[FRONT NUMBER ON]" & Convert.ToDecimal(Convert.ToBoolean(MainForm.PL2_FrontNumber_OnOff.Checked))
+      Team_Out += vbCrLf & "{PL2}[FRONT NUMBER ON]" & Convert.ToDecimal(MainForm.PL2_FrontNumber_OnOff.Checked)
       Team_Out += vbCrLf & "{PL2}[FRONT NUMBER X]" & MainForm.PL2_FrontNumberX.Value
       Team_Out += vbCrLf & "{PL2}[FRONT NUMBER Y]" & MainForm.PL2_FrontNumberY.Value
       Team_Out += vbCrLf & "{PL2}[FRONT NUMBER S]" & MainForm.PL2_FrontNumberS.Value
