@@ -259,7 +259,6 @@ Module DataManager
                 WriteData(MainForm.Open.FileName, offset, DR_Register_Drible_DropKick)
             ElseIf Write = False Then
                 Dim RegisterPosition As Byte
-                Dim DribbleCapablity As Byte
                 Dim DropKickCapabilty As Byte
                 Dim temp As Byte
 
@@ -788,13 +787,11 @@ Module DataManager
                 Else
                     AgeValue = ReadDataByte(MainForm.Open.FileName, AgeOffset)
                     If AgeValue > 31 Then
-                        Dim FAce4 As Int16 = FaceValue
-                        WriteData16(MainForm.Open.FileName, offset, FAce4)
+                        WriteData16(MainForm.Open.FileName, offset, FaceValue)
                     Else
                         AgeValue += 32
                         WriteData(MainForm.Open.FileName, AgeOffset, AgeValue)
-                        Dim FAce4 As Int16 = FaceValue
-                        WriteData16(MainForm.Open.FileName, offset, FAce4)
+                        WriteData16(MainForm.Open.FileName, offset, FaceValue)
                     End If
                 End If
             Else
@@ -807,7 +804,7 @@ Module DataManager
                 ElseIf Face < 1 Or Face > 1700 Then
                     Box.SelectedIndex = 0
                 Else
-                    Box.SelectedIndex = Val(Face)
+                    Box.SelectedIndex = Face
 
                 End If
             End If
@@ -828,20 +825,17 @@ Module DataManager
                     If VhairValue > 63 Then
                         VhairValue -= 64
                         WriteData16(MainForm.Open.FileName, offset - 1, VhairValue)
-                        Dim hair4 As Int16 = HairValue
-                        WriteData16(MainForm.Open.FileName, offset, hair4)
+                        WriteData16(MainForm.Open.FileName, offset, HairValue)
                     End If
 
                 Else
                     VhairValue = ReadDataByte(MainForm.Open.FileName, offset - 1)
                     If VhairValue \ 64 = 1 Then
-                        Dim hair4 As Int16 = HairValue
-                        WriteData16(MainForm.Open.FileName, offset, hair4)
+                        WriteData16(MainForm.Open.FileName, offset, HairValue)
                     Else
                         VhairValue += 64
                         WriteData(MainForm.Open.FileName, offset - 1, VhairValue)
-                        Dim hair4 As Int16 = HairValue
-                        WriteData16(MainForm.Open.FileName, offset, hair4)
+                        WriteData16(MainForm.Open.FileName, offset, HairValue)
                     End If
 
                 End If

@@ -3,7 +3,7 @@ Public Class Loader1
     ''' Any close, including a call to Close, is cancelled unless MainForm.lbl_CData shows exactly
     ''' this text.
     ''' </summary>
-    Private Sub UsefullLoader_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Loader1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         If MainForm.lbl_CData.Text = "By ╘╦" & ChrW(&H8E) & "E Data ╦" Then
             e.Cancel = False
         Else

@@ -80,9 +80,6 @@ Partial Public Class MainForm
 
 #End Region
 
-    Partial Public Class TeamImport_Export
-
-    End Class
     Private Sub MainProgress_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainProgress.Tick
         PB.Value += 1
         If PB.Value = 50 Then

@@ -5,10 +5,10 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     Private Sub KitTextureID_SelectedIndexChanged(sender As Object, e As EventArgs) Handles KitTextureID.SelectedIndexChanged
-        Dim first_TKD As Integer
-        Dim second_TKD As Integer
-        Dim first_KitFRST_KIT As Integer
-        Dim second_KitFRST_KIT As Integer
+        Dim Dt0cTexture As Integer
+        Dim Dt0fTexture As Integer
+        Dim FirstKitId As Integer
+        Dim SecondKitId As Integer
 
         KitIDList.Items.Clear()
         ' InStr returns the match position, and any nonzero position counts as True. The list is
@@ -17,39 +17,39 @@ Partial Public Class MainForm
         If InStr(KitTextureID.Text, "Dt0c.img") Then
             ' The first four characters are converted implicitly to Integer. A name shorter than
             ' four characters, or with a non-numeric prefix, throws here.
-            first_TKD = KitTextureID.Text.Substring(0, 4)
+            Dt0cTexture = KitTextureID.Text.Substring(0, 4)
             ' Example: "4900Dt0c.img" gives 4900*2-9658 = 142 and 4900*2-8634 = 1166. The two row
             ' bases are always 1024 apart.
-            first_KitFRST_KIT = (first_TKD * 2) - 9658
-            second_KitFRST_KIT = (first_TKD * 2) - 8634
+            FirstKitId = (Dt0cTexture * 2) - 9658
+            SecondKitId = (Dt0cTexture * 2) - 8634
             ' Indices 1 and 2 are used and index 0 stays empty. Each row shows four consecutive
             ' ids starting at its base, for example 142, 143, 144, 145.
-            Dim FRST_KIT(2) As ListViewItem
-            FRST_KIT(1) = New ListViewItem
-            FRST_KIT(1) = KitIDList.Items.Add(first_KitFRST_KIT)
-            FRST_KIT(1).SubItems.Add(first_KitFRST_KIT + 1)
-            FRST_KIT(1).SubItems.Add(first_KitFRST_KIT + 2)
-            FRST_KIT(1).SubItems.Add(first_KitFRST_KIT + 3)
-            FRST_KIT(2) = KitIDList.Items.Add(second_KitFRST_KIT)
-            FRST_KIT(2).SubItems.Add(second_KitFRST_KIT + 1)
-            FRST_KIT(2).SubItems.Add(second_KitFRST_KIT + 2)
-            FRST_KIT(2).SubItems.Add(second_KitFRST_KIT + 3)
+            Dim KitRow(2) As ListViewItem
+            KitRow(1) = New ListViewItem
+            KitRow(1) = KitIDList.Items.Add(FirstKitId)
+            KitRow(1).SubItems.Add(FirstKitId + 1)
+            KitRow(1).SubItems.Add(FirstKitId + 2)
+            KitRow(1).SubItems.Add(FirstKitId + 3)
+            KitRow(2) = KitIDList.Items.Add(SecondKitId)
+            KitRow(2).SubItems.Add(SecondKitId + 1)
+            KitRow(2).SubItems.Add(SecondKitId + 2)
+            KitRow(2).SubItems.Add(SecondKitId + 3)
         ElseIf InStr(KitTextureID.Text, "Dt0f.img") Then
-            second_TKD = KitTextureID.Text.Substring(0, 4)
+            Dt0fTexture = KitTextureID.Text.Substring(0, 4)
             ' Example: "2000Dt0f.img" gives 2000*2-3836 = 164 and 2000*2-3324 = 676. Here the two
             ' row bases are 512 apart.
-            first_KitFRST_KIT = (second_TKD * 2) - 3836
-            second_KitFRST_KIT = (second_TKD * 2) - 3324
-            Dim FRST_KIT(2) As ListViewItem
-            FRST_KIT(1) = New ListViewItem
-            FRST_KIT(1) = KitIDList.Items.Add(first_KitFRST_KIT)
-            FRST_KIT(1).SubItems.Add(first_KitFRST_KIT + 1)
-            FRST_KIT(1).SubItems.Add(first_KitFRST_KIT + 2)
-            FRST_KIT(1).SubItems.Add(first_KitFRST_KIT + 3)
-            FRST_KIT(2) = KitIDList.Items.Add(second_KitFRST_KIT)
-            FRST_KIT(2).SubItems.Add(second_KitFRST_KIT + 1)
-            FRST_KIT(2).SubItems.Add(second_KitFRST_KIT + 2)
-            FRST_KIT(2).SubItems.Add(second_KitFRST_KIT + 3)
+            FirstKitId = (Dt0fTexture * 2) - 3836
+            SecondKitId = (Dt0fTexture * 2) - 3324
+            Dim KitRow(2) As ListViewItem
+            KitRow(1) = New ListViewItem
+            KitRow(1) = KitIDList.Items.Add(FirstKitId)
+            KitRow(1).SubItems.Add(FirstKitId + 1)
+            KitRow(1).SubItems.Add(FirstKitId + 2)
+            KitRow(1).SubItems.Add(FirstKitId + 3)
+            KitRow(2) = KitIDList.Items.Add(SecondKitId)
+            KitRow(2).SubItems.Add(SecondKitId + 1)
+            KitRow(2).SubItems.Add(SecondKitId + 2)
+            KitRow(2).SubItems.Add(SecondKitId + 3)
         End If
     End Sub
     ''' <summary>

@@ -279,17 +279,17 @@ Partial Public Class MainForm
         On Error Resume Next
         PB.Value = PB.Value + 10
 
-        Dim cleath(20) As String
+        Dim LeagueNames(20) As String
 
-        ' Needs 21 list items. A missing item makes ToString fail, cleath(i) stays Nothing, and
+        ' Needs 21 list items. A missing item makes ToString fail, LeagueNames(i) stays Nothing, and
         ' Nothing <> "" is False, so that slot is left untouched.
         For i = 0 To 20
-            cleath(i) = LeagueList.Items.Item(i).ToString
-            If cleath(i) <> "" Then
+            LeagueNames(i) = LeagueList.Items.Item(i).ToString
+            If LeagueNames(i) <> "" Then
                 ' Each league name is written twice, 76 bytes apart within its 196-byte record.
                 ' For example, i = 1 writes &H4E6CF4 and &H4E6D40.
-                DataManager.League.Name(&H4E6C30 + i * 196, cleath(i), True)
-                DataManager.League.Name(&H4E6C7C + i * 196, cleath(i), True)
+                DataManager.League.Name(&H4E6C30 + i * 196, LeagueNames(i), True)
+                DataManager.League.Name(&H4E6C7C + i * 196, LeagueNames(i), True)
 
             End If
         Next
@@ -400,60 +400,43 @@ Partial Public Class MainForm
         ' Overwrites fixed offsets of the unencrypted temp copy in place. FileMode.Open requires
         ' Edit.bin to exist already. BinaryWriter writes little-endian, so the eight-byte values
         ' from 912 to 1000 fill bytes 912 to 1007 and the Integer fills 1008 to 1011.
-        Dim writewr As New System.IO.BinaryWriter(File.Open(Application.StartupPath & "\docs\omTemp\Edit.bin", FileMode.Open))
-        writewr.BaseStream.Seek(912, SeekOrigin.Begin)
-        Dim tehml As UInt64 = 23132513472556821UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(920, SeekOrigin.Begin)
-        tehml = 30451142042529575UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(928, SeekOrigin.Begin)
-        tehml = 15251214127542059UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(936, SeekOrigin.Begin)
-        tehml = 10466195352322088UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(944, SeekOrigin.Begin)
-        tehml = 33828897597304605UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(952, SeekOrigin.Begin)
-        tehml = 29324962963074855UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(960, SeekOrigin.Begin)
-        tehml = 14125314216242997UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(968, SeekOrigin.Begin)
-        tehml = 15251282842824422UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(976, SeekOrigin.Begin)
-        tehml = 10466195352661751UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(984, SeekOrigin.Begin)
-        tehml = 15532762114371320UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(992, SeekOrigin.Begin)
-        tehml = 15814164076441318UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(992, SeekOrigin.Begin)
-        tehml = 15814164076441318UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(1000, SeekOrigin.Begin)
-        tehml = 16658679201672953UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(1008, SeekOrigin.Begin)
-        Dim DWRD As Integer = &H52EFA
-        writewr.Write(DWRD)
-        Dim DWRD_ As Integer = &H52ED0
-        writewr.BaseStream.Seek(3882576, SeekOrigin.Begin)
-        writewr.Write(DWRD_)
+        Dim Writer As New System.IO.BinaryWriter(File.Open(Application.StartupPath & "\docs\omTemp\Edit.bin", FileMode.Open))
+        Writer.BaseStream.Seek(912, SeekOrigin.Begin)
+        Writer.Write(23132513472556821UL)
+        Writer.BaseStream.Seek(920, SeekOrigin.Begin)
+        Writer.Write(30451142042529575UL)
+        Writer.BaseStream.Seek(928, SeekOrigin.Begin)
+        Writer.Write(15251214127542059UL)
+        Writer.BaseStream.Seek(936, SeekOrigin.Begin)
+        Writer.Write(10466195352322088UL)
+        Writer.BaseStream.Seek(944, SeekOrigin.Begin)
+        Writer.Write(33828897597304605UL)
+        Writer.BaseStream.Seek(952, SeekOrigin.Begin)
+        Writer.Write(29324962963074855UL)
+        Writer.BaseStream.Seek(960, SeekOrigin.Begin)
+        Writer.Write(14125314216242997UL)
+        Writer.BaseStream.Seek(968, SeekOrigin.Begin)
+        Writer.Write(15251282842824422UL)
+        Writer.BaseStream.Seek(976, SeekOrigin.Begin)
+        Writer.Write(10466195352661751UL)
+        Writer.BaseStream.Seek(984, SeekOrigin.Begin)
+        Writer.Write(15532762114371320UL)
+        Writer.BaseStream.Seek(992, SeekOrigin.Begin)
+        Writer.Write(15814164076441318UL)
+        Writer.BaseStream.Seek(992, SeekOrigin.Begin)
+        Writer.Write(15814164076441318UL)
+        Writer.BaseStream.Seek(1000, SeekOrigin.Begin)
+        Writer.Write(16658679201672953UL)
+        Writer.BaseStream.Seek(1008, SeekOrigin.Begin)
+        Writer.Write(&H52EFA)
+        Writer.BaseStream.Seek(3882576, SeekOrigin.Begin)
+        Writer.Write(&H52ED0)
         ' Consecutive eight-byte writes, together filling bytes 3881186 to 3881201.
-        writewr.BaseStream.Seek(3881186, SeekOrigin.Begin)
-        tehml = 5854209415665634184UL
-        writewr.Write(tehml)
-        writewr.BaseStream.Seek(3881194, SeekOrigin.Begin)
-        tehml = 418596939351UL
-        writewr.Write(tehml)
-        writewr.Close()
+        Writer.BaseStream.Seek(3881186, SeekOrigin.Begin)
+        Writer.Write(5854209415665634184UL)
+        Writer.BaseStream.Seek(3881194, SeekOrigin.Begin)
+        Writer.Write(418596939351UL)
+        Writer.Close()
         Return Nothing
     End Function
 

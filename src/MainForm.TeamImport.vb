@@ -20,10 +20,10 @@ Partial Public Class MainForm
             ' 47 is exactly the length of the header literal checked next, so changing the header
             ' text means changing this count too. A text shorter than 47 characters gives a
             ' shorter piece and fails the check.
-            Dim JUNK As String = Mid(str, 1, 47)
+            Dim Header As String = Mid(str, 1, 47)
             ' Only these first 47 characters are compared. Nothing else in the text is checked
             ' before the fields are written.
-            If JUNK = "### Data From Of Manager 2012 By JohnSample ###" Then
+            If Header = "### Data From Of Manager 2012 By JohnSample ###" Then
 
                 'English---------------------------------------------------
                 If InStr(str, "[English]") Then

@@ -20,10 +20,9 @@ Module SearchManager
         Dim index As Integer = -1 'result will stay -1 if no match
         Dim Difference As Integer = 0
         Dim OffsetOF As Integer = 0
-        Dim DtFind As Byte() = DataFind
         Dim Source As Byte() = System.IO.File.ReadAllBytes(OFFile)
         For OffsetOF = 0 To Source.Length - 1
-            If DtFind(Difference) = Source(OffsetOF) Then 'bytes match
+            If DataFind(Difference) = Source(OffsetOF) Then 'bytes match
                 ' A match is only started more than 8 bytes before the end of the file.
                 If index = -1 AndAlso OffsetOF < Source.Length - 8 Then
                     index = OffsetOF 'record index of first match
@@ -34,7 +33,7 @@ Module SearchManager
                     End If
                 End If
                 Difference += 1
-                If Difference = DtFind.Length Then
+                If Difference = DataFind.Length Then
                     Exit For 'we have a full match!
                 End If
             Else 'bytes don't match, start over from the byte after the failed start

@@ -1,6 +1,6 @@
 Public Class SplashScreen
 
-    Dim b As Boolean = False
+    Dim TimerStarted As Boolean = False
 
     Public Sub New()
 
@@ -26,15 +26,15 @@ Public Class SplashScreen
         g.DrawImage(Me.BackgroundImage, New Rectangle(0, 0, 340, 265))
 
         ' The main window is shown on every background paint, not just the first.
-        LoadA()
+        ShowMainForm()
     End Sub
 
-    Private Function LoadA()
+    Private Function ShowMainForm()
         MainForm.Show()
 
         ' The first paint starts Timer1, which ends the start-up once the main window is up.
-        If Not b Then
-            b = True
+        If Not TimerStarted Then
+            TimerStarted = True
             Timer1.Start()
         End If
         Exit Function

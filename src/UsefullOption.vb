@@ -330,7 +330,7 @@ Module UsefullOption
     ''' </summary>
     Function PlayingStyles(ByVal offset As String, ByVal P02 As CheckBox, ByVal P03 As CheckBox, ByVal P04 As CheckBox, ByVal P05 As CheckBox, ByVal P06 As CheckBox, ByVal P07 As CheckBox, ByVal P08 As CheckBox, ByVal P09 As CheckBox, ByVal P10 As CheckBox, ByVal P11 As CheckBox, ByVal P12 As CheckBox, ByVal P13 As CheckBox, ByVal P14 As CheckBox, ByVal P15 As CheckBox, ByVal P16 As CheckBox, ByVal P17 As CheckBox, ByVal P18 As CheckBox, ByVal P19 As CheckBox, ByVal Write As Boolean)
         If Write = True Then
-            Dim NewVal, OldVal As Byte
+            Dim NewVal As Byte
             ' Each of the three bytes is written whole, so any bit without a checkbox is stored as
             ' 0.
             NewVal = 0

@@ -15,7 +15,7 @@ Class ControlMover
         Init(control, control, direction)
     End Sub
 
-    Public Shared Sub Init(control As Control, container As Control, direction__1 As Direction)
+    Public Shared Sub Init(control As Control, container As Control, moveDirection As Direction)
         Dim Selected As Boolean = False
         Dim Start As Point = Point.Empty
 
@@ -30,11 +30,11 @@ Class ControlMover
                                     End Sub
         AddHandler control.MouseMove, Sub(sender As Object, e As MouseEventArgs)
                                           If Selected Then
-                                              If direction__1 <> Direction.Vertical Then
+                                              If moveDirection <> Direction.Vertical Then
                                                   container.Left = System.Math.Max(0, e.X + container.Left - Start.X)
                                               End If
 
-                                              If direction__1 <> Direction.Horizontal Then
+                                              If moveDirection <> Direction.Horizontal Then
                                                   container.Top = System.Math.Max(0, e.Y + container.Top - Start.Y)
                                               End If
                                           End If
