@@ -221,9 +221,6 @@ Partial Public Class PlayerInfo_Edit
         Return StrBuff.ToString
     End Function
 
-    Partial Public Class Import_Export
-    End Class
-
     Public Function App_Path()
         ' BaseDirectory ends with a path separator, so callers append relative paths directly.
         Return AppDomain.CurrentDomain.BaseDirectory
@@ -335,12 +332,12 @@ Partial Public Class PlayerInfo_Edit
             Dim ValuePlayers As String = SearchManager.Find_PlayerOffset(i)
             Dim FaceIDs As Short = DataManager.ReadDataInt16(MainForm.Open.FileName, ValuePlayers + 120)
             Dim HairIDs As Short = DataManager.ReadDataInt16(MainForm.Open.FileName, ValuePlayers + 118)
-            Dim Any_Hair As Byte = DataManager.ReadDataByte(MainForm.Open.FileName, ValuePlayers + 168)
-            Dim Any_Face As Byte = DataManager.ReadDataByte(MainForm.Open.FileName, ValuePlayers + 118 - 1)
+            Dim Any_Face As Byte = DataManager.ReadDataByte(MainForm.Open.FileName, ValuePlayers + 168)
+            Dim Any_Hair As Byte = DataManager.ReadDataByte(MainForm.Open.FileName, ValuePlayers + 118 - 1)
 
             ' The face entry is only tagged when the byte at offset 168 is above 15. A value of 15
             ' or less leaves it untagged.
-            If Any_Hair <= 15 Then
+            If Any_Face <= 15 Then
                 Any_FAceHairPL = False
             Else
                 ' Values outside 1 to 1700 would land on "No" or past the last entry, so they are
@@ -360,7 +357,7 @@ Partial Public Class PlayerInfo_Edit
             End If
             ' The hair entry is gated the same way by the byte at offset 117, just before the hair
             ' ID.
-            If Any_Face <= 15 Then
+            If Any_Hair <= 15 Then
                 Any_FAceHairPL = False
             Else
                 If HairIDs < 1 Or HairIDs > 1700 Then
